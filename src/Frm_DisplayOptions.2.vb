@@ -1,0 +1,4 @@
+Partial Public Class Frm_DisplayOptions
+   Inherits System.Windows.Forms.Form
+
+End Class

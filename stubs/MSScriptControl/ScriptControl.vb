@@ -1,0 +1,5 @@
+' skeleton
+Namespace MSScriptControl
+    Public Class ScriptControl
+    End Class
+End Namespace

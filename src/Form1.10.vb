@@ -70,7 +70,7 @@ Partial Public Class Form1
 
             TS_APanel.Text = String.Concat(filename, " loaded into a string array.") ' show last load
             ' ReadData runs before PlotData is handed arr.
-            ReadData()   ' reads the data
+            ReadData(False)   ' reads the data
             PlotData(arr, filename, "time", "volts")   ' plots the time series and fft data
             TS_APanel.Text = String.Concat(filename, " has been plotted.") ' show last load and plot
             'log the load for later checks and verification

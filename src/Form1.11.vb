@@ -312,8 +312,8 @@ Partial Public Class Form1
         ' The wait cursor stays on through summing and plotting, and the default cursor is set
         ' back only on the last line.
         Me.Cursor = Cursors.WaitCursor
-        ' The bins value goes unchanged to omath.SumCOf, and the result overwrites arr4 each time.
-        arr4 = omath.SumCOf(arr, bins)
+        ' The bins value goes unchanged to SumCOf, and the result overwrites arr4 each time.
+        arr4 = WaveMath.SimpleArithmetic.SumCOf(arr, bins)
         PlotChart4(arr4, "Sum", "X", "Y")
         Chart4.Series(0).Color = Color.SeaGreen
         ' Called with the full Single range, so no data is excluded by limits.
@@ -323,7 +323,7 @@ Partial Public Class Form1
         Txt_LowX.Text = WaveStats.GetMe.XMinOf(arr4, 0).ToString
         Txt_UpX.Text = WaveStats.GetMe.XMaxOf(arr4, 0).ToString
         Txt_LowY.Text = WaveStats.GetMe.MinOf(arr4, 0).ToString
-        Txt_UpY.Text = WaveStats.GetMe.MinOf(arr4, 0).ToString
+        Txt_UpY.Text = WaveStats.GetMe.MaxOf(arr4, 0).ToString
 
         SubStats4()
         ' The chart is brought to the front before current is set, so the chart shown and the
@@ -346,7 +346,7 @@ Partial Public Class Form1
         Txt_LowX.Text = WaveStats.GetMe.XMinOf(arr5, 0).ToString
         Txt_UpX.Text = WaveStats.GetMe.XMaxOf(arr5, 0).ToString
         Txt_LowY.Text = WaveStats.GetMe.MinOf(arr5, 0).ToString
-        Txt_UpY.Text = WaveStats.GetMe.MinOf(arr5, 0).ToString
+        Txt_UpY.Text = WaveStats.GetMe.MaxOf(arr5, 0).ToString
 
         SubStats5()
         Chart5.BringToFront()

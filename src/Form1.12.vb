@@ -1,5 +1,5 @@
 Imports System.math
-Imports PulseView.WaveStats
+Imports PulseView.WaveStats.GetMe
 Imports PulseView.FileNames
 Imports PulseView.FileNames.GiveMe
 Imports PulseView.FileNames.TakeOff
@@ -17,10 +17,10 @@ Partial Public Class Form1
         Chart1.Series(0).ChartType = DataVisualization.Charting.SeriesChartType.Column
         Chart1.Series(0).Color = Color.SeaGreen
         Getstats()
-        Txt_LowX.Text = CStr(XMinOf(arrH))
-        Txt_UpX.Text = CStr(XMaxOf(arrH))
-        Txt_LowY.Text = CStr(MinOf(arrH))
-        Txt_UpY.Text = CStr(MinOf(arrH))
+        Txt_LowX.Text = CStr(XMinOf(arrH, 0))
+        Txt_UpX.Text = CStr(XMaxOf(arrH, 0))
+        Txt_LowY.Text = CStr(MinOf(arrH, 0))
+        Txt_UpY.Text = CStr(MaxOf(arrH, 0))
         SubStats1()
         Chart1.BringToFront()
         current = 1
@@ -36,10 +36,10 @@ Partial Public Class Form1
         arrF = PulseView.WaveMath.Fourier.CalcMagnFFT(arr)
         PlotFFT(arrF, "Fast Fourier Transform", "Frequency", "Amplitude")
         Getstats()
-        Txt_LowX.Text = CStr(XMinOf(arrF))
-        Txt_UpX.Text = CStr(XMaxOf(arrF))
-        Txt_LowY.Text = CStr(MinOf(arrF))
-        Txt_UpY.Text = CStr(MinOf(arrF))
+        Txt_LowX.Text = CStr(XMinOf(arrF, 0))
+        Txt_UpX.Text = CStr(XMaxOf(arrF, 0))
+        Txt_LowY.Text = CStr(MinOf(arrF, 0))
+        Txt_UpY.Text = CStr(MaxOf(arrF, 0))
         SubStats3()
         Chart3.BringToFront()
         current = 3
@@ -335,7 +335,7 @@ Error1:
     End Sub
 
     Private Sub Btn_ReadFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ReadData()
+        ReadData(False)
     End Sub
 
     Private Sub Btn_OpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_OpenFile.Click
@@ -405,7 +405,7 @@ Error1:
 
 
         ' The log line below uses logstats and substats as they stand after these two calls.
-        ReadData()
+        ReadData(False)
         PlotData(arr, "This Graph", "time", "volts")
         ' The log line holds "O", the file name without its path, the file's last access date and
         ' time, then logstats with substats directly after it.

@@ -226,7 +226,7 @@ err5:
         Chart4.SendToBack()
         Chart5.SendToBack()
         'bring in the primary wave
-        twv = WaveMath.a.CreateWave(tsize, Amp)
+        twv = WaveMath.SimpleArithmetic.CreateWave(tsize, Amp)
         Dim x, z As Integer
         Dim j As Int16
         z = twv.GetUpperBound(0)

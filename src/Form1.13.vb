@@ -26,20 +26,18 @@ Partial Public Class Form1
 		Dim oldFile As String
 		oldFile = fn
 
-		If Me.Chk_SHowHeader.Checked = True Then
-			Dim dataFile As New System.Windows.Forms.OpenFileDialog
-			dataFile.Filter = "All Files (*.*)|*.*|Comma Separated File (.csv)|*.csv|Text File (.txt)|*.txt"
-			dataFile.Title = "Load the Waveform"
-			If dataFile.ShowDialog = Windows.Forms.DialogResult.Cancel Then
-				dataFile.RestoreDirectory = True
-				GoTo blank3
-			Else
-				If dataFile.CheckFileExists = False Then
-					GoTo fail
-				End If
-				fn = dataFile.FileName
-				If SHowHeader(fn) = False Then GoTo blank3
+		Dim dataFile As New System.Windows.Forms.OpenFileDialog
+		dataFile.Filter = "All Files (*.*)|*.*|Comma Separated File (.csv)|*.csv|Text File (.txt)|*.txt"
+		dataFile.Title = "Load the Waveform"
+		If dataFile.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+			dataFile.RestoreDirectory = True
+			GoTo blank3
+		Else
+			If dataFile.CheckFileExists = False Then
+				GoTo fail
 			End If
+			fn = dataFile.FileName
+			If Me.Chk_SHowHeader.Checked = True AndAlso SHowHeader(fn) = False Then GoTo blank3
 		End If
 
 		' A non-numeric Lines to Data is rejected before the wait cursor is set. CInt rounds a

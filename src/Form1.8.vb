@@ -98,37 +98,40 @@ err5:
     End Sub
 
     Private Function GetLastSettings(ByRef sarr As String()) As String()
-        ' Fills the passed array in place and returns the same reference. It needs at least 37
-        ' slots; slot 13 is never written, matching the Nothing default in DeSet0.
+        ' Fills the passed array in place and returns the same reference, index by index in the
+        ' layout that LoadSettings reads (that of DeSet0). It needs at least 37 slots; slot 13 is
+        ' never written, matching the Nothing default in DeSet0. SA2S joins the slots with commas,
+        ' so no slot may hold one: colours are stored by name, and the font as the
+        ' "[Font: Name=" prefix that LoadSettings drops, then the family name.
         With Chart2
             sarr(0) = .ChartAreas(0).AxisX.Title.ToString
             sarr(1) = .ChartAreas(0).AxisY.Title.ToString
-            sarr(2) = .Series(0).Color.ToString
+            sarr(2) = .Series(0).Color.Name
             sarr(3) = .ChartAreas(0).AxisX.TitleFont.Style.ToString 'fonts
             sarr(4) = .ChartAreas(0).AxisX.TitleFont.Size.ToString
-            sarr(5) = .ChartAreas(0).AxisX.TitleForeColor.ToString 'colors
+            sarr(5) = .ChartAreas(0).AxisX.TitleForeColor.Name 'colors
             sarr(6) = .ChartAreas(0).AxisY.TextOrientation.ToString
-            sarr(7) = .ChartAreas(0).AxisX.LabelStyle.Font.ToString
+            sarr(7) = "[Font: Name=" & .ChartAreas(0).AxisX.TitleFont.Name
             sarr(8) = .ChartAreas(0).AxisX.LabelStyle.Format.ToString
             sarr(9) = .ChartAreas(0).AxisY.LabelStyle.Format.ToString
-            sarr(10) = .ChartAreas(0).AxisX.LineColor.ToString
-            sarr(11) = .ChartAreas(0).AxisX.LineDashStyle.ToString 'grid and lables 
-            sarr(12) = .ChartAreas(0).AxisY.LineDashStyle.ToString 'lines
+            sarr(10) = .ChartAreas(0).AxisX.LineColor.Name
+            sarr(11) = .ChartAreas(0).AxisX.LineDashStyle.ToString 'lines
+            sarr(12) = .ChartAreas(0).AxisX.ArrowStyle.ToString
             sarr(14) = .ChartAreas(0).AxisX.LineWidth.ToString
-            sarr(15) = .ChartAreas(0).AxisX.MajorGrid.ToString
-            sarr(16) = .ChartAreas(0).AxisY.MajorGrid.ToString
+            sarr(15) = .ChartAreas(0).AxisX.MajorGrid.Enabled.ToString 'grids
+            sarr(16) = .ChartAreas(0).AxisY.MajorGrid.Enabled.ToString
             sarr(17) = .ChartAreas(0).AxisX.MajorGrid.LineDashStyle.ToString
             sarr(18) = .ChartAreas(0).AxisY.MajorGrid.LineDashStyle.ToString
-            sarr(19) = .ChartAreas(0).AxisX.MajorGrid.LineColor.ToString
-            sarr(20) = .ChartAreas(0).AxisY.MajorGrid.LineWidth.ToString
+            sarr(19) = .ChartAreas(0).AxisX.MajorGrid.LineColor.Name
+            sarr(20) = .ChartAreas(0).AxisY.MajorGrid.LineColor.Name
             sarr(21) = .ChartAreas(0).AxisX.MajorGrid.LineWidth.ToString
             sarr(22) = .ChartAreas(0).AxisY.MajorGrid.LineWidth.ToString
-            sarr(23) = .ChartAreas(0).AxisY.MajorGrid.LineColor.ToString
+            sarr(23) = .ChartAreas(0).AxisX.MajorGrid.Interval.ToString
             sarr(24) = .ChartAreas(0).AxisY.MajorGrid.Interval.ToString
-            sarr(25) = .ChartAreas(0).BackColor.ToString
-            sarr(26) = .BackColor.ToString
-            ' Colors are stored as their ToString text, such as "Color [Transparent]", the form
-            ' slot 27 of DeSet0 uses.
+            sarr(25) = .ChartAreas(0).BackColor.Name
+            sarr(26) = .BackColor.Name
+            ' Box1's colour keeps its ToString text, such as "Color [Transparent]", the form that
+            ' LoadSettings and slot 27 of DeSet0 use; it only ever takes named colours.
             sarr(27) = Box1.BackColor.ToString
             sarr(28) = .ChartAreas(0).AxisX.MajorTickMark.Interval.ToString
             sarr(29) = .ChartAreas(0).AxisY.MajorTickMark.Interval.ToString

@@ -11,4 +11,4 @@ runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.cons
 export MONO_IOMAP=all
 # A fresh home: the settings and licence state the tests write (~/.mono/registry) start empty.
 export HOME=$(mktemp -d)
-xvfb-run -a mono "$runner" tests/PulseView.Tests/bin/Release/net48/PulseView.Tests.dll -parallel none
+xvfb-run -a mono "$runner" tests/PulseView.Tests/bin/Release/net48/PulseView.Tests.dll -parallel none -noappdomain

@@ -12,11 +12,12 @@ Namespace My
         ''' are. So, while no modal dialog is shown, every open form is enabled again.
         ''' </summary>
         Friend Shared Sub EnableAfterModal(ByVal sender As Object, ByVal e As EventArgs)
-            For Each f As Form In System.Windows.Forms.Application.OpenForms
-                If f.Modal And f.Visible Then Exit Sub
+            Dim forms As FormCollection = System.Windows.Forms.Application.OpenForms
+            For i As Integer = forms.Count - 1 To 0 Step -1
+                If forms(i).Modal And forms(i).Visible Then Exit Sub
             Next
-            For Each f As Form In System.Windows.Forms.Application.OpenForms
-                If Not f.Enabled Then f.Enabled = True
+            For i As Integer = forms.Count - 1 To 0 Step -1
+                If Not forms(i).Enabled Then forms(i).Enabled = True
             Next
         End Sub
 

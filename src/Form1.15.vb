@@ -123,7 +123,7 @@ Partial Public Class Form1
                 Return Color.Violet
             Case "blue"
                 Return Color.Blue
-            Case "lightbluesteel"
+            Case "lightbluesteel", "lightsteelblue"
                 Return Color.LightSteelBlue
             Case "green"
                 Return Color.Green

@@ -107,7 +107,7 @@ err5:
             sarr(0) = .ChartAreas(0).AxisX.Title.ToString
             sarr(1) = .ChartAreas(0).AxisY.Title.ToString
             sarr(2) = .Series(0).Color.Name
-            sarr(3) = .ChartAreas(0).AxisX.TitleFont.Style.ToString 'fonts
+            sarr(3) = .ChartAreas(0).AxisX.TitleFont.Style.ToString.ToLower 'fonts
             sarr(4) = .ChartAreas(0).AxisX.TitleFont.Size.ToString
             sarr(5) = .ChartAreas(0).AxisX.TitleForeColor.Name 'colors
             sarr(6) = .ChartAreas(0).AxisY.TextOrientation.ToString

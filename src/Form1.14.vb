@@ -545,7 +545,8 @@ Err1:
     Private Sub HelpToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
 
         On Error GoTo nohelp
-        ' If showing help fails, the message below is shown instead.
+        ' If showing help fails, or the help file is missing, the message below is shown instead.
+        If Not IO.File.Exists(HelpProvider1.HelpNamespace) Then GoTo nohelp
         Help.ShowHelp(Me, HelpProvider1.HelpNamespace)
 
         Exit Sub

@@ -106,8 +106,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Matching ignores case. A name not listed here falls out of the Select and returns the
-    ''' default Color, which is Color.Empty. Callers must pass "lightbluesteel" as written to get
-    ''' LightSteelBlue.
+    ''' default Color, which is Color.Empty. LightSteelBlue is known by its own name and as
+    ''' "lightbluesteel", the name DeSet0 and the option lists use.
     ''' </summary>
     Public Shared Function GetColor(ByVal clr As String) As Color
         If clr.Contains("[") = True Then

@@ -79,7 +79,7 @@ Public Class StartupTests
 End Class
 
 ''' <summary>
-''' File > About PulseView, File > Associate, Controls > Test Splitter.
+''' File > About PulseView, File > Associate, Help, Controls > Test Splitter.
 ''' </summary>
 Public Class MenuDialogTests
     <Fact>
@@ -117,6 +117,12 @@ Public Class MenuDialogTests
                    Assert.Equal("tab", f.Txt_Delm.Text)
                    f.Txt_Delm.Text = ","
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HelpWithoutTheHelpFileGivesTheCodesMessage()
+        Ui.Main()
+        Assert.Equal({"Help is not functioning.  Check the application folder to find the help file."}, Ui.Click("HelpToolStripMenuItem_Click").ToArray())
     End Sub
 
     <Fact>

@@ -72,6 +72,7 @@ Partial Public Class Form1
             ' ReadData runs before PlotData is handed arr.
             ReadData(False)   ' reads the data
             PlotData(arr, filename, "time", "volts")   ' plots the time series and fft data
+            Getstats() ' the stats of the main chart, now shown
             TS_APanel.Text = String.Concat(filename, " has been plotted.") ' show last load and plot
             'log the load for later checks and verification
             Dim logline As String

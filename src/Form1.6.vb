@@ -201,6 +201,7 @@ Partial Public Class Form1
 
             ' Full scale is forced on a fresh plot only when the axis is not being retained, or,
             ' when scrolling is active, only if reset is ticked.
+            current = 2 ' Full Scale acts on the chart that current names
             If (Not VBar_Scroll.Enabled And Not Chk_RetainAxis.Checked) Then Btn_FullScale.PerformClick()
 
             If (VBar_Scroll.Enabled And Chk_ResetScale.Checked) Then Btn_FullScale.PerformClick()

@@ -327,16 +327,14 @@ PlotError:
                 Next
             End If
 
-            If Ymin <= 0 Then
-                IsNeg = True
-            End If
+            IsNeg = Ymin <= 0
 
             'UBound(matrix,1)=1 will result in reading of this Xcolumn index
             GetStats(Single.MinValue, Single.MaxValue)
 
             If UseSubStats = True Then
-                If current = 2 Then SubStats1()
-                If current = 1 Then SubStats2()
+                If current = 2 Then SubStats2()
+                If current = 1 Then SubStats1()
                 If current = 3 Then SubStats3()
                 If current = 4 Then SubStats4()
                 If current = 5 Then SubStats5()

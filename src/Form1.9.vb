@@ -54,6 +54,8 @@ Partial Public Class Form1
             With Chart2
                 YMin = WaveStats.GetMe.XMinOf(arr, 0)
                 YMax = WaveStats.GetMe.XMaxOf(arr, 0)
+                ' An interpolated plot holds the points of iarr instead.
+                If UBound(iarr, 2) > 1 Then c = UBound(iarr, 2)
 
                 ' Converts the typed X value into a point position, because the chart is plotted
                 ' against point number and not against the X values in row 0. For example, with an
@@ -221,7 +223,7 @@ Partial Public Class Form1
                     " ; " & StDev.ToString & " ; " & FWHM.ToString
 
             ' The status bar shows everything except the mean.
-            TS_BPanel.Text = "     FFT Substats NP: " + CStr(NP) + " Max: " +
+            TS_BPanel.Text = "     Hist Substats NP: " + CStr(NP) + " Max: " +
                 CStr(NumbForm(maxval)) + " Min: " + CStr(NumbForm(minval)) +
                 " St Dev: " + CStr(NumbForm(StDev)) + " FWHM: " +
                 CStr(NumbForm(FWHM))
@@ -517,7 +519,7 @@ NothingHere:
                     " ; " & minval.ToString & " ; " & meanval.ToString &
                     " ; " & StDev.ToString & " ; " & FWHM.ToString
 
-            TS_BPanel.Text = "      Hist Substats  NP: " + CStr(NP) + " Max: " +
+            TS_BPanel.Text = "      FFT Substats  NP: " + CStr(NP) + " Max: " +
                 CStr(NumbForm(maxval)) + " Min: " + CStr(NumbForm(minval)) +
                 " St Dev: " + CStr(NumbForm(StDev)) + " FWHM: " +
                 CStr(NumbForm(FWHM))

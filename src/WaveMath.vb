@@ -51,18 +51,18 @@ err_handler:
             t = 0
             For i = 0 To points - 1
                 newarr(0, i) = arr(0, 0) + dx * i
-                t = GetTimeIndex(arr, newarr(0, i), t, n, m)
+                t = Math.Min(GetTimeIndex(arr, newarr(0, i), t, n, m), m - 2)
                 Dim x0, x1, x2, x3, f0, f1, f2, f3, x, p As Single
-                ' Needs samples t to t + 3. When t + 3 passes the last index, the error handler
-                ' returns the input.
-                x0 = arr(0, t)
-                x1 = arr(0, t + 1)
-                x2 = arr(0, t + 2)
-                x3 = arr(0, t + 3)
-                f0 = arr(1, t)
-                f1 = arr(1, t + 1)
-                f2 = arr(1, t + 2)
-                f3 = arr(1, t + 3)
+                ' Samples t - 1 to t + 2 around the bracket t, t + 1; at the ends the outer sample
+                ' is repeated.
+                x0 = arr(0, Math.Max(t - 1, 0))
+                x1 = arr(0, t)
+                x2 = arr(0, t + 1)
+                x3 = arr(0, Math.Min(t + 2, m - 1))
+                f0 = arr(1, Math.Max(t - 1, 0))
+                f1 = arr(1, t)
+                f2 = arr(1, t + 1)
+                f3 = arr(1, Math.Min(t + 2, m - 1))
                 x = newarr(0, i)
                 ' p is the fraction of the way from x1 to x2: x1 = 2, x2 = 4 and x = 3 give p =
                 ' 0.5.

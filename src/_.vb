@@ -192,7 +192,7 @@ Module WaveStats
                 ' The fraction is where half the peak lies between the Y values of samples i
                 ' and i + 1. With a peak of 10 and Y values 4 and 6, it is (5 - 4) / (6 - 4) =
                 ' 0.5.
-                left += left * (max / 2 - arr(1, i)) / (arr(1, i + 1) - arr(1, i))
+                left += (arr(0, i + 1) - left) * (max / 2 - arr(1, i)) / (arr(1, i + 1) - arr(1, i))
                 For i = mloc To np - 1
                     If arr(1, i) < max / 2 Then
                         right = arr(0, i)
@@ -201,7 +201,7 @@ Module WaveStats
                 Next i
                 ' Here i is the first sample after the peak that is under half of it, so i - 1
                 ' is the sample just before the crossing.
-                right = arr(0, i - 1) + arr(0, i - 1) *
+                right = arr(0, i - 1) + (arr(0, i) - arr(0, i - 1)) *
                         (max / 2 - arr(1, i - 1)) / (arr(1, i) - arr(1, i - 1))
                 Return right - left
             End If
@@ -335,14 +335,14 @@ err_fwhm:
                         Exit For
                     End If
                 Next i
-                left += left * (max / 2 - arr(1, i)) / (arr(1, i + 1) - arr(1, i))
+                left += (arr(0, i + 1) - left) * (max / 2 - arr(1, i)) / (arr(1, i + 1) - arr(1, i))
                 For i = mloc To r2 - 1
                     If arr(1, i) < max / 2 Then
                         right = arr(0, i)
                         Exit For
                     End If
                 Next i
-                right = arr(0, i - 1) + arr(0, i - 1) *
+                right = arr(0, i - 1) + (arr(0, i) - arr(0, i - 1)) *
                         (max / 2 - arr(1, i - 1)) / (arr(1, i) - arr(1, i - 1))
                 Return right - left
             End If

@@ -19,7 +19,7 @@ Partial Public Class Form1
     ''' slots. InitialAnnote fills only rows 0 to 9 of columns 0 to 15.
     ''' </summary>
     Public Shared annarr(10, 16) As String
-    Public Shared interpmethod As String = "cubic"
+    Public Shared interpmethod As String = "linear"
     Public Shared Xstop As Boolean = False
     Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Only an uppercase "X" sets the flag, so a plain "x" keypress does nothing.

@@ -6,16 +6,10 @@ Public Class AnalysisTests
     Friend Shared ReadOnly Tri() As String = {"100,0", "101,0", "102,0", "103,2", "104,4", "105,6", "106,8", "107,6", "108,4", "109,2", "110,0", "111,0"}
 
     ''' <summary>
-    ''' The main form, enabled (the start-up dialogs leave it disabled until the first idle), with
-    ''' the Axis tab shown and the boxes and ticks of a plain single-file open.
+    ''' The main form with the boxes and ticks of a plain single-file open.
     ''' </summary>
     Friend Shared Function Ready() As Form1
-        Dim f = Ui.Main(), en As Boolean
-        For i = 1 To 100
-            Ui.Run(Sub() en = f.Enabled)
-            If en Then Exit For
-            Threading.Thread.Sleep(50)
-        Next
+        Dim f = Ui.Main()
         Ui.Run(Sub()
                    f.TabControl1.SelectedTab = f.TabPage1
                    f.VBar_Scroll.Enabled = False

@@ -41,6 +41,7 @@ Public Module Ui
                     SetCommandLine()
                     mainForm = Global.PulseView.My.MyProject.Forms.Form1
                     mainForm.Show()
+                    Global.PulseView.My.MyApplication.EnableAfterModal(Nothing, EventArgs.Empty)
                 End Sub)
         End If
         Return mainForm

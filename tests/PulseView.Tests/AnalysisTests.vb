@@ -6,7 +6,7 @@ Public Class AnalysisTests
     Friend Shared ReadOnly Tri() As String = {"100,0", "101,0", "102,0", "103,2", "104,4", "105,6", "106,8", "107,6", "108,4", "109,2", "110,0", "111,0"}
 
     ''' <summary>
-    ''' The main form with the boxes and ticks of a plain single-file open.
+    ''' The main form with the Axis tab shown and the boxes and ticks of a plain single-file open.
     ''' </summary>
     Friend Shared Function Ready() As Form1
         Dim f = Ui.Main()

@@ -171,9 +171,9 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Each key must match exactly, ignoring case, including the spelling "precentage". Unknown
-    ''' keys and "general" both return an empty format string. Example: "scientific 1" gives
-    ''' "0.0e+00", which shows 1234 as 1.2e+03.
+    ''' Each key must match exactly, ignoring case. Unknown keys and "general" both return an
+    ''' empty format string. Example: "scientific 1" gives "0.0e+00", which shows 1234 as
+    ''' 1.2e+03.
     ''' </summary>
     Public Shared Function GetNumberFormat(ByVal fmt As String) As String
         Dim numfmt As String = ""
@@ -208,7 +208,7 @@ Partial Public Class Form1
         If fmt.ToLower = "time" Then
             numfmt = "hh:mm:ss.ff"
         End If
-        If fmt.ToLower = "precentage" Then
+        If fmt.ToLower = "percentage" Then
             numfmt = "%00.##"
         End If
         If fmt.ToLower = "scientific 1" Then
@@ -439,7 +439,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub Mnu_SaveImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mnu_SaveImage.Click
-        Btn_SaveImage.PerformClick()
+        Btn_SaveImage_Click(sender, e)
     End Sub
 
     Private Sub Mnu_progress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

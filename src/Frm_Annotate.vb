@@ -152,18 +152,26 @@ ErrorHandler:
     Private Sub ShowAnnARR(ByRef ind As Integer)
     End Sub
     ''' <summary>
-    ''' The position in the chart's annotation collection is taken to be the row index.
+    ''' The position of row index's label in its chart's annotation collection: the number of
+    ''' earlier rows on the same chart, as labels are added in row order.
     ''' </summary>
+    Private Function ChartIndex(ByVal index As Integer) As Integer
+        ChartIndex = 0
+        For i As Integer = 0 To index - 1
+            If Form1.annarr(9, i).ToLower = Form1.annarr(9, index).ToLower Then ChartIndex = ChartIndex + 1
+        Next
+    End Function
+
     Private Sub Btn_Remove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Remove.Click
         Dim cnt As Integer = Cbox_AnnoteName.Items.Count
         Dim t As Integer
         t = ind
 
-        If Form1.annarr(9, ind).ToLower = "main" Then Form1.Chart2.Annotations.RemoveAt(ind)
-        If Form1.annarr(9, ind).ToLower = "histogram" Then Form1.Chart1.Annotations.RemoveAt(ind)
-        If Form1.annarr(9, ind).ToLower = "fft" Then Form1.Chart3.Annotations.RemoveAt(ind)
-        If Form1.annarr(9, ind).ToLower = "wave 2" Then Form1.Chart4.Annotations.RemoveAt(ind)
-        If Form1.annarr(9, ind).ToLower = "result" Then Form1.Chart5.Annotations.RemoveAt(ind)
+        If Form1.annarr(9, ind).ToLower = "main" Then Form1.Chart2.Annotations.RemoveAt(ChartIndex(ind))
+        If Form1.annarr(9, ind).ToLower = "histogram" Then Form1.Chart1.Annotations.RemoveAt(ChartIndex(ind))
+        If Form1.annarr(9, ind).ToLower = "fft" Then Form1.Chart3.Annotations.RemoveAt(ChartIndex(ind))
+        If Form1.annarr(9, ind).ToLower = "wave 2" Then Form1.Chart4.Annotations.RemoveAt(ChartIndex(ind))
+        If Form1.annarr(9, ind).ToLower = "result" Then Form1.Chart5.Annotations.RemoveAt(ChartIndex(ind))
 
         Cbox_AnnoteName.Items.RemoveAt(ind)
         ' Shifts later rows down one. With cnt 4 and row 1 removed, rows 2 to 4 move to 1 to 3.
@@ -188,8 +196,9 @@ ErrorHandler:
         Dim fontsize As Single = Form1.annarr(6, ind1)
 
         If Form1.annarr(9, ind).ToLower = "main" Then
-            With Form1.Chart2.Annotations(ind1)
+            With Form1.Chart2.Annotations(ChartIndex(ind1))
                 .Name = Form1.annarr(2, ind1)
+                .Text = Form1.annarr(1, ind1)
                 .X = Form1.annarr(3, ind1)
                 .Y = Form1.annarr(4, ind1)
                 .Font = New Drawing.Font(fontName, fontsize)
@@ -203,8 +212,9 @@ ErrorHandler:
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "fft" Then
-            With Form1.Chart3.Annotations(ind1)
+            With Form1.Chart3.Annotations(ChartIndex(ind1))
                 .Name = Form1.annarr(2, ind1)
+                .Text = Form1.annarr(1, ind1)
                 .X = Form1.annarr(3, ind1)
                 .Y = Form1.annarr(4, ind1)
                 .Font = New Drawing.Font(fontName, fontsize)
@@ -218,8 +228,9 @@ ErrorHandler:
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "histogram" Then
-            With Form1.Chart1.Annotations(ind1)
+            With Form1.Chart1.Annotations(ChartIndex(ind1))
                 .Name = Form1.annarr(2, ind1)
+                .Text = Form1.annarr(1, ind1)
                 .X = Form1.annarr(3, ind1)
                 .Y = Form1.annarr(4, ind1)
                 .Font = New Drawing.Font(fontName, fontsize)
@@ -233,8 +244,9 @@ ErrorHandler:
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "wave 2" Then
-            With Form1.Chart4.Annotations(ind1)
+            With Form1.Chart4.Annotations(ChartIndex(ind1))
                 .Name = Form1.annarr(2, ind1)
+                .Text = Form1.annarr(1, ind1)
                 .X = Form1.annarr(3, ind1)
                 .Y = Form1.annarr(4, ind1)
                 .Font = New Drawing.Font(fontName, fontsize)
@@ -248,8 +260,9 @@ ErrorHandler:
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "result" Then
-            With Form1.Chart5.Annotations(ind1)
+            With Form1.Chart5.Annotations(ChartIndex(ind1))
                 .Name = Form1.annarr(2, ind1)
+                .Text = Form1.annarr(1, ind1)
                 .X = Form1.annarr(3, ind1)
                 .Y = Form1.annarr(4, ind1)
                 .Font = New Drawing.Font(fontName, fontsize)

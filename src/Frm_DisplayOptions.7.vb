@@ -125,11 +125,21 @@ Partial Public Class Frm_DisplayOptions
     End Sub
 
     Private Sub Btn_Settings4_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Settings4_5.Click
-
+        If storing = False Then
+            Me.ApplySettings5(Form1.DeSet4)
+        Else
+            Form1.DeSet4 = CreateSettingsArray5("0")
+            Me.Btn_Store5.PerformClick()
+        End If
     End Sub
 
     Private Sub Btn_Settings3_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Settings3_5.Click
-
+        If storing = False Then
+            Me.ApplySettings5(Form1.DeSet3)
+        Else
+            Form1.DeSet3 = CreateSettingsArray5("0")
+            Me.Btn_Store5.PerformClick()
+        End If
     End Sub
 
     Private Sub Btn_Settings2_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Settings2_5.Click

@@ -188,11 +188,11 @@ Partial Public Class Form1
             ' Assumes row 0 rises with the index. Otherwise lind and bottombound are simply the
             ' last indices below each limit.
             bottombound = uind - 1
-            ' Example: X = 0,1,2,3,4,5 with limits 1.5 and 3.5 gives lind 1 and bottombound 3, so
-            ' X 1 to 3 are saved. The point just below LowX is included. The last point is never
-            ' tested, and if LowX is below every X, lind stays 0.
+            ' Example: X = 0,1,2,3,4,5 with limits 1.5 and 3.5 gives lind 2 and bottombound 3, so
+            ' X 2 and 3 are saved. The last point is never tested, and if LowX is below every X,
+            ' lind stays 0.
             For i = 0 To uind - 1
-                If arr(0, i) < min Then lind = i
+                If arr(0, i) < min Then lind = i + 1
                 If arr(0, i) < max Then bottombound = i
             Next i
             ReDim temparr(2, bottombound - lind + 1)
@@ -212,7 +212,7 @@ Partial Public Class Form1
             max = CType(Txt_UpX.Text, Single)
             bottombound = uind - 1
             For i = 0 To uind - 1
-                If arr4(0, i) < min Then lind = i
+                If arr4(0, i) < min Then lind = i + 1
                 If arr4(0, i) < max Then bottombound = i
             Next i
             ReDim temparr(2, bottombound - lind + 1)
@@ -232,7 +232,7 @@ Partial Public Class Form1
             max = CType(Txt_UpX.Text, Single)
             bottombound = uind - 1
             For i = 0 To uind - 1
-                If arr5(0, i) < min Then lind = i
+                If arr5(0, i) < min Then lind = i + 1
                 If arr5(0, i) < max Then bottombound = i
             Next i
             ReDim temparr(2, bottombound - lind + 1)
@@ -252,7 +252,7 @@ Partial Public Class Form1
             max = CType(Txt_UpX.Text, Single)
             bottombound = uind - 1
             For i = 0 To uind - 1
-                If arrH(0, i) < min Then lind = i
+                If arrH(0, i) < min Then lind = i + 1
                 If arrH(0, i) < max Then bottombound = i
             Next i
             ReDim temparr(2, bottombound - lind + 1)
@@ -272,7 +272,7 @@ Partial Public Class Form1
             max = CType(Txt_UpX.Text, Single)
             bottombound = uind - 1
             For i = 0 To uind - 1
-                If arrF(0, i) < min Then lind = i
+                If arrF(0, i) < min Then lind = i + 1
                 If arrF(0, i) < max Then bottombound = i
             Next i
             ReDim temparr(2, bottombound - lind + 1)

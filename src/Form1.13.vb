@@ -111,8 +111,10 @@ blank3:
 		Me.Getstats(Single.MinValue, Single.MaxValue) ' pulls the stats to the panel
 
 		' next two lines are only for second chart
-		Me.ReadData4(False)
-		Me.PlotChart4(arr4, "This Graph", "time", "volts")
+		If starr4 IsNot Nothing Then
+			Me.ReadData4(False)
+			Me.PlotChart4(arr4, "This Graph", "time", "volts")
+		End If
 		Cursor.Current = Cursors.Default
 		Exit Sub
 	End Sub

@@ -285,7 +285,7 @@ Err1:
 
     Private Sub Mnu_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mnu_Save.Click
 
-        Btn_Save.PerformClick()
+        Btn_Save_Click(sender, e)
 
     End Sub
 

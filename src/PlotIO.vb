@@ -71,12 +71,14 @@ Namespace PlotIO
 
         ''' <summary>
         ''' Returns the header (the skipped lines), sets firstLine to the first data line and xName
-        ''' and yName to its cells at xColumn and yColumn; xColumn -1 is the index, "INDEX".
+        ''' and yName to its cells at xColumn and yColumn; xColumn -1 is the index, "INDEX". A
+        ''' missing file gives an empty header and first line, as in GetHeader.
         ''' </summary>
         Public Shared Function GetAll(ByVal filename As String, ByVal linesToSkip As Integer, ByRef firstLine As String, _
                                       ByVal delm As String, ByRef xName As String, ByRef yName As String, _
                                       ByVal xColumn As Integer, ByVal yColumn As Integer) As String
-            Dim all() As String = System.IO.File.ReadAllLines(filename)
+            Dim all() As String = New String() {}
+            If System.IO.File.Exists(filename) Then all = System.IO.File.ReadAllLines(filename)
             If delm.ToLower = "tab" Then delm = ControlChars.Tab
             If delm.ToLower = "space" Or delm.ToLower = "spc" Then delm = " "
             firstLine = ""

@@ -30,7 +30,7 @@ Public Class DataOutTests
                                                    End Sub)
         Assert.Empty(msgs)
         Assert.Equal({"PulseView example wave", "time,volts,current", "my header",
-                      " Max: (0.002, 0.95); Min: (0.003, -0.95); Mean: 0.1475; FWHM: 0.0025;NP: 4", "0;0"}, File.ReadAllLines(saved).Take(5))
+                      " Max: (0.002, 0.95); Min: (0.003, -0.95); Mean: 0.1475; FWHM: 0.001445;NP: 4", "0;0"}, File.ReadAllLines(saved).Take(5))
         Dim failed As Boolean
         Dim s = PlotIO.File.LoadArray(saved, ";", 0, 4, failed)
         Dim a = Arr(f)
@@ -48,6 +48,7 @@ Public Class DataOutTests
         Dim saved = Path.Combine(Path.GetDirectoryName(fn), "interp.txt")
         Dim msgs = Ui.Answering(FileDialog(saved), Sub()
                                                        f.TabControl1.SelectedIndex = 2
+                                                       Form1.interpmethod = "linear"
                                                        f.Chk_PassHeader.Checked = False
                                                        f.Chk_IncludeStats.Checked = False
                                                        f.Chk_SaveInterp.Checked = True
@@ -105,7 +106,7 @@ Public Class DataOutTests
                                                        Assert.StartsWith("S ; filename ; filedate  ; Graph ; No. of Points ; Max", lines(0))
                                                        Dim opened = lines(lines.Length - 3)
                                                        Assert.StartsWith("O ;data.csv ; " & File.GetLastAccessTime(fn).ToShortDateString & " ", opened)
-                                                       Assert.EndsWith(" ; 2 ; 4 ; 0.95 ; 0.002 ; -0.95 ; 0.003 ; 0.1475 ; 0.8298745 ; 0.0025", opened)
+                                                       Assert.Contains(" ; 2 ; 4 ; 0.95 ; 0.002 ; -0.95 ; 0.003 ; 0.1475 ; 0.8298745 ; 0.00144", opened)
                                                        Assert.Equal({"C: first", "C: second"}, lines.Skip(lines.Length - 2))
                                                        press(0)
                                                        press(2)

@@ -489,8 +489,8 @@ FileError:
             GetStats(Single.MinValue, Single.MaxValue)
 
             If UseSubStats = True Then
-                If current = 2 Then SubStats1()
-                If current = 1 Then SubStats2()
+                If current = 2 Then SubStats2()
+                If current = 1 Then SubStats1()
                 If current = 3 Then SubStats3()
                 If current = 4 Then SubStats4()
                 If current = 5 Then SubStats5()

@@ -135,31 +135,13 @@ Public Class ChartTests
     End Sub
 
     ''' <summary>
-    ''' Answers Mono's save dialog with name. It waits some ticks first: closing the dialog while
-    ''' its file view still makes thumbnails of the folder's pictures deadlocks Mono.
-    ''' </summary>
-    Private Shared Function SaveAs(ByVal name As String) As Func(Of Form, Boolean)
-        Dim ticks As Integer = 0
-        Return Function(d As Form)
-                   If d.GetType().Name <> "DialogForm" Then Return False
-                   ticks += 1
-                   If ticks < 8 Then Return True
-                   Dim owner = d.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d)
-                   Dim part = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(owner)
-                   CType(part("fileNameComboBox"), ComboBox).Text = name
-                   CType(part("openSaveButton"), Button).PerformClick()
-                   Return True
-               End Function
-    End Function
-
-    ''' <summary>
     ''' File > Save Image is used while the Ops tab, not the Save tab, is shown.
     ''' </summary>
     <Fact>
     Public Sub SaveImageCopyToClipboardAndRemoveBackground()
         Dim f = Plot()
         Dim name = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pv-img-" & Guid.NewGuid().ToString("N"))).FullName, "chart.png")
-        Assert.Empty(Ui.Answering(SaveAs(name), Sub() Ui.CallPrivate(f, "Mnu_SaveImage_Click", Nothing, EventArgs.Empty)))
+        Assert.Empty(Ui.Answering(FileDialog(name), Sub() Ui.CallPrivate(f, "Mnu_SaveImage_Click", Nothing, EventArgs.Empty)))
         Using img = Image.FromFile(name)
             Assert.Equal(Imaging.ImageFormat.Png, img.RawFormat)
             Assert.Equal(f.Chart2.Size, img.Size)

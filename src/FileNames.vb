@@ -2,12 +2,14 @@
 ''' Path helpers. Both / and \ count as folder separators.
 ''' </summary>
 Module FileNames
+    Private ReadOnly Separators() As Char = {"/"c, "\"c}
+
     Public Class GiveMe
         ''' <summary>
         ''' The folder part of a path, without the last separator; "" when there is none.
         ''' </summary>
         Public Shared Function PathName(ByVal path As String) As String
-            Dim cut As Integer = path.LastIndexOfAny(New Char() {"/"c, "\"c})
+            Dim cut As Integer = path.LastIndexOfAny(Separators)
             If cut < 0 Then Return ""
             Return path.Substring(0, cut)
         End Function
@@ -36,14 +38,14 @@ Module FileNames
         ''' The name without its folder.
         ''' </summary>
         Public Shared Function PathName(ByVal path As String) As String
-            Return path.Substring(path.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1)
+            Return path.Substring(path.LastIndexOfAny(Separators) + 1)
         End Function
         ''' <summary>
         ''' The name without its extension.
         ''' </summary>
         Public Shared Function FileExten(ByVal name As String) As String
             Dim dot As Integer = name.LastIndexOf("."c)
-            If dot <= name.LastIndexOfAny(New Char() {"/"c, "\"c}) Then Return name
+            If dot <= name.LastIndexOfAny(Separators) Then Return name
             Return name.Substring(0, dot)
         End Function
     End Class

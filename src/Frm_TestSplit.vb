@@ -17,9 +17,7 @@ Public Class Frm_TestSplit
     End Sub
 
     Private Sub Btn_Split_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Split.Click
-        Dim delm As String = Txt_delm.Text
-        If delm.ToLower = "tab" Then delm = ControlChars.Tab
-        If delm.ToLower = "space" Or delm.ToLower = "spc" Then delm = " "
+        Dim delm As String = PlotIO.File.Delimiter(Txt_delm.Text)
         Lst_Fields.Items.Clear()
         If delm = "" Then Exit Sub
         Dim fields() As String = Txt_Line.Text.Split(New String() {delm}, StringSplitOptions.None)

@@ -50,8 +50,7 @@ Namespace PlotIO
                 If sf.ShowDialog() = DialogResult.Cancel Then Exit Sub
                 filename = sf.FileName
             End If
-            If delm.ToLower = "tab" Then delm = ControlChars.Tab
-            If delm.ToLower = "space" Or delm.ToLower = "spc" Then delm = " "
+            delm = Delimiter(delm)
             Using sw As New System.IO.StreamWriter(filename)
                 If header <> "" Then sw.WriteLine(header)
                 For i As Integer = 0 To UBound(arr, 2) - 1
@@ -59,6 +58,15 @@ Namespace PlotIO
                 Next
             End Using
         End Sub
+
+        ''' <summary>
+        ''' The delimiter that the words "tab", "space" and "spc" name, or delm itself.
+        ''' </summary>
+        Friend Shared Function Delimiter(ByVal delm As String) As String
+            If delm.ToLower = "tab" Then Return ControlChars.Tab
+            If delm.ToLower = "space" Or delm.ToLower = "spc" Then Return " "
+            Return delm
+        End Function
 
         ''' <summary>
         ''' The file's first lines lines, joined by new lines; "" when there is no such file.
@@ -79,8 +87,7 @@ Namespace PlotIO
                                       ByVal xColumn As Integer, ByVal yColumn As Integer) As String
             Dim all() As String = New String() {}
             If System.IO.File.Exists(filename) Then all = System.IO.File.ReadAllLines(filename)
-            If delm.ToLower = "tab" Then delm = ControlChars.Tab
-            If delm.ToLower = "space" Or delm.ToLower = "spc" Then delm = " "
+            delm = Delimiter(delm)
             firstLine = ""
             If linesToSkip < all.Length Then firstLine = all(linesToSkip)
             Dim cells() As String = firstLine.Split(New String() {delm}, StringSplitOptions.None)

@@ -76,9 +76,9 @@ Partial Public Class Form1
             TS_APanel.Text = String.Concat(filename, " has been plotted.") ' show last load and plot
             'log the load for later checks and verification
             Dim logline As String
-            ' Log line layout: "O ;" then the name, " ; ", the access stamp, " ; ", then logstats
-            ' and substats joined with no separator.
-            logline = String.Concat("O ;", filename, " ; ", logndat, " ; ", logstats, substats)
+            ' Log line layout: "O ;" then the name, " ; ", the access stamp, " ; ", logstats, " ; "
+            ' and substats.
+            logline = String.Concat("O ;", filename, " ; ", logndat, " ; ", logstats, " ; ", substats)
             Logger.Input.Add2Log(logline)
             Me.Text = String.Concat("PV: ", FileNames.TakeOff.PathName(filename)) ' show verification object is loaded
             ' Charts 1, 3, 4 and 5 go behind, leaving Chart2 in front, the chart that current = 2

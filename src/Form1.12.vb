@@ -404,12 +404,13 @@ Error1:
         TS_BPanel.Text = file2Read & " loaded into a string array."
 
 
-        ' The log line below uses logstats and substats as they stand after these two calls.
+        ' The log line below uses logstats and substats as they stand after these calls.
         ReadData(False)
         PlotData(arr, "This Graph", "time", "volts")
+        Getstats() ' the stats of the main chart, now shown
         ' The log line holds "O", the file name without its path, the file's last access date and
-        ' time, then logstats with substats directly after it.
-        LogInfo = "O ;" & file2Read & " ; " & direct & " ; " & logstats & substats
+        ' time, then logstats and substats.
+        LogInfo = "O ;" & file2Read & " ; " & direct & " ; " & logstats & " ; " & substats
         PulseView.Logger.Input.Add2Log(LogInfo)
         ' These stay off until a histogram or FFT is built from the newly loaded data.
         TB_FFT.Enabled = False

@@ -476,7 +476,7 @@ blank3:
 		' The stats box is sent behind the chart before the new scale is applied from the four
 		' boxes.
 		Box_SubStats.SendToBack()
-		Btn_SetScale.PerformClick()
+		Btn_SetScale_Click(sender, e)
 
 	End Sub
 

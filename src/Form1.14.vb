@@ -108,6 +108,11 @@ aftererror:
         ' With no matches, max is -1.
         max = count - 1
 
+        If count = 0 Then
+            TS_BPanel.Text = "No files were loaded into display array."
+            Exit Sub
+        End If
+
         vcount = 0
         ' ValueChanged is raised only when Value actually changes. If the bar is already at 0,
         ' resetting it here does not load the first file. The user has to move the bar to display
@@ -116,10 +121,6 @@ aftererror:
         VBar_Scroll.Maximum = max
         VBar_Scroll.Enabled = True
         Chk_ResetScale.Enabled = True
-
-        If count = 0 Then
-            TS_BPanel.Text = "No files were loaded into display array."
-        End If
 
         If count > 0 Then
             TS_BPanel.Text = "Multiple Files were loaded into display array."

@@ -202,9 +202,9 @@ Partial Public Class Form1
             ' Full scale is forced on a fresh plot only when the axis is not being retained, or,
             ' when scrolling is active, only if reset is ticked.
             current = 2 ' Full Scale acts on the chart that current names
-            If (Not VBar_Scroll.Enabled And Not Chk_RetainAxis.Checked) Then Btn_FullScale.PerformClick()
+            If (Not VBar_Scroll.Enabled And Not Chk_RetainAxis.Checked) Then Btn_FullScale_Click(Btn_FullScale, EventArgs.Empty)
 
-            If (VBar_Scroll.Enabled And Chk_ResetScale.Checked) Then Btn_FullScale.PerformClick()
+            If (VBar_Scroll.Enabled And Chk_ResetScale.Checked) Then Btn_FullScale_Click(Btn_FullScale, EventArgs.Empty)
 
             ' icols is the upper bound of the first dimension, so icols > 2 needs at least rows 0
             ' to 3 (for example dat(3, n) gives icols = 3), and row 2 becomes the second series
@@ -304,7 +304,7 @@ Partial Public Class Form1
                 Next
             End If
 
-            If (VBar_Scroll.Enabled And Chk_ResetScale.Checked) Then Btn_FullScale.PerformClick()
+            If (VBar_Scroll.Enabled And Chk_ResetScale.Checked) Then Btn_FullScale_Click(Btn_FullScale, EventArgs.Empty)
 
             If icols > 2 Then
                 .Series(0).LegendText = "Real"

@@ -164,7 +164,12 @@ Public Class AnalysisTests
                    f.Chk_RetainAxis.Checked = False
                    f.Btn_FullScale.PerformClick()
                    Assert.Equal({1.0, 12.0}, {f.Chart2.ChartAreas(0).AxisX.Minimum, f.Chart2.ChartAreas(0).AxisX.Maximum})
+                   f.Txt_LowX.Text = "102.5" : f.Txt_UpX.Text = "109.5" : f.Txt_UpY.Text = "1"
+                   f.Btn_SetScale.PerformClick()
+                   f.TabControl1.SelectedTab = f.TabPage2
                End Sub)
+        Open(f, Tri.Select(Function(r) r & "0").ToArray()) ' drawn full scale with the Ops tab shown
+        Ui.Run(Sub() Assert.Equal({1.0, 12.0, 80.0}, {f.Chart2.ChartAreas(0).AxisX.Minimum, f.Chart2.ChartAreas(0).AxisX.Maximum, f.Chart2.ChartAreas(0).AxisY.Maximum}))
     End Sub
 
     <Fact>

@@ -115,9 +115,10 @@ Public Class ChartTests
                    a.Txt_XPos.Text = "30"
                    a.Txt_YPos.Text = "20"
                    add("On FFT", "FFT")
-                   Dim black = Ui.PixelsOf(f.Chart2, Color.Black)
+                   Dim before = Ui.Picture(f.Chart2)
                    add("On Main", "Main")
-                   Assert.True(Ui.PixelsOf(f.Chart2, Color.Black) > black + 20)
+                   Dim after = Ui.Picture(f.Chart2)
+                   Assert.True(before.Where(Function(p, i) p <> after(i)).Count() > 20) ' the label's pixels, in any font
                    a.Txt_AnnotateText.Text = "Changed"
                    a.Txt_XPos.Text = "60"
                    a.Btn_Change.PerformClick()

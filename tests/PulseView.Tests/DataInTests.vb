@@ -263,6 +263,17 @@ Public Class DataInTests
                    Assert.True(f.Controls.GetChildIndex(f.Chart4) < f.Controls.GetChildIndex(f.Chart2))
                    Assert.True(Ui.PixelsOf(f.Chart4, Color.MidnightBlue) > 50)
                End Sub)
+        ' The File button, used from the Wave 2 view, shows and logs the new file's stats.
+        Assert.Empty(Ui.Answering(FileDialog(NewFile("main.csv", "x" & vbLf & "1,2" & vbLf & "2,3" & vbLf & "3,4" & vbLf & "4,1" & vbLf)),
+                                  Sub()
+                                      SetData(f, ",", "1", "0", "1")
+                                      f.Btn_OpenFile.PerformClick()
+                                  End Sub))
+        Ui.Run(Sub()
+                   Assert.Equal({"PV: main.csv", "NP: 4", " Max: (3, 4)"}, {f.Text, f.Txt_NP.Text, f.Txt_Max.Text})
+                   Assert.Contains("O ;main.csv ; ", Form1.Frm_Log.Txt_Log.Text)
+                   Assert.Contains(" ; 2 ; 4 ; 4 ; 3 ; 1 ; 4 ; ", Form1.Frm_Log.Txt_Log.Lines.Last(Function(l) l <> ""))
+               End Sub)
         Ui.Run(Sub() f.Mnu_MainChart.PerformClick())
     End Sub
 
@@ -304,6 +315,10 @@ Public Class DataInTests
                                     Assert.True(shows(2))
                                     Assert.Equal(123.0, f.Chart2.ChartAreas(0).AxisY.Maximum)
                                     Assert.Equal(Path.Combine(dir, "wave*.csv"), f.Txt_OpenFile.Text)
+                                    Dim shown = f.Text
+                                    f.Txt_OpenFile.Text = Path.Combine(dir, "zz*.csv")
+                                    f.Btn_MultFile.PerformClick()
+                                    Assert.Equal({"No files were loaded into display array.", shown}, {f.TS_BPanel.Text, f.Text})
                                     f.Txt_OpenFile.Text = Path.Combine(dir, "wave1.csv")
                                     f.Btn_MultFile.PerformClick()
                                 End Sub)

@@ -83,12 +83,18 @@ Public Class DataOutTests
     End Sub
 
     ''' <summary>
-    ''' The Log File window holds the start-up header line, a line with the stats of each opened
-    ''' file and the comments sent (Enter or Comment); its Save writes them as RTF.
+    ''' The Log File window holds the start-up header line, a line with the stats (then the
+    ''' sub-range stats) of each opened file and the comments sent (Enter or Comment); its Save
+    ''' writes them as RTF.
     ''' </summary>
     <Fact>
     Public Sub LogFileHoldsOpenedFilesAndCommentsAndSavesRtf()
         Dim f = Ui.Main()
+        OpenData(f)
+        Ui.Run(Sub()
+                   f.Txt_LowX.Text = "0.0005" : f.Txt_UpX.Text = "0.0025"
+                   Ui.CallPrivate(f, "Btn_SetScale_Click", Nothing, EventArgs.Empty)
+               End Sub)
         Dim fn = OpenData(f)
         Dim saved = Path.Combine(Path.GetDirectoryName(fn), "log.rtf")
         Dim msgs = Ui.Answering(FileDialog(saved), Sub()
@@ -106,7 +112,7 @@ Public Class DataOutTests
                                                        Assert.StartsWith("S ; filename ; filedate  ; Graph ; No. of Points ; Max", lines(0))
                                                        Dim opened = lines(lines.Length - 3)
                                                        Assert.StartsWith("O ;data.csv ; " & File.GetLastAccessTime(fn).ToShortDateString & " ", opened)
-                                                       Assert.Contains(" ; 2 ; 4 ; 0.95 ; 0.002 ; -0.95 ; 0.003 ; 0.1475 ; 0.8298745 ; 0.00144", opened)
+                                                       Assert.Contains(" ; 2 ; 4 ; 0.95 ; 0.002 ; -0.95 ; 0.003 ; 0.1475 ; 0.8298745 ; 0.001444915 ; 2 ; ", opened) ' then the sub stats
                                                        Assert.Equal({"C: first", "C: second"}, lines.Skip(lines.Length - 2))
                                                        press(0)
                                                        press(2)

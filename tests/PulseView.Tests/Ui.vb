@@ -93,16 +93,21 @@ Public Module Ui
     ''' Number of pixels of the colour c in the picture that the chart draws.
     ''' </summary>
     Public Function PixelsOf(ByVal chart As Control, ByVal c As Color) As Integer
-        Dim n As Integer = 0
+        Return Picture(chart).Count(Function(p) p = c.ToArgb)
+    End Function
+
+    ''' <summary>The picture that the chart draws, its pixels' ARGB values column by column.</summary>
+    Public Function Picture(ByVal chart As Control) As Integer()
+        Dim pixels As New List(Of Integer)
         Using b As New Bitmap(chart.Width, chart.Height)
             chart.DrawToBitmap(b, New Rectangle(0, 0, chart.Width, chart.Height))
             For x As Integer = 0 To b.Width - 1
                 For y As Integer = 0 To b.Height - 1
-                    If b.GetPixel(x, y).ToArgb = c.ToArgb Then n += 1
+                    pixels.Add(b.GetPixel(x, y).ToArgb)
                 Next
             Next
         End Using
-        Return n
+        Return pixels.ToArray()
     End Function
 
     Private Sub Start()

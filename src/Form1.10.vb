@@ -94,7 +94,7 @@ Partial Public Class Form1
             ' above. The limit of 10 matches the ten recent items Mnu_I0 to Mnu_I9.
             Add2Recent(openedFile, 10) ' add this load to the recent load items menu. limited to max in the program
             ' When set, the equation button's handler is re-run against the newly loaded data.
-            If Chk_UpdateMFiles.Checked = True Then Btn_Equation.PerformClick() ' redo any m files
+            If Chk_UpdateMFiles.Checked = True Then Btn_Equation_Click(Btn_Equation, EventArgs.Empty) ' redo any m files
             Cursor = Cursors.Default
             ' Returning here keeps the success path from running into the error handler below.
             Return

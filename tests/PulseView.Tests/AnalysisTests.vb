@@ -191,6 +191,12 @@ Public Class AnalysisTests
                                        f.VBar_Scroll.Value = 1
                                        Assert.Equal({1.0, 10.0}, {f.Chart2.ChartAreas(0).AxisX.Minimum, f.Chart2.ChartAreas(0).AxisX.Maximum})
                                        f.Chk_ResetScale.Checked = False
+                                       f.Txt_Equation.Text = "10*w1+100" : f.Chk_UpdateMFiles.Checked = True
+                                       f.VBar_Scroll.Value = 0 ' Update re-runs the equation with the Axis tab shown
+                                       Dim w As Single(,) = Ui.GetField(f, "arr"), r As Single(,) = Ui.GetField(f, "arr5")
+                                       Assert.Equal(Enumerable.Range(0, 10).Select(Function(i) 10 * w(1, i) + 100), Enumerable.Range(0, 10).Select(Function(i) r(1, i)))
+                                       Assert.Same(f.Chart5, Front(f))
+                                       f.Chk_UpdateMFiles.Checked = False
                                        f.VBar_Scroll.Enabled = False
                                        f.Chk_SHowHeader.Checked = True
                                    End Sub))

@@ -78,6 +78,7 @@ Partial Public Class Form1
             ' Rescales only after the points are in place, and only when scrolling is enabled and
             ' the user asked for a reset.
             If VBar_Scroll.Enabled And Chk_ResetScale.Checked = True Then
+                current = 5 ' Full Scale acts on the chart that current names
                 Btn_FullScale_Click(Btn_FullScale, EventArgs.Empty)
             End If
 

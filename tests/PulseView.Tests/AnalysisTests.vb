@@ -196,6 +196,13 @@ Public Class AnalysisTests
                                        Dim w As Single(,) = Ui.GetField(f, "arr"), r As Single(,) = Ui.GetField(f, "arr5")
                                        Assert.Equal(Enumerable.Range(0, 10).Select(Function(i) 10 * w(1, i) + 100), Enumerable.Range(0, 10).Select(Function(i) r(1, i)))
                                        Assert.Same(f.Chart5, Front(f))
+                                       f.Txt_LowY.Text = "120" : f.Txt_UpY.Text = "150"
+                                       f.Btn_SetScale.PerformClick()
+                                       f.Chk_ResetScale.Checked = True
+                                       f.TabControl1.SelectedTab = f.TabPage2
+                                       f.VBar_Scroll.Value = 1 ' the Wave Math chart of the new result is drawn full scale
+                                       Assert.Equal({100.0, 280.0}, {f.Chart5.ChartAreas(0).AxisY.Minimum, f.Chart5.ChartAreas(0).AxisY.Maximum})
+                                       f.Chk_ResetScale.Checked = False
                                        f.Chk_UpdateMFiles.Checked = False
                                        f.VBar_Scroll.Enabled = False
                                        f.Chk_SHowHeader.Checked = True

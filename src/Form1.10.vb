@@ -20,7 +20,7 @@ Partial Public Class Form1
         Dim delm As String = Txt_Delm.Text
         Dim dastr As String
         Dim logndat As String
-        Dim numlines As Integer = CInt(Txt_Lines2Data.Text)
+        Dim numlines As Integer
         Dim errx As Boolean = False
         Dim openedFile As String = filename
         If delm.ToLower = "tab" Then

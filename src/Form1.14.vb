@@ -363,7 +363,7 @@ Err1:
         "PNG File (.png)|*.png|GIF File (.gif)|*.gif"
         savef.Title = "Save an Image of the Graph"
         savef.FileName = LastFile
-        savef.ShowDialog()
+        If savef.ShowDialog() = DialogResult.Cancel Then Exit Sub
         fname = savef.FileName
         ' The image format is picked from the returned file name's extension, not from the filter
         ' index. Only the six listed lower case extensions save anything.

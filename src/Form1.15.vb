@@ -200,10 +200,10 @@ Partial Public Class Form1
             numfmt = "$#.##"
         End If
         If fmt.ToLower = "date mm/dd/yyyy" Then
-            numfmt = "m/d/yyyy"
+            numfmt = "M/d/yyyy"
         End If
         If fmt.ToLower = "date dd/mm/yyyy" Then
-            numfmt = "d/m/yyyy"
+            numfmt = "d/M/yyyy"
         End If
         If fmt.ToLower = "time" Then
             numfmt = "hh:mm:ss.ff"

@@ -147,6 +147,14 @@ Public Class ChartTests
             Assert.Equal(Imaging.ImageFormat.Png, img.RawFormat)
             Assert.Equal(f.Chart2.Size, img.Size)
         End Using
+        ' Cancel saves nothing, though the name offered (the opened file's, less .csv) is an image's.
+        Dim shot = IO.Path.Combine(IO.Path.GetDirectoryName(name), "shot.png.csv")
+        IO.File.WriteAllText(shot, "h" & vbLf & "h" & vbLf & "0,1" & vbLf & "1,2" & vbLf)
+        Assert.Empty(Ui.Answering(FileDialog(Nothing), Sub()
+                                                          Ui.CallPrivate(f, "OpenFile", shot, False)
+                                                          Ui.CallPrivate(f, "Mnu_SaveImage_Click", Nothing, EventArgs.Empty)
+                                                      End Sub))
+        Assert.False(IO.File.Exists("shot.png") Or IO.File.Exists(IO.Path.ChangeExtension(shot, Nothing)))
         Assert.Empty(Ui.MessagesOf(Sub()
                                        Ui.CallPrivate(f, "Btn_CopyToClip_Click", Nothing, EventArgs.Empty)
                                        Assert.Equal("Graph has been copied to the clipboard.", f.TS_BPanel.Text)

@@ -20,7 +20,7 @@ Friend Module DataDialogs
     ''' Answers Mono's open/save file dialog (a CommonDialog's DialogForm) as a user does: types
     ''' name in its file name box and presses Open/Save. Mono's file view makes thumbnails on a
     ''' thread that holds a lock while it waits for the UI thread, and Open waits for that lock:
-    ''' the answer takes the lock first, or waits for the next tick.
+    ''' the answer takes the lock first, or waits for the next tick. A name of Nothing presses Cancel.
     ''' </summary>
     Public Function FileDialog(ByVal name As String) As Func(Of Form, Boolean)
         Return Function(f As Form)
@@ -33,6 +33,7 @@ Friend Module DataDialogs
                    Dim lock As Object = If(thumbs Is Nothing, New Object, field(thumbs, thumbs.GetType(), "lockobject"))
                    If Not Threading.Monitor.TryEnter(lock) Then Return True
                    Try
+                       If name Is Nothing Then CType(field(d, GetType(FileDialog), "cancelButton"), Button).PerformClick() : Return True
                        CType(field(d, GetType(FileDialog), "fileNameComboBox"), ComboBox).Text = name
                        CType(field(d, GetType(FileDialog), "openSaveButton"), Button).PerformClick()
                    Finally
@@ -146,6 +147,8 @@ Public Class DataInTests
                                     OpenFile(f, fn)
                                     f.Txt_Lines2Data.Text = "two"
                                     Assert.Equal("1", f.Txt_Lines2Data.Text)
+                                    f.Txt_Lines2Data.Text = ""
+                                    OpenFile(f, fn)
                                     SetData(f, ",", "2", "0", "1")
                                     OpenFile(f, NewFile("h.csv", "only" & vbLf & "header" & vbLf))
                                     f.Text = "before"
@@ -154,7 +157,7 @@ Public Class DataInTests
                                     Assert.Equal("before", f.Text)
                                 End Sub)
         Assert.Equal({"Requested Y Column exceeds the number of columns in data set.", "Lines To Data must be a number.",
-                      "There was an error in OpenFile"}, msgs)
+                      "There was an error in OpenFile", "There was an error in OpenFile"}, msgs)
     End Sub
 
     <Fact>

@@ -26,6 +26,8 @@ Public Class DisplayOptionsTests
                    d.CBx_BackColor.SelectedItem = "Yellow"
                    d.CBx_YNumberFormat.SelectedItem = "Percentage"
                    d.Chk_ReverseY.Checked = True
+                   d.CBx_XNumberFormat.SelectedItem = "Date dd/mm/yyyy"
+                   Assert.Equal("4/3/2020", New Date(2020, 3, 4).ToString(a.AxisX.LabelStyle.Format, Globalization.CultureInfo.InvariantCulture))
                    Assert.True(Ui.PixelsOf(f.Chart2, Color.Yellow) > 10000)
                    d.Btn_Store.PerformClick()
                    d.Btn1_Settings1.PerformClick()

@@ -187,7 +187,7 @@ Partial Public Class Form1
             max = CType(Txt_UpX.Text, Single)
             ' Assumes row 0 rises with the index. Otherwise lind and bottombound are simply the
             ' last indices below each limit.
-            bottombound = uind - 1
+            bottombound = -1
             ' Example: X = 0,1,2,3,4,5 with limits 1.5 and 3.5 gives lind 2 and bottombound 3, so
             ' X 2 and 3 are saved. The last point is never tested, and if LowX is below every X,
             ' lind stays 0.
@@ -210,7 +210,7 @@ Partial Public Class Form1
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
             min = CType(Txt_LowX.Text, Single)
             max = CType(Txt_UpX.Text, Single)
-            bottombound = uind - 1
+            bottombound = -1
             For i = 0 To uind - 1
                 If arr4(0, i) < min Then lind = i + 1
                 If arr4(0, i) < max Then bottombound = i
@@ -230,7 +230,7 @@ Partial Public Class Form1
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
             min = CType(Txt_LowX.Text, Single)
             max = CType(Txt_UpX.Text, Single)
-            bottombound = uind - 1
+            bottombound = -1
             For i = 0 To uind - 1
                 If arr5(0, i) < min Then lind = i + 1
                 If arr5(0, i) < max Then bottombound = i
@@ -250,7 +250,7 @@ Partial Public Class Form1
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
             min = CType(Txt_LowX.Text, Single)
             max = CType(Txt_UpX.Text, Single)
-            bottombound = uind - 1
+            bottombound = -1
             For i = 0 To uind - 1
                 If arrH(0, i) < min Then lind = i + 1
                 If arrH(0, i) < max Then bottombound = i
@@ -270,7 +270,7 @@ Partial Public Class Form1
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
             min = CType(Txt_LowX.Text, Single)
             max = CType(Txt_UpX.Text, Single)
-            bottombound = uind - 1
+            bottombound = -1
             For i = 0 To uind - 1
                 If arrF(0, i) < min Then lind = i + 1
                 If arrF(0, i) < max Then bottombound = i
@@ -286,6 +286,7 @@ Partial Public Class Form1
         Exit Sub
 ' VB labels are not case-sensitive, so the GoTo error1 lines above land here.
 Error1:
+        Me.Cursor = Cursors.Default
         MsgBox("There was an error in SaveFile, One of the numbers from the textbox could not be read.", MsgBoxStyle.Exclamation, "PulseView Error")
     End Sub
     ''' <summary>

@@ -67,7 +67,7 @@ Public Class Frm_Annotate
             Ta.Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
         End If
         If Form1.annarr(8, index).ToString = "True" Then
-            Ta.Font = New Drawing.Font(fontName, fontsize, FontStyle.Italic)
+            Ta.Font = New Drawing.Font(fontName, fontsize, Ta.Font.Style Or FontStyle.Italic)
         End If
 
 
@@ -162,8 +162,24 @@ ErrorHandler:
         Next
     End Function
 
+    ''' <summary>
+    ''' The chart that row index's column 9 names, or Nothing for a name matching none of the five.
+    ''' </summary>
+    Private Function ChartOf(ByVal index As Integer) As Chart
+        Select Case Form1.annarr(9, index).ToLower
+            Case "main" : Return Form1.Chart2
+            Case "histogram" : Return Form1.Chart1
+            Case "fft" : Return Form1.Chart3
+            Case "wave 2" : Return Form1.Chart4
+            Case "result" : Return Form1.Chart5
+        End Select
+        Return Nothing
+    End Function
+
     Private Sub Btn_Remove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Remove.Click
         Dim cnt As Integer = Cbox_AnnoteName.Items.Count
+        ' With no rows, or once the last row is gone, the current row is no row of the list.
+        If ind < 0 Or ind >= cnt Then Exit Sub
         Dim t As Integer
         t = ind
 
@@ -188,16 +204,26 @@ ErrorHandler:
     Private Sub Btn_Change_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Change.Click
 
         Dim ind1 As Integer = ind
+        If ind < 0 Or ind >= Cbox_AnnoteName.Items.Count Then Exit Sub
+        ' A size or position that is not a number is refused before the row is overwritten.
+        If Not (IsNumeric(Txt_FontSize.Text) And IsNumeric(Txt_XPos.Text) And IsNumeric(Txt_YPos.Text)) Then
+            MsgBox("Font size and positions must be numbers.", MsgBoxStyle.Exclamation, "Annotation Error")
+            Exit Sub
+        End If
+        ' The label leaves its chart and a new one takes its place on the chart now chosen, so a
+        ' label moved to another chart does not stay on its former one.
+        If ChartOf(ind) IsNot Nothing Then ChartOf(ind).Annotations.RemoveAt(ChartIndex(ind))
         ' Writes first so the updates below read the new values. The chart is chosen by the newly
         ' written column 9.
         FillArray(ind) 'Replace Array with new information
+        If ChartOf(ind) IsNot Nothing Then ChartOf(ind).Annotations.Insert(ChartIndex(ind), New TextAnnotation)
+        Cbox_AnnoteName.Items(ind) = Txt_AnnotateText.Text
         Dim fontName As String = Form1.annarr(5, ind1)
-        ' No error handler here, so a size that is not a number throws.
         Dim fontsize As Single = Form1.annarr(6, ind1)
 
         If Form1.annarr(9, ind).ToLower = "main" Then
             With Form1.Chart2.Annotations(ChartIndex(ind1))
-                .Name = Form1.annarr(2, ind1)
+                .Name = Form1.annarr(2, ind1) & ind1.ToString
                 .Text = Form1.annarr(1, ind1)
                 .X = Form1.annarr(3, ind1)
                 .Y = Form1.annarr(4, ind1)
@@ -206,14 +232,14 @@ ErrorHandler:
                     .Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
                 End If
                 If Form1.annarr(8, ind1).ToString = "True" Then
-                    .Font = New Drawing.Font(fontName, fontsize, FontStyle.Italic)
+                    .Font = New Drawing.Font(fontName, fontsize, .Font.Style Or FontStyle.Italic)
                 End If
 
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "fft" Then
             With Form1.Chart3.Annotations(ChartIndex(ind1))
-                .Name = Form1.annarr(2, ind1)
+                .Name = Form1.annarr(2, ind1) & ind1.ToString
                 .Text = Form1.annarr(1, ind1)
                 .X = Form1.annarr(3, ind1)
                 .Y = Form1.annarr(4, ind1)
@@ -222,14 +248,14 @@ ErrorHandler:
                     .Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
                 End If
                 If Form1.annarr(8, ind1).ToString = "True" Then
-                    .Font = New Drawing.Font(fontName, fontsize, FontStyle.Italic)
+                    .Font = New Drawing.Font(fontName, fontsize, .Font.Style Or FontStyle.Italic)
                 End If
 
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "histogram" Then
             With Form1.Chart1.Annotations(ChartIndex(ind1))
-                .Name = Form1.annarr(2, ind1)
+                .Name = Form1.annarr(2, ind1) & ind1.ToString
                 .Text = Form1.annarr(1, ind1)
                 .X = Form1.annarr(3, ind1)
                 .Y = Form1.annarr(4, ind1)
@@ -238,14 +264,14 @@ ErrorHandler:
                     .Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
                 End If
                 If Form1.annarr(8, ind1).ToString = "True" Then
-                    .Font = New Drawing.Font(fontName, fontsize, FontStyle.Italic)
+                    .Font = New Drawing.Font(fontName, fontsize, .Font.Style Or FontStyle.Italic)
                 End If
 
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "wave 2" Then
             With Form1.Chart4.Annotations(ChartIndex(ind1))
-                .Name = Form1.annarr(2, ind1)
+                .Name = Form1.annarr(2, ind1) & ind1.ToString
                 .Text = Form1.annarr(1, ind1)
                 .X = Form1.annarr(3, ind1)
                 .Y = Form1.annarr(4, ind1)
@@ -254,14 +280,14 @@ ErrorHandler:
                     .Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
                 End If
                 If Form1.annarr(8, ind1).ToString = "True" Then
-                    .Font = New Drawing.Font(fontName, fontsize, FontStyle.Italic)
+                    .Font = New Drawing.Font(fontName, fontsize, .Font.Style Or FontStyle.Italic)
                 End If
 
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "result" Then
             With Form1.Chart5.Annotations(ChartIndex(ind1))
-                .Name = Form1.annarr(2, ind1)
+                .Name = Form1.annarr(2, ind1) & ind1.ToString
                 .Text = Form1.annarr(1, ind1)
                 .X = Form1.annarr(3, ind1)
                 .Y = Form1.annarr(4, ind1)
@@ -270,7 +296,7 @@ ErrorHandler:
                     .Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
                 End If
                 If Form1.annarr(8, ind1).ToString = "True" Then
-                    .Font = New Drawing.Font(fontName, fontsize, FontStyle.Italic)
+                    .Font = New Drawing.Font(fontName, fontsize, .Font.Style Or FontStyle.Italic)
                 End If
 
             End With

@@ -16,8 +16,8 @@ Public Class Frm_Association
             fa.ProperName = "Text File"
             fa.IconPath = Application.StartupPath & "\IconPV2.ico"
             ' The shell replaces %1 with the opened file's path, passed as PulseView.exe's
-            ' argument.
-            fa.AddCommand("open", Application.StartupPath & "\PulseView.exe %1")
+            ' argument; both are quoted, so paths with spaces stay whole.
+            fa.AddCommand("open", """" & Application.StartupPath & "\PulseView.exe"" ""%1""")
             fa.Create()
         End If
 
@@ -27,7 +27,7 @@ Public Class Frm_Association
             fa.FullName = "PulseView CSV File"
             fa.ProperName = "Comma Separated Values File"
             fa.IconPath = Application.StartupPath & "\IconPV2.ico"
-            fa.AddCommand("open", Application.StartupPath & "\PulseView.exe %1")
+            fa.AddCommand("open", """" & Application.StartupPath & "\PulseView.exe"" ""%1""")
             fa.Create()
         End If
 
@@ -37,7 +37,7 @@ Public Class Frm_Association
             fa.FullName = "PulseView Data File"
             fa.ProperName = "Data File"
             fa.IconPath = Application.StartupPath & "\IconPV2.ico"
-            fa.AddCommand("open", Application.StartupPath & "\PulseView.exe %1")
+            fa.AddCommand("open", """" & Application.StartupPath & "\PulseView.exe"" ""%1""")
             fa.Create()
         End If
 
@@ -47,7 +47,7 @@ Public Class Frm_Association
             fa.FullName = "PulseView Data File"
             fa.ProperName = "Data File"
             fa.IconPath = Application.StartupPath & "\IconPV2.ico"
-            fa.AddCommand("open", Application.StartupPath & "\PulseView.exe %1")
+            fa.AddCommand("open", """" & Application.StartupPath & "\PulseView.exe"" ""%1""")
             fa.Create()
         End If
 
@@ -57,7 +57,7 @@ Public Class Frm_Association
             fa.FullName = "PulseView Print File"
             fa.ProperName = "Print File"
             fa.IconPath = Application.StartupPath & "\IconPV2.ico"
-            fa.AddCommand("open", Application.StartupPath & "\PulseView.exe %1")
+            fa.AddCommand("open", """" & Application.StartupPath & "\PulseView.exe"" ""%1""")
             fa.Create()
         End If
 
@@ -67,9 +67,9 @@ Public Class Frm_Association
             fa.Extension = Txt_Custom.Text.ToLower
             fa.ContentType = "application/PulseView"
             fa.FullName = "PulseView " & Txt_Custom.Text & " File"
-            fa.ProperName = Txt_Custom.Text & "File"
+            fa.ProperName = Txt_Custom.Text & " File"
             fa.IconPath = Application.StartupPath & "\IconPV2.ico"
-            fa.AddCommand("open", Application.StartupPath & "\PulseView.exe %1")
+            fa.AddCommand("open", """" & Application.StartupPath & "\PulseView.exe"" ""%1""")
             fa.Create()
         End If
         Me.Hide()

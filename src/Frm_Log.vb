@@ -56,6 +56,7 @@ Public Class Frm_Log
         End If
 
         Txt_Log.SaveFile(file)
+        SaveLog = True
         Exit Function
 
 ' Any failure ends up here and shows a message.

@@ -98,13 +98,15 @@ Public Class ChartTests
     End Sub
 
     ''' <summary>
-    ''' A label on another chart first: the Main label is row 1 but the first on Chart2.
+    ''' A label on another chart first: the Main label is row 1 but the first on Chart2. Change
+    ''' refuses a size that is not a number, and moves the label to the chart then chosen; Remove
+    ''' again after the last row does nothing.
     ''' </summary>
     <Fact>
     Public Sub AnnotationsAreAddedChangedAndRemovedOnTheirChart()
         Dim f = Plot()
         Ui.Run(Sub() Menu(f, "Annotation"))
-        Ui.Run(Sub()
+        Dim msgs = Ui.MessagesOf(Sub()
                    Dim a = Form1.Frm_Annotate
                    Dim n2 = f.Chart2.Annotations.Count, n3 = f.Chart3.Annotations.Count
                    Dim add = Sub(text As String, chart As String)
@@ -119,13 +121,24 @@ Public Class ChartTests
                    add("On Main", "Main")
                    Dim after = Ui.Picture(f.Chart2)
                    Assert.True(before.Where(Function(p, i) p <> after(i)).Count() > 20) ' the label's pixels, in any font
+                   Dim r = a.Cbox_AnnoteName.Items.Count - 1
                    a.Txt_AnnotateText.Text = "Changed"
                    a.Txt_XPos.Text = "60"
+                   a.Txt_FontSize.Text = "big"
+                   a.Btn_Change.PerformClick()
+                   Assert.Equal("On Main", Form1.annarr(1, r))
+                   a.Txt_FontSize.Text = "10"
                    a.Btn_Change.PerformClick()
                    Assert.Equal("Changed", f.Chart2.Annotations(n2).Text)
                    Assert.Equal(60.0, f.Chart2.Annotations(n2).X)
-                   a.Btn_Remove.PerformClick()
+                   Assert.Equal({"Changed" & r, "Changed"}, {f.Chart2.Annotations(n2).Name, a.Cbox_AnnoteName.Items(r)})
+                   a.CBox_Chart.Text = "FFT"
+                   a.Btn_Change.PerformClick()
                    Assert.Equal(n2, f.Chart2.Annotations.Count)
+                   Assert.Equal("Changed", f.Chart3.Annotations(n3 + 1).Text)
+                   a.Btn_Remove.PerformClick()
+                   a.Btn_Remove.PerformClick()
+                   Assert.Equal(n3 + 1, f.Chart3.Annotations.Count)
                    Assert.Equal("On FFT", f.Chart3.Annotations(n3).Text)
                    a.Cbox_AnnoteName.SelectedIndex = a.Cbox_AnnoteName.Items.Count - 1
                    Ui.CallPrivate(a, "Cbox_AnnoteName_SelectionChangeCommitted", Nothing, EventArgs.Empty)
@@ -133,6 +146,7 @@ Public Class ChartTests
                    Assert.Equal(n3, f.Chart3.Annotations.Count)
                    a.Hide()
                End Sub)
+        Assert.Equal({"Font size and positions must be numbers."}, msgs)
     End Sub
 
     ''' <summary>

@@ -138,14 +138,14 @@ Public Class MenuDialogTests
                                         Return True
                                     End Function, Sub() Ui.CallPrivate(f, "Mnu_Associate_Click", Nothing, EventArgs.Empty))
             Assert.Empty(msgs)
-            For Each t In {({".csv", "Comma Separated Values File", "PulseView CSV File"}), ({".log", "logFile", "PulseView log File"})}
+            For Each t In {({".csv", "Comma Separated Values File", "PulseView CSV File"}), ({".log", "log File", "PulseView log File"})}
                 Assert.Equal(t(1), CStr(root.OpenSubKey(t(0)).GetValue("")))
                 Assert.Equal("application/PulseView", CStr(root.OpenSubKey(t(0)).GetValue("Content Type")))
                 Assert.Equal(t(2), CStr(root.OpenSubKey(t(1)).GetValue("")))
-                Assert.EndsWith("PulseView.exe %1", CStr(root.OpenSubKey(t(1) & "\shell\open\command").GetValue("")))
+                Assert.Equal("""" & Application.StartupPath & "\PulseView.exe"" ""%1""", CStr(root.OpenSubKey(t(1) & "\shell\open\command").GetValue(""))) ' quoted, for paths with spaces
             Next
         Finally
-            For Each k In {".csv", "Comma Separated Values File", ".log", "logFile"} : root.DeleteSubKeyTree(k, False) : Next
+            For Each k In {".csv", "Comma Separated Values File", ".log", "log File"} : root.DeleteSubKeyTree(k, False) : Next
         End Try
     End Sub
 End Class

@@ -15,9 +15,9 @@ Partial Public Class Frm_DisplayOptions
             ' The size is applied in pixels rather than points, so a selected "12" draws a
             ' 12-pixel title.
             MyAxis.TitleFont = New Font(MyAxis.TitleFont.FontFamily, FontSize, MyAxis.TitleFont.Style, GraphicsUnit.Pixel)
-            ' The Y title font takes its family and style from the X title font just built, not
-            ' from its own font, so both titles end up matching.
-            Form1.Chart3.ChartAreas(0).AxisY.TitleFont = New Font(MyAxis.TitleFont.FontFamily, FontSize, MyAxis.TitleFont.Style, GraphicsUnit.Pixel)
+            ' The Y title keeps its own family and style.
+            MyAxis = Form1.Chart3.ChartAreas(0).AxisY
+            MyAxis.TitleFont = New Font(MyAxis.TitleFont.FontFamily, FontSize, MyAxis.TitleFont.Style, GraphicsUnit.Pixel)
             MyAxis = Nothing
         End If
     End Sub
@@ -227,7 +227,7 @@ Partial Public Class Frm_DisplayOptions
         'change Y Grid Line width
         Dim width As Integer = 1
         If loaded = False Then Exit Sub
-        If IsNumeric(Txt_YGridLineWidth4.Text) Then
+        If IsNumeric(Txt_YGridLineWidth4.Text) AndAlso Math.Abs(CDbl(Txt_YGridLineWidth4.Text)) < Integer.MaxValue Then
             width = CInt(Txt_YGridLineWidth4.Text)
             ' Only widths 1 to 15 are applied, and any other value keeps the previous width. CInt
             ' rounds first, so "0.4" becomes 0 and is ignored, while "15.4" becomes 15 and is
@@ -240,7 +240,7 @@ Partial Public Class Frm_DisplayOptions
         'Change X Grid Line Width
         Dim width As Integer = 1
         If loaded = False Then Exit Sub
-        If IsNumeric(Txt_XGridLineWidth4.Text) Then
+        If IsNumeric(Txt_XGridLineWidth4.Text) AndAlso Math.Abs(CDbl(Txt_XGridLineWidth4.Text)) < Integer.MaxValue Then
             width = CInt(Txt_XGridLineWidth4.Text)
             If width > 0 And width < 16 Then Form1.Chart4.ChartAreas(0).AxisX.MajorGrid.LineWidth = width
         End If

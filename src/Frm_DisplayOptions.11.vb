@@ -33,7 +33,7 @@ Partial Public Class Frm_DisplayOptions
         Dim b As Integer = 1
         ' TextChanged fires on each keystroke, so typing 12 applies width 1 and then 12. Text that
         ' is not numeric leaves the current width in place.
-        If loaded = True AndAlso IsNumeric(Txt_AxisLineSize4.Text) = True Then
+        If loaded = True AndAlso IsNumeric(Txt_AxisLineSize4.Text) = True AndAlso Math.Abs(CDbl(Txt_AxisLineSize4.Text)) < Integer.MaxValue Then
             b = CInt(Txt_AxisLineSize4.Text)
 
 
@@ -126,9 +126,11 @@ Partial Public Class Frm_DisplayOptions
         ss = CBx_AxisFont4.SelectedItem.ToString.ToLower
         FFP = Me.Font.FontFamily
 
-        ' Names are compared in lower case; Exit For leaves FFP on the matching installed family.
-        For Each FFP In FontFamily.Families
-            If ss = FFP.Name.ToLower Then
+        ' Names are compared in lower case; FFP becomes the matching installed family, else stays
+        ' the form's font.
+        For Each ff As FontFamily In FontFamily.Families
+            If ss = ff.Name.ToLower Then
+                FFP = ff
                 Exit For
             End If
         Next
@@ -138,7 +140,7 @@ Partial Public Class Frm_DisplayOptions
             ' the title font is replaced only when its current style exists in the chosen family.
             If FFP.IsStyleAvailable(.TitleFont.Style) Then
                 .TitleFont = New System.Drawing.Font(FFP.Name, .TitleFont.Size, .TitleFont.Style, _
-                        System.Drawing.GraphicsUnit.Pixel)
+                        .TitleFont.Unit)
             End If
             If FFP.IsStyleAvailable(.TitleFont.Style) Then
                 Status1.Text = ""
@@ -147,7 +149,7 @@ Partial Public Class Frm_DisplayOptions
         With Form1.Chart4.ChartAreas(0).AxisY
             If FFP.IsStyleAvailable(.TitleFont.Style) Then
                 .TitleFont = New System.Drawing.Font(FFP.Name, .TitleFont.Size, .TitleFont.Style, _
-                    System.Drawing.GraphicsUnit.Pixel)
+                    .TitleFont.Unit)
             End If
             ' This block runs after the X-axis block, so a style missing for the Y title replaces
             ' any status text the X-axis check has just cleared.
@@ -164,10 +166,10 @@ Partial Public Class Frm_DisplayOptions
             Form1.Chart4.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Horizontal
         End If
         If CBx_YLabelOrient4.SelectedItem.ToString.ToLower = "vertical up" Then
-            Form1.Chart4.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated90
+            Form1.Chart4.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated270
         End If
         If CBx_YLabelOrient4.SelectedItem.ToString.ToLower = "vertical down" Then
-            Form1.Chart4.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated270
+            Form1.Chart4.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated90
         End If
 
     End Sub
@@ -186,9 +188,9 @@ Partial Public Class Frm_DisplayOptions
                 ' kept.
                 .TitleFont = New System.Drawing.Font(.TitleFont.FontFamily, CSng(d), .TitleFont.Style, _
                     System.Drawing.GraphicsUnit.Pixel)
-                ' The Y title font is built from the X title font that was just replaced above, so
-                ' the Y title takes the X title's family and style along with the new pixel size.
-                Form1.Chart4.ChartAreas(0).AxisY.TitleFont = New System.Drawing.Font(.TitleFont.FontFamily, CSng(d), .TitleFont.Style, _
+                ' The Y title keeps its own family and style.
+                Dim ya = Form1.Chart4.ChartAreas(0).AxisY
+                ya.TitleFont = New System.Drawing.Font(ya.TitleFont.FontFamily, CSng(d), ya.TitleFont.Style, _
                     System.Drawing.GraphicsUnit.Pixel)
             End With
         End If
@@ -409,7 +411,7 @@ Partial Public Class Frm_DisplayOptions
     Private Sub Txt_YGridLineWidth5_TextChanged(sender As Object, e As EventArgs) Handles Txt_YGridLineWidth5.TextChanged
         Dim b As Integer = 1
         If loaded Then
-            If IsNumeric(Txt_YGridLineWidth5.Text) = True Then
+            If IsNumeric(Txt_YGridLineWidth5.Text) = True AndAlso Math.Abs(CDbl(Txt_YGridLineWidth5.Text)) < Integer.MaxValue Then
                 b = CInt(Txt_YGridLineWidth5.Text)
                 ' Only grid line widths 1 to 15 are applied; any other value leaves the current
                 ' width.

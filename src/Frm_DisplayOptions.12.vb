@@ -185,21 +185,19 @@ Partial Public Class Frm_DisplayOptions
         Dim EightTen As String = CBx_AxisFont5.SelectedItem.ToString.ToLower
         FontFam = Me.Font.FontFamily
 
-        ' If no family name matches, the loop still ends with FontFam set to the last family in
-        ' FontFamily.Families, so the value assigned just above is kept only when no families are
-        ' installed.
-        For Each FontFam In FontFamily.Families
-            If EightTen = FontFam.Name.ToLower Then
+        ' If no family name matches, FontFam keeps the form's font family assigned just above.
+        For Each ff As FontFamily In FontFamily.Families
+            If EightTen = ff.Name.ToLower Then
+                FontFam = ff
                 Exit For
             End If
         Next
 
         With Form1.Chart5.ChartAreas(0).AxisX
             ' The check keeps the Font constructor from being asked for a style the family lacks,
-            ' which would throw; in that case the old title font stays. The size is read in the
-            ' old font's unit and reused as pixels.
+            ' which would throw; in that case the old title font stays. Size and unit are kept.
             If FontFam.IsStyleAvailable(.TitleFont.Style) Then _
-               .TitleFont = New System.Drawing.Font(FontFam.Name, .TitleFont.Size, .TitleFont.Style, System.Drawing.GraphicsUnit.Pixel)
+               .TitleFont = New System.Drawing.Font(FontFam.Name, .TitleFont.Size, .TitleFont.Style, .TitleFont.Unit)
 
             ' Clears any earlier warning; the Y-axis block below may set a new one.
             If FontFam.IsStyleAvailable(.TitleFont.Style) Then
@@ -209,7 +207,7 @@ Partial Public Class Frm_DisplayOptions
 
         With Form1.Chart5.ChartAreas(0).AxisY
             If FontFam.IsStyleAvailable(.TitleFont.Style) Then _
-               .TitleFont = New System.Drawing.Font(FontFam.Name, .TitleFont.Size, .TitleFont.Style, System.Drawing.GraphicsUnit.Pixel)
+               .TitleFont = New System.Drawing.Font(FontFam.Name, .TitleFont.Size, .TitleFont.Style, .TitleFont.Unit)
 
             ' This runs after the X-axis block, so when the style isn't available for the Y title,
             ' its message replaces the status that block cleared.
@@ -220,11 +218,11 @@ Partial Public Class Frm_DisplayOptions
     End Sub
 
     Private Sub CBx_YLabelOrient5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBx_YLabelOrient5.SelectedIndexChanged
-        ' Only the Y axis is affected; "vertical up" is Rotated90 and "vertical down" is
-        ' Rotated270. Any other text leaves the orientation as it is.
+        ' Only the Y axis is affected; "vertical up" is Rotated270 (read bottom to top) and
+        ' "vertical down" is Rotated90. Any other text leaves the orientation as it is.
         If CBx_YLabelOrient5.SelectedItem.ToString.ToLower = "horizontal" Then Form1.Chart5.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Horizontal
-        If CBx_YLabelOrient5.SelectedItem.ToString.ToLower = "vertical up" Then Form1.Chart5.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated90
-        If CBx_YLabelOrient5.SelectedItem.ToString.ToLower = "vertical down" Then Form1.Chart5.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated270
+        If CBx_YLabelOrient5.SelectedItem.ToString.ToLower = "vertical up" Then Form1.Chart5.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated270
+        If CBx_YLabelOrient5.SelectedItem.ToString.ToLower = "vertical down" Then Form1.Chart5.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated90
     End Sub
 
     Private Sub CBx_AxisColor5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBx_AxisColor5.SelectedIndexChanged
@@ -239,9 +237,9 @@ Partial Public Class Frm_DisplayOptions
             With Form1.Chart5.ChartAreas(0).AxisX
                 Dim n As Integer = CBx_AxisSize5.SelectedItem.ToString
                 .TitleFont = New System.Drawing.Font(.TitleFont.FontFamily, n, .TitleFont.Style, System.Drawing.GraphicsUnit.Pixel)
-                ' Inside the With block .TitleFont is already the new X font, so the Y title also
-                ' takes the X title's family and style, not its own.
-                Form1.Chart5.ChartAreas(0).AxisY.TitleFont = New System.Drawing.Font(.TitleFont.FontFamily, n, .TitleFont.Style, System.Drawing.GraphicsUnit.Pixel)
+                ' The Y title keeps its own family and style.
+                Dim ya = Form1.Chart5.ChartAreas(0).AxisY
+                ya.TitleFont = New System.Drawing.Font(ya.TitleFont.FontFamily, n, ya.TitleFont.Style, System.Drawing.GraphicsUnit.Pixel)
             End With
 
         End If

@@ -81,9 +81,9 @@ Partial Public Class Frm_DisplayOptions
         ' same value.
         CBx_LegendColor.Text = Form1.Box1.BackColor.ToString
         Txt_XMajorTics.Text = ChtArea.AxisX.MajorTickMark.Interval.ToString
-        Txt_XMinorTics.Text = ChtArea.AxisX.MinorGrid.Interval.ToString
+        Txt_XMinorTics.Text = ChtArea.AxisX.MinorTickMark.Interval.ToString
         Txt_YMajorTics.Text = ChtArea.AxisY.MajorTickMark.Interval.ToString
-        Txt_YMinorTics.Text = ChtArea.AxisY.MinorGrid.Interval.ToString
+        Txt_YMinorTics.Text = ChtArea.AxisY.MinorTickMark.Interval.ToString
         Chk_XStartsAtZero.Checked = ChtArea.AxisX.IsStartedFromZero
         Chk_ReverseX.Checked = ChtArea.AxisX.IsReversed
         Chk_ReverseY.Checked = ChtArea.AxisY.IsReversed
@@ -135,9 +135,9 @@ Partial Public Class Frm_DisplayOptions
         CBx_BackColor2.Text = Form1.Chart1.BackColor.ToString
         CBx_LegendColor2.Text = Form1.Box1.BackColor.ToString
         Txt_XMajorTics2.Text = ChtArea.AxisX.MajorTickMark.Interval.ToString
-        Txt_XMinorTics2.Text = ChtArea.AxisX.MinorGrid.Interval.ToString
+        Txt_XMinorTics2.Text = ChtArea.AxisX.MinorTickMark.Interval.ToString
         Txt_YMajorTics2.Text = ChtArea.AxisY.MajorTickMark.Interval.ToString
-        Txt_YMinorTics2.Text = ChtArea.AxisY.MinorGrid.Interval.ToString
+        Txt_YMinorTics2.Text = ChtArea.AxisY.MinorTickMark.Interval.ToString
         Chk_XStartsAtZero2.Checked = ChtArea.AxisX.IsStartedFromZero
         Chk_ReverseX2.Checked = ChtArea.AxisX.IsReversed
         Chk_ReverseY2.Checked = ChtArea.AxisY.IsReversed

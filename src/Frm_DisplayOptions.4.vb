@@ -52,9 +52,9 @@ Partial Public Class Frm_DisplayOptions
 			' own chart.
 			CBx_LegendColor3.Text = Form1.Box1.BackColor.ToString()
 			Txt_XMajorTics3.Text = .AxisX.MajorTickMark.Interval.ToString()
-			Txt_XMinorTics3.Text = .AxisX.MinorGrid.Interval.ToString()
+			Txt_XMinorTics3.Text = .AxisX.MinorTickMark.Interval.ToString()
 			Txt_YMajorTics3.Text = .AxisY.MajorTickMark.Interval.ToString()
-			Txt_YMinorTics3.Text = .AxisY.MinorGrid.Interval.ToString()
+			Txt_YMinorTics3.Text = .AxisY.MinorTickMark.Interval.ToString()
 			Chk_XStartsAtZero3.Checked = .AxisX.IsStartedFromZero
 			Chk_ReverseX3.Checked = .AxisX.IsReversed
 			Chk_ReverseY3.Checked = .AxisY.IsReversed
@@ -96,9 +96,9 @@ Partial Public Class Frm_DisplayOptions
 			CBx_BackColor4.Text = Form1.Chart4.BackColor.ToString()
 			CBx_LegendColor4.Text = Form1.Box1.BackColor.ToString()
 			Txt_XMajorTics4.Text = .AxisX.MajorTickMark.Interval.ToString()
-			Txt_XMinorTics4.Text = .AxisX.MinorGrid.Interval.ToString()
+			Txt_XMinorTics4.Text = .AxisX.MinorTickMark.Interval.ToString()
 			Txt_YMajorTics4.Text = .AxisY.MajorTickMark.Interval.ToString()
-			Txt_YMinorTics4.Text = .AxisY.MinorGrid.Interval.ToString()
+			Txt_YMinorTics4.Text = .AxisY.MinorTickMark.Interval.ToString()
 			Chk_XStartsAtZero4.Checked = .AxisX.IsStartedFromZero
 			Chk_ReverseX4.Checked = .AxisX.IsReversed
 			Chk_ReverseY4.Checked = .AxisY.IsReversed
@@ -140,9 +140,9 @@ Partial Public Class Frm_DisplayOptions
 			CBx_BackColor5.Text = Form1.Chart5.BackColor.ToString()
 			CBx_LegendColor5.Text = Form1.Box1.BackColor.ToString()
 			Txt_XMajorTics5.Text = .AxisX.MajorTickMark.Interval.ToString()
-			Txt_XMinorTics5.Text = .AxisX.MinorGrid.Interval.ToString()
+			Txt_XMinorTics5.Text = .AxisX.MinorTickMark.Interval.ToString()
 			Txt_YMajorTics5.Text = .AxisY.MajorTickMark.Interval.ToString()
-			Txt_YMinorTics5.Text = .AxisY.MinorGrid.Interval.ToString()
+			Txt_YMinorTics5.Text = .AxisY.MinorTickMark.Interval.ToString()
 			Chk_XStartsAtZero5.Checked = .AxisX.IsStartedFromZero
 			Chk_ReverseX5.Checked = .AxisX.IsReversed
 			Chk_ReverseY5.Checked = .AxisY.IsReversed
@@ -216,9 +216,9 @@ Partial Public Class Frm_DisplayOptions
 			Dim tmpaxis As System.Windows.Forms.DataVisualization.Charting.Axis = Form1.Chart2.ChartAreas.Item(0).AxisX
 			Dim tmpSize As Integer = CType(CBx_AxisSize.SelectedItem.ToString(), Integer)
 			tmpaxis.TitleFont = New Font(tmpaxis.TitleFont.FontFamily, tmpSize, tmpaxis.TitleFont.Style, GraphicsUnit.Pixel)
-			' The Y title takes the X title's family and style, which were just rebuilt, so any
-			' different family or style on the Y title is overwritten.
-			Form1.Chart2.ChartAreas.Item(0).AxisY.TitleFont = New Font(tmpaxis.TitleFont.FontFamily, tmpSize, tmpaxis.TitleFont.Style, GraphicsUnit.Pixel)
+			' The Y title keeps its own family and style.
+			tmpaxis = Form1.Chart2.ChartAreas.Item(0).AxisY
+			tmpaxis.TitleFont = New Font(tmpaxis.TitleFont.FontFamily, tmpSize, tmpaxis.TitleFont.Style, GraphicsUnit.Pixel)
 			tmpaxis = Nothing
 		End If
 	End Sub
@@ -229,11 +229,11 @@ Partial Public Class Frm_DisplayOptions
 	End Sub
 
 	Private Sub CBx_YLabelOrient_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBx_YLabelOrient.SelectedIndexChanged
-		' Sets the Y axis title orientation: "vertical up" maps to Rotated90 and "vertical down"
-		' maps to Rotated270. Any other item leaves the orientation unchanged.
+		' Sets the Y axis title orientation: "vertical up" maps to Rotated270 (read bottom to top)
+		' and "vertical down" to Rotated90. Any other item leaves the orientation unchanged.
 		If CBx_YLabelOrient.SelectedItem.ToString().ToLower() = "horizontal" Then Form1.Chart2.ChartAreas.Item(0).AxisY.TextOrientation = System.Windows.Forms.DataVisualization.Charting.TextOrientation.Horizontal
-		If CBx_YLabelOrient.SelectedItem.ToString().ToLower() = "vertical up" Then Form1.Chart2.ChartAreas.Item(0).AxisY.TextOrientation = System.Windows.Forms.DataVisualization.Charting.TextOrientation.Rotated90
-		If CBx_YLabelOrient.SelectedItem.ToString().ToLower() = "vertical down" Then Form1.Chart2.ChartAreas.Item(0).AxisY.TextOrientation = System.Windows.Forms.DataVisualization.Charting.TextOrientation.Rotated270
+		If CBx_YLabelOrient.SelectedItem.ToString().ToLower() = "vertical up" Then Form1.Chart2.ChartAreas.Item(0).AxisY.TextOrientation = System.Windows.Forms.DataVisualization.Charting.TextOrientation.Rotated270
+		If CBx_YLabelOrient.SelectedItem.ToString().ToLower() = "vertical down" Then Form1.Chart2.ChartAreas.Item(0).AxisY.TextOrientation = System.Windows.Forms.DataVisualization.Charting.TextOrientation.Rotated90
 	End Sub
 
 	Private Sub CBx_AxisFont_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBx_AxisFont.SelectedIndexChanged
@@ -252,14 +252,14 @@ Partial Public Class Frm_DisplayOptions
 
 		' The family is applied only if it supports the X title's current style; otherwise the X
 		' title keeps its old font.
-		If tmpfont.IsStyleAvailable(tmpaxis.TitleFont.Style) Then tmpaxis.TitleFont = New Font(tmpfont.Name, tmpaxis.TitleFont.Size, tmpaxis.TitleFont.Style, GraphicsUnit.Pixel)
+		If tmpfont.IsStyleAvailable(tmpaxis.TitleFont.Style) Then tmpaxis.TitleFont = New Font(tmpfont.Name, tmpaxis.TitleFont.Size, tmpaxis.TitleFont.Style, tmpaxis.TitleFont.Unit)
 		' The status is cleared on the X axis check, but the message below depends on the Y axis
 		' check, so the two can disagree.
 		If tmpfont.IsStyleAvailable(tmpaxis.TitleFont.Style) Then Status1.Text = ""
 		tmpaxis = Nothing
 
 		Dim tmpaxisY As System.Windows.Forms.DataVisualization.Charting.Axis = Form1.Chart2.ChartAreas.Item(0).AxisY
-		If tmpfont.IsStyleAvailable(tmpaxisY.TitleFont.Style) Then tmpaxisY.TitleFont = New Font(tmpfont.Name, tmpaxisY.TitleFont.Size, tmpaxisY.TitleFont.Style, GraphicsUnit.Pixel)
+		If tmpfont.IsStyleAvailable(tmpaxisY.TitleFont.Style) Then tmpaxisY.TitleFont = New Font(tmpfont.Name, tmpaxisY.TitleFont.Size, tmpaxisY.TitleFont.Style, tmpaxisY.TitleFont.Unit)
 		' Style is unchanged by the line above, so this check matches the one made before any
 		' replacement.
 		If Not tmpfont.IsStyleAvailable(tmpaxisY.TitleFont.Style) Then Status1.Text = "Combination of " & tmpfont.Name & " and " & tmpaxisY.TitleFont.Style.ToString() & " is not available."

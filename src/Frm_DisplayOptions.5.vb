@@ -67,7 +67,7 @@ Partial Public Class Frm_DisplayOptions
         Dim num As Integer = 1
         If loaded = True Then
             ' Non-numeric text is ignored, which lets the user clear the box while typing.
-            If IsNumeric(Txt_XGridLineWidth.Text) Then
+            If IsNumeric(Txt_XGridLineWidth.Text) AndAlso Math.Abs(CDbl(Txt_XGridLineWidth.Text)) < Integer.MaxValue Then
                 ' CInt rounds halves to even, so "2.5" gives 2 and "3.5" gives 4.
                 num = CInt(Txt_XGridLineWidth.Text)
                 ' Only widths 1 to 15 are applied. Anything else keeps the previous width.
@@ -79,7 +79,7 @@ Partial Public Class Frm_DisplayOptions
     Private Sub Txt_YGridLineWidth_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_YGridLineWidth.TextChanged
         Dim num As Integer = 1
         If loaded = True Then
-            If IsNumeric(Txt_YGridLineWidth.Text) Then
+            If IsNumeric(Txt_YGridLineWidth.Text) AndAlso Math.Abs(CDbl(Txt_YGridLineWidth.Text)) < Integer.MaxValue Then
                 num = CInt(Txt_YGridLineWidth.Text)
                 If num > 0 And num < 16 Then Form1.Chart2.ChartAreas(0).AxisY.MajorGrid.LineWidth = num
             End If
@@ -143,7 +143,7 @@ Partial Public Class Frm_DisplayOptions
     Private Sub Txt_AxisLineSize_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_AxisLineSize.TextChanged
         Dim num As Integer = 1
         If loaded = True Then
-            If IsNumeric(Txt_AxisLineSize.Text) Then
+            If IsNumeric(Txt_AxisLineSize.Text) AndAlso Math.Abs(CDbl(Txt_AxisLineSize.Text)) < Integer.MaxValue Then
                 num = CInt(Txt_AxisLineSize.Text)
                 ' The axis line accepts 1 to 16, one more than the grid width range.
                 If num > 0 And num < 17 Then

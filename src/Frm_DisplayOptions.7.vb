@@ -33,8 +33,13 @@ Partial Public Class Frm_DisplayOptions
     ''' </summary>
     Private Sub Btn_Default4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Default4.Click
         ApplySettings4(Form1.DeSet0)
+        Dim old() As Image = {Form1.Box1.BackgroundImage, Form1.Box_SubStats.BackgroundImage}
         Form1.Box1.BackgroundImage = New Bitmap(Form1.MainPath & "/" & "Mainform2.bmp")
         Form1.Box_SubStats.BackgroundImage = New Bitmap(Form1.MainPath & "/" & "Mainform2.bmp")
+        ' The images replaced are released, and with them the file they hold open.
+        For Each im As Image In old
+            If im IsNot Nothing Then im.Dispose()
+        Next
         ' These run after ApplySettings4, so minor ticks end up off whatever DeSet0 holds.
         Me.Chk_XMinorTics4.Checked = False
         Me.Chk_YMinorTics4.Checked = False
@@ -118,8 +123,13 @@ Partial Public Class Frm_DisplayOptions
     End Sub
     Private Sub Btn_default5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_default5.Click
         ApplySettings5(Form1.DeSet0)
+        Dim old() As Image = {Form1.Box1.BackgroundImage, Form1.Box_SubStats.BackgroundImage}
         Form1.Box1.BackgroundImage = New Bitmap(Form1.MainPath & "/" & "Mainform2.bmp")
         Form1.Box_SubStats.BackgroundImage = New Bitmap(Form1.MainPath & "/" & "Mainform2.bmp")
+        ' The images replaced are released, and with them the file they hold open.
+        For Each im As Image In old
+            If im IsNot Nothing Then im.Dispose()
+        Next
         Me.Chk_XMinorTics5.Checked = False
         Me.Chk_YMinroTics5.Checked = False
     End Sub
@@ -424,7 +434,7 @@ Partial Public Class Frm_DisplayOptions
     Private Sub Txt_YGridLineWidth2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_YGridLineWidth2.TextChanged
         Dim number As Integer = 1
         If loaded = True Then
-            If IsNumeric(Me.Txt_YGridLineWidth2.Text) = True Then
+            If IsNumeric(Me.Txt_YGridLineWidth2.Text) = True AndAlso Math.Abs(CDbl(Me.Txt_YGridLineWidth2.Text)) < Integer.MaxValue Then
                 number = CInt(Me.Txt_YGridLineWidth2.Text)
                 ' Only widths from 1 to 15 are applied. Other values are ignored and the width
                 ' stays as it was. CInt rounds, so "2.5" becomes 2 and "3.5" becomes 4.
@@ -439,7 +449,7 @@ Partial Public Class Frm_DisplayOptions
     Private Sub Txt_XGridLineWidth2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_XGridLineWidth2.TextChanged
         Dim number As Integer = 1
         If loaded = True Then
-            If IsNumeric(Me.Txt_XGridLineWidth2.Text) = True Then
+            If IsNumeric(Me.Txt_XGridLineWidth2.Text) = True AndAlso Math.Abs(CDbl(Me.Txt_XGridLineWidth2.Text)) < Integer.MaxValue Then
                 number = CInt(Me.Txt_XGridLineWidth2.Text)
                 If (number > 0 And number < 16) Then
                     Form1.Chart1.ChartAreas(0).AxisX.MajorGrid.LineWidth = number

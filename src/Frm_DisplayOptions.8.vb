@@ -50,7 +50,7 @@ Partial Public Class Frm_DisplayOptions
         If loaded Then
             ' Non-numeric text, such as a half-typed entry, exits without change. CInt rounds to
             ' the nearest even on halves, e.g. "2.5" gives 2 and "3.5" gives 4.
-            If IsNumeric(Txt_AxisLineSize2.Text) Then n = CInt(Txt_AxisLineSize2.Text) Else Exit Sub
+            If IsNumeric(Txt_AxisLineSize2.Text) AndAlso Math.Abs(CDbl(Txt_AxisLineSize2.Text)) < Integer.MaxValue Then n = CInt(Txt_AxisLineSize2.Text) Else Exit Sub
             ' Only widths 1 to 16 are applied; anything else leaves both axis lines as they were.
             If n > 0 And n < 17 Then
                 Form1.Chart1.ChartAreas(0).AxisY.LineWidth = n
@@ -114,22 +114,21 @@ Partial Public Class Frm_DisplayOptions
         Dim fam As FontFamily
         Dim wanted As String = (Cbx_AxisFont2.SelectedItem.ToString).ToLower
         fam = Me.Font.FontFamily  'defaults to the form font
-        ' The loop reuses fam as its variable, so the value set above is replaced; the match
-        ' ignores case, and Exit For leaves fam on the matching family.
-        For Each fam In FontFamily.Families
-            If wanted = fam.Name.ToLower Then Exit For
+        ' The match ignores case; fam becomes the matching family, else keeps the form font.
+        For Each ff As FontFamily In FontFamily.Families
+            If wanted = ff.Name.ToLower Then fam = ff : Exit For
         Next
 
         With Form1.Chart1.ChartAreas(0).AxisX
             ' The family is applied only if it supports the title's current style; otherwise the X
-            ' title font stays as it was. Size and style are kept, in pixels.
-            If fam.IsStyleAvailable(.TitleFont.Style) = True Then .TitleFont = New Font(fam.Name, .TitleFont.Size, .TitleFont.Style, GraphicsUnit.Pixel)
+            ' title font stays as it was. Size, style and unit are kept.
+            If fam.IsStyleAvailable(.TitleFont.Style) = True Then .TitleFont = New Font(fam.Name, .TitleFont.Size, .TitleFont.Style, .TitleFont.Unit)
             ' The status line is cleared from the X axis check but set from the Y axis check
             ' below, so the two axes together decide what the user sees.
             If fam.IsStyleAvailable(.TitleFont.Style) = True Then Status1.Text = ""
         End With
         With Form1.Chart1.ChartAreas(0).AxisY
-            If fam.IsStyleAvailable(.TitleFont.Style) Then .TitleFont = New Font(fam.Name, .TitleFont.Size, .TitleFont.Style, GraphicsUnit.Pixel)
+            If fam.IsStyleAvailable(.TitleFont.Style) Then .TitleFont = New Font(fam.Name, .TitleFont.Size, .TitleFont.Style, .TitleFont.Unit)
             If fam.IsStyleAvailable(.TitleFont.Style) = False Then Status1.Text = "Combination of " & fam.Name & " and " & .TitleFont.Style.ToString & " is not available."
         End With
     End Sub
@@ -137,8 +136,8 @@ Partial Public Class Frm_DisplayOptions
     Private Sub CBx_YLabelOrient2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBx_YLabelOrient2.SelectedIndexChanged
         ' Text is compared in lower case; other items leave the orientation unchanged.
         If CBx_YLabelOrient2.SelectedItem.ToString.ToLower = "horizontal" Then Form1.Chart1.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Horizontal
-        If CBx_YLabelOrient2.SelectedItem.ToString.ToLower = "vertical up" Then Form1.Chart1.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated90
-        If CBx_YLabelOrient2.SelectedItem.ToString.ToLower = "vertical down" Then Form1.Chart1.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated270
+        If CBx_YLabelOrient2.SelectedItem.ToString.ToLower = "vertical up" Then Form1.Chart1.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated270
+        If CBx_YLabelOrient2.SelectedItem.ToString.ToLower = "vertical down" Then Form1.Chart1.ChartAreas(0).AxisY.TextOrientation = TextOrientation.Rotated90
     End Sub
 
     Private Sub Cbx_AxisColor2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cbx_AxisColor2.SelectedIndexChanged
@@ -153,9 +152,9 @@ Partial Public Class Frm_DisplayOptions
                 ' Handlers ending in 2 edit Chart1 and those ending in 3 edit Chart3 on Form1, so
                 ' changes show at once.
                 .TitleFont = New Font(.TitleFont.FontFamily, en, .TitleFont.Style, GraphicsUnit.Pixel)
-                ' The Y title takes its family and style from the X font just rebuilt above, so
-                ' after a size change both titles share X's family and style.
-                Form1.Chart1.ChartAreas(0).AxisY.TitleFont = New Font(.TitleFont.FontFamily, en, .TitleFont.Style, GraphicsUnit.Pixel)
+                ' The Y title keeps its own family and style.
+                Dim ya = Form1.Chart1.ChartAreas(0).AxisY
+                ya.TitleFont = New Font(ya.TitleFont.FontFamily, en, ya.TitleFont.Style, GraphicsUnit.Pixel)
             End With
         End If
     End Sub

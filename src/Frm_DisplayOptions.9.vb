@@ -54,7 +54,7 @@ Partial Public Class Frm_DisplayOptions
 
         If loaded Then
 
-            If IsNumeric(Txt_YGridLineWidth3.Text) Then
+            If IsNumeric(Txt_YGridLineWidth3.Text) AndAlso Math.Abs(CDbl(Txt_YGridLineWidth3.Text)) < Integer.MaxValue Then
 
                 ' CInt rounds to the nearest even number on .5, so "2.5" gives 2 and "3.5" gives
                 ' 4.
@@ -75,7 +75,7 @@ Partial Public Class Frm_DisplayOptions
 
         If loaded Then
 
-            If IsNumeric(Txt_XGridLineWidth3.Text) Then
+            If IsNumeric(Txt_XGridLineWidth3.Text) AndAlso Math.Abs(CDbl(Txt_XGridLineWidth3.Text)) < Integer.MaxValue Then
 
                 Temp = CInt(Txt_XGridLineWidth3.Text)
                 If Temp > 0 And Temp < 16 Then Form1.Chart3.ChartAreas(0).AxisX.MajorGrid.LineWidth = Temp
@@ -178,7 +178,7 @@ Partial Public Class Frm_DisplayOptions
 
         If loaded Then
 
-            If IsNumeric(Txt_AxisLineSize3.Text) Then
+            If IsNumeric(Txt_AxisLineSize3.Text) AndAlso Math.Abs(CDbl(Txt_AxisLineSize3.Text)) < Integer.MaxValue Then
 
                 Temp = CInt(Txt_AxisLineSize3.Text)
                 ' Axis lines accept 1 to 16, one more than the grid-line limit. The same width
@@ -265,12 +265,12 @@ Partial Public Class Frm_DisplayOptions
 
 
         ' Font names match case-insensitively against the installed families, and the loop stops
-        ' at the first match.
+        ' at the first match; with none, the form's font family stays.
         Dim selectedFamilyName As String = CBx_AxisFont3.SelectedItem.ToString.ToLower
         Dim selectedFontFamily As FontFamily = Me.Font.FontFamily
         For Each ff As FontFamily In FontFamily.Families
-            selectedFontFamily = ff
-            If selectedFamilyName = selectedFontFamily.Name.ToLower Then
+            If selectedFamilyName = ff.Name.ToLower Then
+                selectedFontFamily = ff
                 Exit For
             End If
         Next
@@ -279,7 +279,7 @@ Partial Public Class Frm_DisplayOptions
             ' built only when the current title style exists in the chosen family. Only axis
             ' titles change here; tick labels keep their family.
             If selectedFontFamily.IsStyleAvailable(.TitleFont.Style) Then
-                .TitleFont = New Font(selectedFontFamily.Name, .TitleFont.Size, .TitleFont.Style, GraphicsUnit.Pixel)
+                .TitleFont = New Font(selectedFontFamily.Name, .TitleFont.Size, .TitleFont.Style, .TitleFont.Unit)
             End If
             ' The status text is cleared only when the X title style is available.
             If selectedFontFamily.IsStyleAvailable(.TitleFont.Style) Then Status1.Text = ""
@@ -288,7 +288,7 @@ Partial Public Class Frm_DisplayOptions
         With Form1.Chart3.ChartAreas(0).AxisY
             If selectedFontFamily.IsStyleAvailable(.TitleFont.Style) Then
 
-                .TitleFont = New Font(selectedFontFamily.Name, .TitleFont.Size, .TitleFont.Style, GraphicsUnit.Pixel)
+                .TitleFont = New Font(selectedFontFamily.Name, .TitleFont.Size, .TitleFont.Style, .TitleFont.Unit)
 
             End If
             ' This message depends only on the Y title's style, and it is written after the X
@@ -304,8 +304,8 @@ Partial Public Class Frm_DisplayOptions
         ' Only the Y axis labels are turned. Text other than these three choices keeps the current
         ' orientation.
         If CBx_YLabelOrient3.SelectedItem.ToString.ToLower = "horizontal" Then Form1.Chart3.ChartAreas(0).AxisY.TextOrientation = Windows.Forms.DataVisualization.Charting.TextOrientation.Horizontal
-        If CBx_YLabelOrient3.SelectedItem.ToString.ToLower = "vertical up" Then Form1.Chart3.ChartAreas(0).AxisY.TextOrientation = Windows.Forms.DataVisualization.Charting.TextOrientation.Rotated90
-        If CBx_YLabelOrient3.SelectedItem.ToString.ToLower = "vertical down" Then Form1.Chart3.ChartAreas(0).AxisY.TextOrientation = Windows.Forms.DataVisualization.Charting.TextOrientation.Rotated270
+        If CBx_YLabelOrient3.SelectedItem.ToString.ToLower = "vertical up" Then Form1.Chart3.ChartAreas(0).AxisY.TextOrientation = Windows.Forms.DataVisualization.Charting.TextOrientation.Rotated270
+        If CBx_YLabelOrient3.SelectedItem.ToString.ToLower = "vertical down" Then Form1.Chart3.ChartAreas(0).AxisY.TextOrientation = Windows.Forms.DataVisualization.Charting.TextOrientation.Rotated90
 
     End Sub
 

@@ -140,8 +140,8 @@ err_handler:
                 ' bins − 1.
                 If Math.Round(newarr(1, i)) > bins - 1 Then newarr(1, i) = bins - 1
                 If Math.Round(newarr(1, i)) < 0 Then newarr(1, i) = 0
-                ' Math.Round rounds halves to even, so 1.5 and 2.5 both go to bin 2.
-                Dim x As Single = Math.Round(newarr(1, i))
+                ' The whole part is the bin whose lower edge is at or below the value: 2.7 goes to bin 2.
+                Dim x As Single = Math.Floor(newarr(1, i))
                 tarry(1, x) = tarry(1, x) + 1
             Next
 
@@ -185,16 +185,16 @@ err_handler:
             ' denominator is 14 − 12 = 2, so b1 = (28 − 24)/2 = 2 and b0 = (56 − 56)/2 = 0.
             b0 = (Sxy * Ei - A * B) / (Ei - c * A * A)
             b1 = (B - c * A * Sxy) / (Ei - c * A * A)
-            ' status is set before the Ei check, so it is filled even when targ is returned
+            ' status is set before the check below, so it is filled even when targ is returned
             ' instead.
             status = "Regression fit using y = bx + a. a:= " & b0 & " b:= " & b1
             For r = 0 To n - 1
                 newarr(0, r) = targ(0, r)
                 newarr(1, r) = b1 * targ(1, r) + b0
             Next
-            ' Ei is zero only when every targ value is zero. The fit is then refused and targ is
-            ' returned.
-            If Ei > 0 Then
+            ' The denominator is zero when every targ value is the same. The fit is then refused
+            ' and targ is returned.
+            If Ei - c * A * A > 0 Then
                 Return newarr
             End If
             RegressFit = targ
@@ -236,7 +236,7 @@ err_handler:
 
             count = c - num + 1
 
-            For r = num To count - 1
+            For r = num To c
                 Sxy = Sxy + cont(1, r + s)
                 A = A + targ(1, r)
                 Ei = Ei + targ(1, r) * targ(1, r)
@@ -252,7 +252,7 @@ err_handler:
                 newarr(0, r) = targ(0, r)
                 newarr(1, r) = b1 * targ(1, r) + b0
             Next
-            If Ei > 0 Then
+            If Ei - count * A * A > 0 Then
                 Return newarr
             End If
             RegressFitOrig = targ
@@ -392,16 +392,16 @@ err_handler:
             End If
         End Function
 
-        Public Shared Sub FFT(ByVal NumSamples As Integer, ByVal cIn() As Form1.COMPLEX, ByVal cOut() As Form1.COMPLEX, _
+        Public Shared Sub FFT(ByVal NumSamples As Integer, ByVal cIn() As Form1.COMPLEX, ByRef cOut() As Form1.COMPLEX, _
                   Optional ByVal bReverse As Boolean = False)
             cOut = DoFFT(NumSamples, cIn, bReverse)
         End Sub
 
-        Public Shared Sub FFT_InPlace(ByVal NumSamples As Integer, ByVal cIn() As Form1.COMPLEX, _
+        Public Shared Sub FFT_InPlace(ByVal NumSamples As Integer, ByRef cIn() As Form1.COMPLEX, _
                   Optional ByVal bReverse As Boolean = False)
             Dim cOut(UBound(cIn)) As Form1.COMPLEX
             cOut = DoFFT(NumSamples, cIn, bReverse)
-            cOut = cIn
+            cIn = cOut
         End Sub
 
         Public Shared Function IsPowerOfTwo(ByVal X As Integer) As Boolean
@@ -603,8 +603,10 @@ err_handler:
                 z = rGen.NextDouble
                 newarr(0, n) = (n * 0.1) / np
                 newarr(1, n) = (scale * Math.Sin((4 * Math.PI * (n - ((np - 1) / 2))) / np)) / ((n - ((np - 1) / 2)) / np)
+                ' For an odd np the centre sample has u = 0; sin(4πu)/u tends to 4π there.
+                If 2 * n = np - 1 Then newarr(1, n) = scale * 4 * Math.PI
                 newarr(2, n) = newarr(1, n) + (z * z)
-                newarr(3, n) = (scale * Math.Sin((4 * Math.PI * (n - ((np - 1) / 2))) / np) / ((n - ((np - 1) / 2)) / np)) * z * z
+                newarr(3, n) = newarr(1, n) * z * z
             Next
             Return newarr
 err_handler:
@@ -770,7 +772,7 @@ err_handler:
                     Exit For
                 End If
             Next
-            If n = 0 Then
+            If n < 0 Then
                 ' Exit Function here returns 0.
                 Exit Function
             End If
@@ -783,7 +785,7 @@ err_handler:
                     Exit For
                 End If
             Next
-            If n = xs - 1 Then
+            If n = xs Then
                 Exit Function
             End If
             pos2 = (pos2 - 1) + ((half - arr(Math.Round(pos2 - 1), 1)) / (arr(Math.Round(pos2), 1) - arr(Math.Round(pos2 - 1), 1)))

@@ -199,6 +199,8 @@ Module WaveStats
                         Exit For
                     End If
                 Next i
+                ' With no sample under half after the peak, i ends at np: there is no width.
+                If i = np Then Return 0
                 ' Here i is the first sample after the peak that is under half of it, so i - 1
                 ' is the sample just before the crossing.
                 right = arr(0, i - 1) + (arr(0, i) - arr(0, i - 1)) *
@@ -327,14 +329,14 @@ err_fwhm:
                     End If
                 Next i
                 ' The backward search stops at r1. If no sample from r1 to the peak is under
-                ' half of it, i ends at r1 - 1. For r1 = 0, the next line then reads column -1
-                ' and control goes to err_fwhm.
+                ' half of it, i ends at r1 - 1 and there is no width in the range.
                 For i = mloc To r1 Step -1
                     If arr(1, i) < max / 2 Then
                         left = arr(0, i)
                         Exit For
                     End If
                 Next i
+                If i < r1 Then Return 0
                 left += (arr(0, i + 1) - left) * (max / 2 - arr(1, i)) / (arr(1, i + 1) - arr(1, i))
                 For i = mloc To r2 - 1
                     If arr(1, i) < max / 2 Then
@@ -342,6 +344,7 @@ err_fwhm:
                         Exit For
                     End If
                 Next i
+                If i = r2 Then Return 0
                 right = arr(0, i - 1) + (arr(0, i) - arr(0, i - 1)) *
                         (max / 2 - arr(1, i - 1)) / (arr(1, i) - arr(1, i - 1))
                 Return right - left

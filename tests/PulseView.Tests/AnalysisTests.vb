@@ -53,6 +53,16 @@ Public Class AnalysisTests
                    f.Btn_SetScale.PerformClick()
                    Assert.Equal(3.5, f.Chart2.ChartAreas(0).AxisX.Minimum)
                    Assert.Equal({"NP: 7", "Max: 8", "Min: 2", "FWHM: 4"}, {f.Txt_NPSS.Text, f.Txt_MaxSS.Text, f.Txt_MinSS.Text, f.Txt_FWHMSS.Text})
+                   f.Txt_LowX.Text = "104.5" ' no sample under half left of the peak in the range: no width
+                   f.Btn_SetScale.PerformClick()
+                   Assert.Equal("FWHM: 0", f.Txt_FWHMSS.Text)
+               End Sub)
+        Open(f, Rows(5, Function(x) x + 1)) ' a ramp: no sample under half right of its peak
+        Ui.Run(Sub()
+                   Assert.Equal(" FWHM: NA", f.Txt_FWHM.Text)
+                   f.Txt_LowX.Text = "0.5" : f.Txt_UpX.Text = "100"
+                   f.Btn_SetScale.PerformClick()
+                   Assert.Equal("FWHM: 0", f.Txt_FWHMSS.Text)
                End Sub)
     End Sub
 
@@ -74,6 +84,10 @@ Public Class AnalysisTests
                                        Assert.StartsWith("Hist Substats NP: 1 Max: 2", f.TS_BPanel.Text.Trim())
                                        f.Hist1024.PerformClick()
                                        Assert.Equal(1024, UBound(Ui.GetField(f, "arrH"), 2))
+                                       f.Txt_Bins.Text = "3" ' edges 0, 2.67, 5.33: the 2s fall in bin 0, the 6s in bin 2
+                                       Ui.CallPrivate(f, "Btn_Histogram_Click", Nothing, EventArgs.Empty)
+                                       h = Ui.GetField(f, "arrH")
+                                       Assert.Equal({7.0F, 2, 3}, {h(1, 0), h(1, 1), h(1, 2)})
                                    End Sub))
     End Sub
 

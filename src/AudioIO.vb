@@ -3,8 +3,9 @@ Imports Microsoft.DirectX.DirectSound
 Module AudioIO
 
     ''' <summary>
-    ''' PrepareBuff sets newwave and buffdesc, Sonify fills barr, and PlayBuffer sets secbuff.
-    ''' Sonify must run before PlayBuffer, and StopBuffer acts on the last buffer played.
+    ''' PrepareBuff sets newwave and buffdesc, Sonify fills barr, and PlayBuffer and PlayWavFile
+    ''' set secbuff, stopping the one before. Sonify must run before PlayBuffer, and StopBuffer
+    ''' acts on the last buffer played.
     ''' </summary>
     Dim newwave As WaveFormat
     Dim buffdesc As BufferDescription
@@ -26,8 +27,8 @@ Module AudioIO
         Dim temp As Single
         For i = 0 To nr - 1
             temp = arr(1, i)
-            ' No offset is subtracted: with mx - mn = 10, a sample of 3 becomes 60.
-            temp = (200 * temp / (mx - mn))
+            ' Maps mn to -100 and mx to 100: with mn = 0 and mx = 10, a sample of 3 becomes -40.
+            temp = (200 * (temp - mn) / (mx - mn)) - 100
             ' Values outside this range leave the element at 0.
             If Math.Floor(temp) > -126 And Math.Floor(temp) < 125 Then
                 arr2(i) = Math.Floor(temp)
@@ -53,7 +54,8 @@ Module AudioIO
         ' a lp3 filter instead 
         For i = 0 To nr - 1
             temp = arr(1, i) - mn
-            temp = (temp) / (mx - mn)
+            ' A flat trace (mx = mn) sits at the midpoint, 0.
+            If mx > mn Then temp = (temp) / (mx - mn) Else temp = 0.5
             ' Maps mn to -32000, mx to 32000 and the midpoint to 0, leaving some headroom inside
             ' the Int16 range.
             temp = (temp * scale) - (scale / 2)
@@ -76,8 +78,12 @@ Module AudioIO
             ' The cooperative level must be set before the device can play a buffer.
             soundDevice.SetCooperativeLevel(Form1.Handle, CooperativeLevel.Normal)
 
+            If secbuff IsNot Nothing Then secbuff.Stop()
             soundBuffer = New SecondaryBuffer(fname, soundDevice)
+            ' Kept in secbuff so that StopBuffer can stop it.
+            secbuff = soundBuffer
             soundBuffer.Play(0, BufferPlayFlags.Looping)
+            Return True
         Catch ex As Exception
         End Try
     End Function
@@ -196,6 +202,8 @@ Module AudioIO
         Dim aDevice As New Device
         aDevice.SetCooperativeLevel(Form1.Handle, CooperativeLevel.Priority)
         Try
+            ' The buffer played before, looping perhaps, is stopped before it is replaced.
+            If secbuff IsNot Nothing Then secbuff.Stop()
             secbuff = New SecondaryBuffer(buffdesc, aDevice)
             secbuff.Stop()
             secbuff.SetCurrentPosition(0)

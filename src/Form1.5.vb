@@ -146,10 +146,10 @@ Partial Public Class Form1
                 .ChartAreas(0).AxisY.MajorTickMark.Interval = CSng(sarr(29))
                 .ChartAreas(0).AxisX.MinorTickMark.Interval = CSng(sarr(30))
                 .ChartAreas(0).AxisY.MinorTickMark.Interval = CSng(sarr(31))
-                If CBool(sarr(32)) Then .ChartAreas(0).AxisX.IsStartedFromZero = True
-                If Not CBool(sarr(33)) Then .ChartAreas(0).AxisY.IsStartedFromZero = False
-                If CBool(sarr(34)) Then .ChartAreas(0).AxisX.IsReversed = True
-                If Not CBool(sarr(35)) Then .ChartAreas(0).AxisY.IsReversed = False
+                .ChartAreas(0).AxisX.IsStartedFromZero = CBool(sarr(32))
+                .ChartAreas(0).AxisY.IsStartedFromZero = CBool(sarr(33))
+                .ChartAreas(0).AxisX.IsReversed = CBool(sarr(34))
+                .ChartAreas(0).AxisY.IsReversed = CBool(sarr(35))
                 If IsNumeric(sarr(36)) Then
                     Chart2.ChartAreas(0).AxisX.LabelStyle.Font = New Font(Chart2.ChartAreas(0).AxisX.LabelStyle.Font.FontFamily, CInt(sarr(36)), Chart2.ChartAreas(0).AxisX.LabelStyle.Font.Style, GraphicsUnit.Pixel)
                     Chart2.ChartAreas(0).AxisY.LabelStyle.Font = New Font(Chart2.ChartAreas(0).AxisX.LabelStyle.Font.FontFamily, CInt(sarr(36)), Chart2.ChartAreas(0).AxisX.LabelStyle.Font.Style, GraphicsUnit.Pixel)

@@ -138,6 +138,7 @@ Partial Public Class Form1
     Public Function PlotData(ByRef dat(,) As Single, ByRef title As String, ByRef xtitle As String, ByRef ytitle As String) As Boolean
         ' Resets the interpolation buffer, so no result from an earlier plot is reused.
         ReDim iarr(1, 1)
+        On Error GoTo erh
         Dim i As Int32
         ' Row 0 holds the x values and rows 1 onward hold the series values.
         Dim icols As Int32 = UBound(dat, 1)
@@ -167,8 +168,7 @@ Partial Public Class Form1
                 End If
 
                 If interp Then
-                    ' Non-numeric text makes CInt throw; there is no handler in this function, so
-                    ' the exception reaches the caller.
+                    ' Non-numeric text makes CInt throw, which goes to erh.
                     Dim nc As Int32 = CInt(Txt_interp.Text)
                     iarr = Interpolate(dat, nc)
                     ' Interpolate must return at least nc columns, because indexes 0 to nc - 1 are
@@ -242,7 +242,10 @@ Partial Public Class Form1
         ' current records which chart is on top (2 or 4) for code that acts on the visible chart.
         Chart2.BringToFront()
         current = 2
+        Return True
 
+erh:
+        MsgBox("Error in PlotData.  May be the result of an out-of-bounds parameter.", MsgBoxStyle.Exclamation, "Plot Window Error")
     End Function
 
 
@@ -288,19 +291,19 @@ Partial Public Class Form1
             End If
 
             If (ItsADate) Then
-                If arrD(cols - 1).Hour >= 1 Then
+                If arrD4(cols - 1).Hour >= 1 Then
                     .Series(0).XValueType = DataVisualization.Charting.ChartValueType.Auto
-                    Chart2.ChartAreas(0).AxisX.Title = "Time (Days)"
+                    .ChartAreas(0).AxisX.Title = "Time (Days)"
                 End If
 
-                If arrD(cols - 1).Hour < 1 Then
+                If arrD4(cols - 1).Hour < 1 Then
                     .Series(0).XValueType = DataVisualization.Charting.ChartValueType.Time
                     .Series(0).XValueType = DataVisualization.Charting.ChartValueType.Single
-                    Chart2.ChartAreas(0).AxisX.Title = "Time (per Day)"
+                    .ChartAreas(0).AxisX.Title = "Time (per Day)"
                 End If
 
                 For i = 0 To cols - 1
-                    .Series(0).Points.InsertXY(i, arrD(i), dat(1, i))
+                    .Series(0).Points.InsertXY(i, arrD4(i), dat(1, i))
                 Next
             End If
 
@@ -339,7 +342,7 @@ Partial Public Class Form1
         Chart4.BringToFront()
         current = 4
         ' Leaves before the handler so the error message appears only on failure.
-        Exit Function
+        Return True
 
 erh:
         MsgBox("Error in PlotData.  May be the result of an out-of-bounds parameter.", MsgBoxStyle.Exclamation, "Plot Window Error")

@@ -62,12 +62,12 @@ Partial Public Class Form1
                 ' The hour of the last timestamp picks the axis value type and the axis title.
                 If arrD(npts2 - 1).Hour >= 1 Then
                     .Series(0).XValueType = DataVisualization.Charting.ChartValueType.Auto
-                    Chart2.ChartAreas(0).AxisX.Title = "Time (Days)"
+                    .ChartAreas(0).AxisX.Title = "Time (Days)"
                 End If
                 If arrD(npts2 - 1).Hour < 1 Then
                     .Series(0).XValueType = DataVisualization.Charting.ChartValueType.Time
                     .Series(0).XValueType = DataVisualization.Charting.ChartValueType.Single
-                    Chart2.ChartAreas(0).AxisX.Title = "Time (per Day)"
+                    .ChartAreas(0).AxisX.Title = "Time (per Day)"
                 End If
 
                 For i = 0 To npts2 - 1
@@ -201,14 +201,13 @@ PlotError:
     End Function
 
     ''' <summary>
-    ''' The file name is built from the current time, down to the minute. The fields are not
-    ''' zero-padded, so the name length varies.
+    ''' The file name is built from the current time, down to the minute, each field zero-padded.
     ''' </summary>
     Private Sub AutoSaveLog()
         Dim sfile As String
         Dim sdate As String
 
-        sdate = Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute
+        sdate = Date.Now.ToString("yyyyMMddHHmm")
         sfile = "ScopeCommLog" & sdate & ".rtf"
 
 
@@ -256,6 +255,8 @@ PlotError:
         '#Elements is ncol+1 (0.ncol), #columns nchan+1
         ReDim arr(2, ncol)
 
+        ' Column boxes that are empty or not numbers go to FileError as well.
+        On Error GoTo FileError
         'asks for column b/c input displayed starting zero (H column = 7)
         If Txt_Xcolumn.Text.ToLower <> "ind" Then
             ' With "ind", xdata stays 0 and X becomes the running count of accepted rows.
@@ -388,6 +389,7 @@ FileError:
         '#Elements is ncol+1 (0.ncol), #columns nchan+1
         ReDim arr4(2, ncol)
 
+        On Error GoTo FileError
         'asks for column b/c input displayed starting zero (H column = 7)
         If Txt_Xcolumn.Text.ToLower <> "ind" Then
             xdata = Txt_Xcolumn.Text

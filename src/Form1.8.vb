@@ -16,8 +16,7 @@ Partial Public Class Form1
         ItsADate = False
         ReDim arr4(2, ymx)
 
-        ' CInt runs before any On Error handler is set, so non-numeric text here or in the Y box
-        ' raises to the caller instead of reaching err5.
+        On Error GoTo err5
         If LCase(Txt_Xcolumn.Text) <> "ind" Then xdex = CInt(Txt_Xcolumn.Text)
         If xdex < 0 Then xdex = 0
         If init Then xdex = 0 'Initial data set is Index.
@@ -76,8 +75,8 @@ Partial Public Class Form1
         ' The limit boxes are refreshed only while the scroll bar is disabled; otherwise the
         ' current limits stay.
         If Not (VBar_Scroll.Enabled) Then 'zooming
-            Txt_UpX.Text = WaveStats.GetMe.XMaxOf(arr, 0).ToString
-            Txt_LowX.Text = WaveStats.GetMe.XMinOf(arr, 0).ToString
+            Txt_UpX.Text = WaveStats.GetMe.XMaxOf(arr4, 0).ToString
+            Txt_LowX.Text = WaveStats.GetMe.XMinOf(arr4, 0).ToString
             Txt_LowY.Text = miny.ToString
             Txt_UpY.Text = maxy.ToString
         End If

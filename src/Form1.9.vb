@@ -115,6 +115,8 @@ Partial Public Class Form1
             With Chart4
                 YMin = WaveStats.GetMe.XMinOf(arr4, 0)
                 YMax = WaveStats.GetMe.XMaxOf(arr4, 0)
+                c = UBound(arr4, 2)
+                If UBound(iarr4, 2) > 1 Then c = UBound(iarr4, 2)
 
                 .ChartAreas(0).AxisX.Minimum = 1 + (Txt_LowX.Text - YMin) * (c - 1) / (YMax - YMin)
                 .ChartAreas(0).AxisX.Maximum = 1 + (Txt_UpX.Text - YMin) * (c - 1) / (YMax - YMin)
@@ -129,6 +131,8 @@ Partial Public Class Form1
             With Chart5
                 YMin = WaveStats.GetMe.XMinOf(arr5, 0)
                 YMax = WaveStats.GetMe.XMaxOf(arr5, 0)
+                c = UBound(arr5, 2)
+                If UBound(iarr5, 2) > 1 Then c = UBound(iarr5, 2)
 
                 .ChartAreas(0).AxisX.Minimum = 1 + (Txt_LowX.Text - YMin) * (c - 1) / (YMax - YMin)
                 .ChartAreas(0).AxisX.Maximum = 1 + (Txt_UpX.Text - YMin) * (c - 1) / (YMax - YMin)

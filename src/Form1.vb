@@ -132,6 +132,6 @@ Partial Public Class Form1
     ''' A handle returned by CreateCompatibleBitmap stays allocated until DeleteObject is called on
     ''' it. Each handle not released uses up one of the process's limited GDI objects.
     ''' </summary>
-    Private Declare Function CreateCompatibleBitmap Lib "gdi32" (ByVal hdc As Long, ByVal nWidth As Long, ByVal nHeight As Long) As Long
+    Private Declare Function CreateCompatibleBitmap Lib "gdi32" (ByVal hdc As IntPtr, ByVal nWidth As Integer, ByVal nHeight As Integer) As IntPtr
 
 End Class

@@ -102,6 +102,11 @@ Public Class AnalysisTests
                                   Next
                                   Assert.Same(f.Chart5, Front(f))
                                   Assert.True(Ui.PixelsOf(f.Chart5, Color.SaddleBrown) > 500)
+                                  f.Chk_SHowHeader.Checked = False
+                                  Ui.CallPrivate(f, "OpenFile", DataDialogs.NewFile("t.csv", DataDialogs.Csv), False)
+                                  f.TB_Chart5.PerformClick() ' Full Scale on it counts its own points, not the main wave's
+                                  Ui.CallPrivate(f, "Btn_FullScale_Click", Nothing, EventArgs.Empty)
+                                  Assert.Equal(1024.0, f.Chart5.ChartAreas(0).AxisX.Maximum, 3)
                                   f.Txt_Equation.Text = "w1 +* 2"
                                   Ui.CallPrivate(f, "Btn_Equation_Click", Nothing, EventArgs.Empty)
                               End Sub)
@@ -248,6 +253,8 @@ Public Class AnalysisTests
                        Assert.Equal(41.0, f.Chart2.ChartAreas(0).AxisX.Maximum)
                    End Sub)
         Next
+        Ui.Run(Sub() f.Txt_interp.Text = "")
+        Assert.Contains("Error in PlotData.  May be the result of an out-of-bounds parameter.", Ui.Click("Btn_RePlot_Click"))
         Ui.Run(Sub() f.Chk_interp.Checked = False)
     End Sub
 End Class

@@ -201,13 +201,24 @@ Public Class DataInTests
         Dim msgs = Ui.MessagesOf(Sub()
                                      SetData(f, ",", "2", "0", "1")
                                      OpenFile(f, NewFile("data.csv", Csv))
-                                     GetType(Form1).GetField("starr4", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(f, Nothing)
+                                     Dim wave2 = GetType(Form1).GetField("starr4", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                     wave2.SetValue(f, Nothing)
                                      f.Txt_YColumn.Text = "2"
                                      f.Btn_RePlot.PerformClick()
                                      Assert.Equal(New Single() {0.1, 0.12, 0.15, 0.13}, {Arr(f)(1, 0), Arr(f)(1, 1), Arr(f)(1, 2), Arr(f)(1, 3)})
                                      Assert.Equal(" Max: (0.002, 0.15)", f.Txt_Max.Text)
+                                     wave2.SetValue(f, Ui.GetField(f, "starr")) ' with a Wave 2, empty column boxes get the code's message for each wave
+                                     f.Txt_Xcolumn.Text = ""
+                                     f.Btn_RePlot.PerformClick()
+                                     f.Txt_Xcolumn.Text = "0" : f.Txt_YColumn.Text = ""
+                                     f.Btn_RePlot.PerformClick()
+                                     f.Txt_YColumn.Text = "1" ' a Wave 2 of dates is drawn on its own chart
+                                     wave2.SetValue(f, PlotIO.File.LoadArray(NewFile("d.csv", "h" & vbLf & "2024-01-01 10:00,1" & vbLf & "2024-01-01 11:00,2" & vbLf), ",", 0, 1, False))
+                                     f.Btn_RePlot.PerformClick()
+                                     Assert.Equal("Time (Days)", f.Chart4.ChartAreas(0).AxisX.Title)
+                                     wave2.SetValue(f, Nothing)
                                  End Sub)
-        Assert.Empty(msgs)
+        Assert.Equal(Enumerable.Repeat("An error occurred when converting the strings to numbers.  Check file.", 4), msgs)
     End Sub
 
     ''' <summary>
@@ -274,7 +285,13 @@ Public Class DataInTests
                    Assert.Contains("O ;main.csv ; ", Form1.Frm_Log.Txt_Log.Text)
                    Assert.Contains(" ; 2 ; 4 ; 4 ; 3 ; 1 ; 4 ; ", Form1.Frm_Log.Txt_Log.Lines.Last(Function(l) l <> ""))
                End Sub)
-        Ui.Run(Sub() f.Mnu_MainChart.PerformClick())
+        Ui.Run(Sub()
+                   f.Mnu_Wave2.PerformClick() ' Set Scale on the Wave 2 chart counts its own points
+                   f.Txt_LowX.Text = "5.5" : f.Txt_UpX.Text = "6.5"
+                   Ui.CallPrivate(f, "Btn_SetScale_Click", Nothing, EventArgs.Empty)
+                   Assert.Equal({1.5, 2.5}, {f.Chart4.ChartAreas(0).AxisX.Minimum, f.Chart4.ChartAreas(0).AxisX.Maximum})
+                   f.Mnu_MainChart.PerformClick()
+               End Sub)
     End Sub
 
     ''' <summary>

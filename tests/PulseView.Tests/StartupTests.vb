@@ -45,7 +45,7 @@ Public Class StartupTests
                    Dim click = Sub(handler As String) Ui.CallPrivate(f, handler, Nothing, EventArgs.Empty)
                    Try
                        a.AxisX.Title = "Time s" : a.AxisY.Title = "Volts"
-                       a.AxisX.MajorGrid.Enabled = False : a.AxisX.MajorGrid.Interval = 50
+                       a.AxisX.MajorGrid.Enabled = False : a.AxisX.MajorGrid.Interval = 50 : a.AxisY.IsReversed = True
                        f.Chart2.Series(0).Color = Color.Red
                        a.AxisX.TitleFont = New Font(fonts(0), FontStyle.Bold)
                        f.Txt_Equation.Text = "w1*7"
@@ -54,13 +54,13 @@ Public Class StartupTests
                        Ui.CallPrivate(f, "Form1_FormClosing", f, New FormClosingEventArgs(CloseReason.UserClosing, False))
                        ' The next start: the form as designed, then what Form1_Load reads back.
                        a.AxisX.Title = "" : a.AxisY.Title = ""
-                       a.AxisX.MajorGrid.Enabled = True : a.AxisX.MajorGrid.Interval = 1
+                       a.AxisX.MajorGrid.Enabled = True : a.AxisX.MajorGrid.Interval = 1 : a.AxisY.IsReversed = False : a.AxisX.IsReversed = True
                        f.Chart2.Series(0).Color = Color.Blue : f.Chart2.BackColor = Color.White
                        a.AxisX.TitleFont = fonts(0)
                        f.Txt_Equation.Text = "" : f.Txt_Delm.Text = "," : recent.Text = "File0"
                        For Each m In {"GetRecentFileList", "GetDefaults", "LoadLastGraph"} : Ui.CallPrivate(f, m) : Next
                        Assert.Equal({"Time s", "Volts"}, {a.AxisX.Title, a.AxisY.Title})
-                       Assert.False(a.AxisX.MajorGrid.Enabled)
+                       Assert.Equal({False, True, False}, {a.AxisX.MajorGrid.Enabled, a.AxisY.IsReversed, a.AxisX.IsReversed})
                        Assert.Equal(50.0, a.AxisX.MajorGrid.Interval)
                        Assert.Equal(Color.Red, f.Chart2.Series(0).Color)
                        Assert.Equal(Color.LightSteelBlue, f.Chart2.BackColor)

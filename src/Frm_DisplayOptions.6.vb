@@ -460,6 +460,19 @@ Partial Public Class Frm_DisplayOptions
 #End Region
 #Region "Handles Chart1"
     ''' <summary>
+    ''' Reads Mainform2.bmp from MainPath anew into both stats boxes, for the Default buttons. The
+    ''' images replaced are released, and with them the file they hold open.
+    ''' </summary>
+    Private Sub ReloadBackImages()
+        Dim old() As Image = {Form1.Box1.BackgroundImage, Form1.Box_SubStats.BackgroundImage}
+        Form1.Box1.BackgroundImage = New System.Drawing.Bitmap(Form1.MainPath + "/Mainform2.bmp")
+        Form1.Box_SubStats.BackgroundImage = New System.Drawing.Bitmap(Form1.MainPath + "/Mainform2.bmp")
+        For Each im As Image In old
+            If im IsNot Nothing Then im.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Recalls DeSet0. No handler here writes DeSet0, so this dialog only ever reads it.
     ''' </summary>
     Private Sub Btn_Default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Default.Click
@@ -468,13 +481,7 @@ Partial Public Class Frm_DisplayOptions
         ' This runs after ApplySettings, so the preset is already applied if loading the bitmap
         ' throws for a missing or unreadable file. In that case the minor-tick boxes below are
         ' left unchanged.
-        Dim old() As Image = {Form1.Box1.BackgroundImage, Form1.Box_SubStats.BackgroundImage}
-        Form1.Box1.BackgroundImage = New System.Drawing.Bitmap(Form1.MainPath + "/Mainform2.bmp")
-        Form1.Box_SubStats.BackgroundImage = New System.Drawing.Bitmap(Form1.MainPath + "/Mainform2.bmp")
-        ' The images replaced are released, and with them the file they hold open.
-        For Each im As Image In old
-            If im IsNot Nothing Then im.Dispose()
-        Next
+        ReloadBackImages()
         ' The minor-tick checkboxes are not in the preset array, so only the default buttons clear
         ' them. Recalling DeSet1 to DeSet4 leaves them as they are.
         Chk_XMinorTics.Checked = False
@@ -557,13 +564,7 @@ Partial Public Class Frm_DisplayOptions
         ApplySettings1(Form1.DeSet0)
         ' The image is read from MainPath on every click; the forward slash is accepted as a
         ' separator in Windows paths.
-        Dim old() As Image = {Form1.Box1.BackgroundImage, Form1.Box_SubStats.BackgroundImage}
-        Form1.Box1.BackgroundImage = New System.Drawing.Bitmap(Form1.MainPath + "/Mainform2.bmp")
-        Form1.Box_SubStats.BackgroundImage = New System.Drawing.Bitmap(Form1.MainPath + "/Mainform2.bmp")
-        ' The images replaced are released, and with them the file they hold open.
-        For Each im As Image In old
-            If im IsNot Nothing Then im.Dispose()
-        Next
+        ReloadBackImages()
         Chk_XMinorTics2.Checked = False
         Chk_YMinorTics2.Checked = False
 
@@ -637,13 +638,7 @@ Partial Public Class Frm_DisplayOptions
     Private Sub Btn_Default3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Default3.Click
 
         ApplySettings3(Form1.DeSet0)
-        Dim old() As Image = {Form1.Box1.BackgroundImage, Form1.Box_SubStats.BackgroundImage}
-        Form1.Box1.BackgroundImage = New System.Drawing.Bitmap(Form1.MainPath + "/Mainform2.bmp")
-        Form1.Box_SubStats.BackgroundImage = New System.Drawing.Bitmap(Form1.MainPath + "/Mainform2.bmp")
-        ' The images replaced are released, and with them the file they hold open.
-        For Each im As Image In old
-            If im IsNot Nothing Then im.Dispose()
-        Next
+        ReloadBackImages()
         Chk_XMinorTics3.Checked = False
         Chk_YMinroTics3.Checked = False
 

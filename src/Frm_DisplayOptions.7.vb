@@ -33,13 +33,7 @@ Partial Public Class Frm_DisplayOptions
     ''' </summary>
     Private Sub Btn_Default4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Default4.Click
         ApplySettings4(Form1.DeSet0)
-        Dim old() As Image = {Form1.Box1.BackgroundImage, Form1.Box_SubStats.BackgroundImage}
-        Form1.Box1.BackgroundImage = New Bitmap(Form1.MainPath & "/" & "Mainform2.bmp")
-        Form1.Box_SubStats.BackgroundImage = New Bitmap(Form1.MainPath & "/" & "Mainform2.bmp")
-        ' The images replaced are released, and with them the file they hold open.
-        For Each im As Image In old
-            If im IsNot Nothing Then im.Dispose()
-        Next
+        ReloadBackImages()
         ' These run after ApplySettings4, so minor ticks end up off whatever DeSet0 holds.
         Me.Chk_XMinorTics4.Checked = False
         Me.Chk_YMinorTics4.Checked = False
@@ -123,13 +117,7 @@ Partial Public Class Frm_DisplayOptions
     End Sub
     Private Sub Btn_default5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_default5.Click
         ApplySettings5(Form1.DeSet0)
-        Dim old() As Image = {Form1.Box1.BackgroundImage, Form1.Box_SubStats.BackgroundImage}
-        Form1.Box1.BackgroundImage = New Bitmap(Form1.MainPath & "/" & "Mainform2.bmp")
-        Form1.Box_SubStats.BackgroundImage = New Bitmap(Form1.MainPath & "/" & "Mainform2.bmp")
-        ' The images replaced are released, and with them the file they hold open.
-        For Each im As Image In old
-            If im IsNot Nothing Then im.Dispose()
-        Next
+        ReloadBackImages()
         Me.Chk_XMinorTics5.Checked = False
         Me.Chk_YMinroTics5.Checked = False
     End Sub

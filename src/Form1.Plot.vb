@@ -180,7 +180,7 @@ Partial Public Class Form1
 
             End If
 
-            ' The axis title depends only on the Hour of the final timestamp arrDMALS(cols - 1),
+            ' The axis title depends only on the Hour of the final timestamp arrD(cols - 1),
             ' so arrD must hold at least cols entries.
             If (ItsADate) Then
                 If arrD(cols - 1).Hour >= 1 Then

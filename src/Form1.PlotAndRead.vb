@@ -14,13 +14,13 @@ Partial Public Class Form1
     ''' the legend layout: 2 is one series, 3 is real and imaginary, 4 is red, green and blue.
     ''' </summary>
     Public Function PlotChart5(ByRef dat(,) As Single, ByRef title As String, ByRef xtitle As String, ByRef ytitle As String) As Boolean
-        Dim i, npts, npts2 As Integer
+        Dim i, nchan, cols As Integer
 
         ReDim iarr5(1, 1)
 
         On Error GoTo PlotError
-        npts = UBound(dat, 1)        'no. channels
-        npts2 = UBound(dat, 2)      'no elements 0-indexed, but treated as column #.  Matrix is n+1x #pts
+        nchan = UBound(dat, 1)        'no. channels
+        cols = UBound(dat, 2)      'no elements 0-indexed, but treated as column #.  Matrix is n+1x #pts
 
         With Chart5
             .Series(0).Points.Clear()
@@ -29,7 +29,7 @@ Partial Public Class Form1
 
             ' A two-row array such as arr(2, n) has UBound 2 here, so this is the single-series
             ' case.
-            If npts = 2 Then
+            If nchan = 2 Then
                 .Series(0).LegendText = "Data"
                 .Series(1).IsVisibleInLegend = False
                 .Series(2).IsVisibleInLegend = False
@@ -41,7 +41,7 @@ Partial Public Class Form1
                     ' The readers grow arr with ReDim Preserve to one column past the last filled
                     ' one, so the last index is always empty. For example, three valid rows leave
                     ' arr(2, 3), and this loop draws columns 0 to 2.
-                    For i = 0 To npts2 - 1
+                    For i = 0 To cols - 1
                         .Series(0).Points.InsertXY(i, dat(0, i), dat(1, i))
                     Next
                 Else
@@ -60,17 +60,17 @@ Partial Public Class Form1
 
             If ItsADate = True Then
                 ' The hour of the last timestamp picks the axis value type and the axis title.
-                If arrD(npts2 - 1).Hour >= 1 Then
+                If arrD(cols - 1).Hour >= 1 Then
                     .Series(0).XValueType = DataVisualization.Charting.ChartValueType.Auto
                     .ChartAreas(0).AxisX.Title = "Time (Days)"
                 End If
-                If arrD(npts2 - 1).Hour < 1 Then
+                If arrD(cols - 1).Hour < 1 Then
                     .Series(0).XValueType = DataVisualization.Charting.ChartValueType.Time
                     .Series(0).XValueType = DataVisualization.Charting.ChartValueType.Single
                     .ChartAreas(0).AxisX.Title = "Time (per Day)"
                 End If
 
-                For i = 0 To npts2 - 1
+                For i = 0 To cols - 1
                     .Series(0).Points.InsertXY(i, arrD(i), dat(1, i))
                 Next
             End If
@@ -82,25 +82,25 @@ Partial Public Class Form1
                 Btn_FullScale_Click(Btn_FullScale, EventArgs.Empty)
             End If
 
-            If npts > 2 Then
+            If nchan > 2 Then
                 .Series(0).LegendText = "Real"
                 .Series(1).LegendText = "Imag"
 
                 .Series(2).IsVisibleInLegend = False
                 .Series(1).IsVisibleInLegend = True
-                For i = 0 To npts2 - 1
+                For i = 0 To cols - 1
                     .Series(1).Points.InsertXY(i, dat(0, i), dat(2, i))
                 Next
             End If
 
-            If npts > 3 Then
+            If nchan > 3 Then
                 .Series(0).LegendText = "Red"
                 .Series(1).LegendText = "Green"
                 .Series(2).LegendText = "Blue"
 
                 .Series(2).IsVisibleInLegend = True
                 .Series(1).IsVisibleInLegend = True
-                For i = 0 To npts2 - 1
+                For i = 0 To cols - 1
                     .Series(2).Points.InsertXY(i, dat(0, i), dat(3, i))
                 Next
             End If
@@ -118,11 +118,11 @@ PlotError:
     End Function
 
     Public Function PlotHist(ByRef dat(,) As Single, ByRef title As String, ByRef xtitle As String, ByRef ytitle As String) As Boolean
-        Dim i, npts, npts2 As Integer
+        Dim i, nchan, cols As Integer
 
         On Error GoTo PlotError
-        npts = UBound(dat, 1)        'no. channels
-        npts2 = UBound(dat, 2)      'no elements 0-indexed, but treated as column #.  Matrix is n+1x #pts
+        nchan = UBound(dat, 1)        'no. channels
+        cols = UBound(dat, 2)      'no elements 0-indexed, but treated as column #.  Matrix is n+1x #pts
 
         With Chart1
             .Series(0).Points.Clear()
@@ -132,13 +132,13 @@ PlotError:
             .ChartAreas(0).AxisX.Title = xtitle
             .ChartAreas(0).AxisY.Title = ytitle
 
-            If npts = 2 Then
+            If nchan = 2 Then
                 .Series(0).LegendText = "Hist"
                 .Series(1).IsVisibleInLegend = False
                 .Series(2).IsVisibleInLegend = False
             End If
 
-            For i = 0 To npts2 - 1
+            For i = 0 To cols - 1
                 .Series(0).Points.InsertXY(i, dat(0, i), dat(1, i))
             Next
 
@@ -154,13 +154,13 @@ PlotError:
     End Function
 
     Public Function PlotFFT(ByRef dat(,) As Single, ByRef title As String, ByRef xtitle As String, ByRef ytitle As String) As Boolean
-        Dim i, npts, npts2 As Integer
+        Dim i, nchan, cols As Integer
 
         ReDim iarrF(1, 1)
 
         On Error GoTo PlotError
-        npts = UBound(dat, 1)        'no. channels
-        npts2 = UBound(dat, 2)      'no elements 0-indexed, but treated as column #.  Matrix is n+1x #pts
+        nchan = UBound(dat, 1)        'no. channels
+        cols = UBound(dat, 2)      'no elements 0-indexed, but treated as column #.  Matrix is n+1x #pts
 
         With Chart3
             .Series(0).Points.Clear()
@@ -170,14 +170,14 @@ PlotError:
             .ChartAreas(0).AxisX.Title = xtitle
             .ChartAreas(0).AxisY.Title = ytitle
 
-            If npts = 2 Then
+            If nchan = 2 Then
                 .Series(0).LegendText = "FFT"
                 .Series(1).IsVisibleInLegend = False
                 .Series(2).IsVisibleInLegend = False
             End If
 
             If interp = False Then
-                For i = 0 To npts2 - 1
+                For i = 0 To cols - 1
                     .Series(0).Points.InsertXY(i, dat(0, i), dat(1, i))
                 Next
             Else

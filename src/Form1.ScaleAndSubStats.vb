@@ -12,8 +12,8 @@ Partial Public Class Form1
 
 
     Private Sub Btn_SetScale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_SetScale.Click
-        Dim YMax As Single
-        Dim YMin As Single
+        Dim XMax As Single
+        Dim XMin As Single
         Dim r, c As Integer
         r = UBound(arr, 1)          'Row
         c = UBound(arr, 2)          'Col
@@ -52,16 +52,16 @@ Partial Public Class Form1
         If current = 2 Then
 
             With Chart2
-                YMin = WaveStats.GetMe.XMinOf(arr, 0)
-                YMax = WaveStats.GetMe.XMaxOf(arr, 0)
+                XMin = WaveStats.GetMe.XMinOf(arr, 0)
+                XMax = WaveStats.GetMe.XMaxOf(arr, 0)
                 ' An interpolated plot holds the points of iarr instead.
                 If UBound(iarr, 2) > 1 Then c = UBound(iarr, 2)
 
                 ' Converts the typed X value into a point position, because the chart is plotted
                 ' against point number and not against the X values in row 0. For example, with an
                 ' X range of 0 to 10 and c = 101, a typed 2.5 gives 1 + 2.5 * 100 / 10 = 26.
-                .ChartAreas(0).AxisX.Minimum = 1 + (Txt_LowX.Text - YMin) * (c - 1) / (YMax - YMin)
-                .ChartAreas(0).AxisX.Maximum = 1 + (Txt_UpX.Text - YMin) * (c - 1) / (YMax - YMin)
+                .ChartAreas(0).AxisX.Minimum = 1 + (Txt_LowX.Text - XMin) * (c - 1) / (XMax - XMin)
+                .ChartAreas(0).AxisX.Maximum = 1 + (Txt_UpX.Text - XMin) * (c - 1) / (XMax - XMin)
                 .ChartAreas(0).AxisY.Minimum = Txt_LowY.Text
                 .ChartAreas(0).AxisY.Maximum = Txt_UpY.Text
                 ' The axis scale is recalculated before the stats run, so the chart and the
@@ -76,14 +76,14 @@ Partial Public Class Form1
             With Chart1
                 r = UBound(arrH, 1)          'Rows
                 c = UBound(arrH, 2)          'Cols
-                YMin = WaveStats.GetMe.XMinOf(arrH, 0)
-                YMax = WaveStats.GetMe.XMaxOf(arrH, 0)
+                XMin = WaveStats.GetMe.XMinOf(arrH, 0)
+                XMax = WaveStats.GetMe.XMaxOf(arrH, 0)
 
                 ' Charts 1 and 3 scale by c instead of c - 1 and round with CInt, so their axis
                 ' limits always land on whole point positions. For example, with a range of 0 to
                 ' 10 and c = 100, a typed 3.33 gives 1 + 33.3 = 34.3, which rounds to 34.
-                .ChartAreas(0).AxisX.Minimum = CInt(1 + (Txt_LowX.Text - YMin) * c / (YMax - YMin))
-                .ChartAreas(0).AxisX.Maximum = CInt(1 + (Txt_UpX.Text - YMin) * c / (YMax - YMin))
+                .ChartAreas(0).AxisX.Minimum = CInt(1 + (Txt_LowX.Text - XMin) * c / (XMax - XMin))
+                .ChartAreas(0).AxisX.Maximum = CInt(1 + (Txt_UpX.Text - XMin) * c / (XMax - XMin))
                 ' The Y floor is fixed at 0 on this chart, so Txt_LowY is validated but has no
                 ' effect here.
                 .ChartAreas(0).AxisY.Minimum = 0
@@ -99,11 +99,11 @@ Partial Public Class Form1
                 'Get The Max and Min from F.
                 r = UBound(arrF, 1)          'Rows
                 c = UBound(arrF, 2)          'Cols
-                YMin = WaveStats.GetMe.XMinOf(arrF, 0)
-                YMax = WaveStats.GetMe.XMaxOf(arrF, 0)
+                XMin = WaveStats.GetMe.XMinOf(arrF, 0)
+                XMax = WaveStats.GetMe.XMaxOf(arrF, 0)
 
-                .ChartAreas(0).AxisX.Minimum = CInt(1 + (Txt_LowX.Text - YMin) * c / (YMax - YMin))
-                .ChartAreas(0).AxisX.Maximum = CInt(1 + (Txt_UpX.Text - YMin) * c / (YMax - YMin))
+                .ChartAreas(0).AxisX.Minimum = CInt(1 + (Txt_LowX.Text - XMin) * c / (XMax - XMin))
+                .ChartAreas(0).AxisX.Maximum = CInt(1 + (Txt_UpX.Text - XMin) * c / (XMax - XMin))
                 .ChartAreas(0).AxisY.Minimum = 0
                 .ChartAreas(0).AxisY.Maximum = Txt_UpY.Text
                 .ChartAreas(0).RecalculateAxesScale()
@@ -113,13 +113,13 @@ Partial Public Class Form1
 
         If current = 4 Then
             With Chart4
-                YMin = WaveStats.GetMe.XMinOf(arr4, 0)
-                YMax = WaveStats.GetMe.XMaxOf(arr4, 0)
+                XMin = WaveStats.GetMe.XMinOf(arr4, 0)
+                XMax = WaveStats.GetMe.XMaxOf(arr4, 0)
                 c = UBound(arr4, 2)
                 If UBound(iarr4, 2) > 1 Then c = UBound(iarr4, 2)
 
-                .ChartAreas(0).AxisX.Minimum = 1 + (Txt_LowX.Text - YMin) * (c - 1) / (YMax - YMin)
-                .ChartAreas(0).AxisX.Maximum = 1 + (Txt_UpX.Text - YMin) * (c - 1) / (YMax - YMin)
+                .ChartAreas(0).AxisX.Minimum = 1 + (Txt_LowX.Text - XMin) * (c - 1) / (XMax - XMin)
+                .ChartAreas(0).AxisX.Maximum = 1 + (Txt_UpX.Text - XMin) * (c - 1) / (XMax - XMin)
                 .ChartAreas(0).AxisY.Minimum = Txt_LowY.Text
                 .ChartAreas(0).AxisY.Maximum = Txt_UpY.Text
                 .ChartAreas(0).RecalculateAxesScale()
@@ -129,13 +129,13 @@ Partial Public Class Form1
         If current = 5 Then
 
             With Chart5
-                YMin = WaveStats.GetMe.XMinOf(arr5, 0)
-                YMax = WaveStats.GetMe.XMaxOf(arr5, 0)
+                XMin = WaveStats.GetMe.XMinOf(arr5, 0)
+                XMax = WaveStats.GetMe.XMaxOf(arr5, 0)
                 c = UBound(arr5, 2)
                 If UBound(iarr5, 2) > 1 Then c = UBound(iarr5, 2)
 
-                .ChartAreas(0).AxisX.Minimum = 1 + (Txt_LowX.Text - YMin) * (c - 1) / (YMax - YMin)
-                .ChartAreas(0).AxisX.Maximum = 1 + (Txt_UpX.Text - YMin) * (c - 1) / (YMax - YMin)
+                .ChartAreas(0).AxisX.Minimum = 1 + (Txt_LowX.Text - XMin) * (c - 1) / (XMax - XMin)
+                .ChartAreas(0).AxisX.Maximum = 1 + (Txt_UpX.Text - XMin) * (c - 1) / (XMax - XMin)
                 .ChartAreas(0).AxisY.Minimum = Txt_LowY.Text
                 .ChartAreas(0).AxisY.Maximum = Txt_UpY.Text
                 .ChartAreas(0).RecalculateAxesScale()
@@ -158,10 +158,9 @@ Partial Public Class Form1
     Private Sub SubStats1()
 
 
-        Dim r, c, Chan1, Chan2, NP, Indx As Integer
+        Dim c, Chan1, Chan2, NP, Indx As Integer
         Dim up_x, low_x, leftside, rightside, maxval, minval, meanval, FWHM, StDev As Single
 
-        r = UBound(arrH, 1)          'Row
         c = UBound(arrH, 2)          'Col
         Dim checkH As Single
         checkH = 0
@@ -171,7 +170,6 @@ Partial Public Class Form1
 
         up_x = Txt_UpX.Text
         low_x = Txt_LowX.Text
-        r = UBound(arrH, 2)
         Chan1 = 0
 
         ' Any runtime error from here on leaves the routine silently. The labels may then be
@@ -184,16 +182,16 @@ Partial Public Class Form1
         ' below 990 counts as zoomed in. When dataL is 0, any low_x above 0 counts.
         If low_x > dataL * 1.01 Or up_x < dataH * 0.99 Then
             UseSubStats = True
-            ' The columns are scanned, because r was reassigned to the column bound just above.
+            ' The columns are scanned, because c holds the column bound.
             ' Both scans assume row 0 rises across the columns. If no value passes the test, the
-            ' loop ends with Indx = r.
-            For Indx = 0 To r - 1
+            ' loop ends with Indx = c.
+            For Indx = 0 To c - 1
                 If low_x < arrH(0, Indx) Then Exit For
             Next
             Chan1 = Indx
 
 
-            For Indx = 0 To r - 1
+            For Indx = 0 To c - 1
                 If up_x <= arrH(0, Indx) Then Exit For
             Next
             Chan2 = Indx

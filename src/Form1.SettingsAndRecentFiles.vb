@@ -350,8 +350,8 @@ err5:
         'pass the file and current position(<=9) of the file
         On Error GoTo rf
         Dim i As Integer
-        Dim ndex As Boolean
-        ndex = False
+        Dim found As Boolean
+        found = False
         ' Only a pos of 10 or more gets past here; smaller values return without touching the
         ' list.
         If pos < 10 Then Exit Function
@@ -360,12 +360,12 @@ err5:
             If file = Mnu_Recent.DropDownItems(i).Text Then
                 ' The found index is written back to the caller through ByRef.
                 pos = CShort(i)
-                ndex = True
+                found = True
                 Exit For
             End If
         Next
         'write to the top of the list
-        If ndex = False Then
+        If found = False Then
             ' A new file pushes every entry down one slot, and the text in slot 9 is lost.
             For i = 9 To 1 Step -1
                 'read from the previous position
@@ -374,7 +374,7 @@ err5:
             Mnu_Recent.DropDownItems(0).Text = file
         End If
         'write to the top of the list if
-        If ndex = True Then
+        If found = True Then
             ' Moves the entries above pos down one and puts file on top, e.g. A,B,C with C at pos
             ' 2 becomes C,A,B; entries after pos stay where they are.
             For i = pos - 1 To 0 Step -1

@@ -14,13 +14,10 @@ Partial Public Class Form1
     Private Sub Btn_SetScale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_SetScale.Click
         Dim XMax As Single
         Dim XMin As Single
-        Dim r, c As Integer
-        r = UBound(arr, 1)          'Row
-        c = UBound(arr, 2)          'Col
+        Dim c As Integer
 
 
         Cursor = Windows.Forms.Cursors.WaitCursor
-        r = UBound(arr, 1)          'Row
         c = UBound(arr, 2)          'Col
         ' All four limits are checked before any chart is touched. The later lines convert the
         ' text implicitly, so text that is not numeric would throw there.
@@ -74,7 +71,6 @@ Partial Public Class Form1
         If current = 1 Then
 
             With Chart1
-                r = UBound(arrH, 1)          'Rows
                 c = UBound(arrH, 2)          'Cols
                 XMin = WaveStats.GetMe.XMinOf(arrH, 0)
                 XMax = WaveStats.GetMe.XMaxOf(arrH, 0)
@@ -97,7 +93,6 @@ Partial Public Class Form1
 
             With Chart3
                 'Get The Max and Min from F.
-                r = UBound(arrF, 1)          'Rows
                 c = UBound(arrF, 2)          'Cols
                 XMin = WaveStats.GetMe.XMinOf(arrF, 0)
                 XMax = WaveStats.GetMe.XMaxOf(arrF, 0)
@@ -159,7 +154,7 @@ Partial Public Class Form1
 
 
         Dim c, Chan1, Chan2, NP, Indx As Integer
-        Dim up_x, low_x, leftside, rightside, maxval, minval, meanval, FWHM, StDev As Single
+        Dim up_x, low_x, maxval, minval, meanval, FWHM, StDev As Single
 
         c = UBound(arrH, 2)          'Col
         Dim checkH As Single
@@ -242,10 +237,9 @@ NothingHere:
     Private Sub SubStats2()
 
 
-        Dim r, c, Chan1, Chan2, NP, Indx As Integer
-        Dim up_x, low_x, leftside, rightside, maxval, minval, meanval, FWHM, StDev As Single
+        Dim c, Chan1, Chan2, NP, Indx As Integer
+        Dim up_x, low_x, maxval, minval, meanval, FWHM, StDev As Single
 
-        r = UBound(arr, 1)          'Row
         c = UBound(arr, 2)          'Col
         Dim checkH As Single
         checkH = 0
@@ -254,7 +248,6 @@ NothingHere:
         Dim dataH As Single = WaveStats.GetMe.XMaxOf(arr, checkH)
         up_x = Txt_UpX.Text
         low_x = Txt_LowX.Text
-        c = UBound(arr, 2)
         Chan1 = 0
 
         On Error GoTo NothingHere
@@ -319,10 +312,9 @@ NothingHere:
     Private Sub SubStats4()
 
 
-        Dim r, c, Chan1, Chan2, NP, Indx As Integer
-        Dim up_x, low_x, leftside, rightside, maxval, minval, meanval, FWHM, StDev As Single
+        Dim c, Chan1, Chan2, NP, Indx As Integer
+        Dim up_x, low_x, maxval, minval, meanval, FWHM, StDev As Single
 
-        r = UBound(arr4, 1)          'Row
         c = UBound(arr4, 2)          'Col
         Dim checkH As Single
         checkH = 0
@@ -331,7 +323,6 @@ NothingHere:
         Dim dataH As Single = WaveStats.GetMe.XMaxOf(arr4, checkH)
         up_x = Txt_UpX.Text
         low_x = Txt_LowX.Text
-        c = UBound(arr4, 2)
         Chan1 = 0
 
         On Error GoTo NothingHere
@@ -393,10 +384,9 @@ NothingHere:
     ''' </summary>
     Private Sub SubStats5()
 
-        Dim r, c, Chan1, Chan2, NP, Indx As Integer
-        Dim up_x, low_x, leftside, rightside, maxval, minval, meanval, FWHM, StDev As Single
+        Dim c, Chan1, Chan2, NP, Indx As Integer
+        Dim up_x, low_x, maxval, minval, meanval, FWHM, StDev As Single
 
-        r = UBound(arr5, 1)          'Row
         c = UBound(arr5, 2)          'Col
 
         Dim checkH As Single
@@ -406,7 +396,6 @@ NothingHere:
         Dim dataH As Single = WaveStats.GetMe.XMaxOf(arr5, checkH)
         up_x = Txt_UpX.Text
         low_x = Txt_LowX.Text
-        c = UBound(arr5, 2)
         Chan1 = 0
         On Error GoTo NothingHere
 
@@ -466,10 +455,9 @@ NothingHere:
     Private Sub SubStats3()
 
 
-        Dim r, c, Chan1, Chan2, NP, Indx As Integer
-        Dim up_x, low_x, leftside, rightside, maxval, minval, meanval, FWHM, StDev As Single
+        Dim c, Chan1, Chan2, NP, Indx As Integer
+        Dim up_x, low_x, maxval, minval, meanval, FWHM, StDev As Single
 
-        r = UBound(arrF, 1)          'Row
         c = UBound(arrF, 2)          'Col
         Dim checkH As Single
         checkH = 0
@@ -478,7 +466,6 @@ NothingHere:
         Dim dataH As Single = WaveStats.GetMe.XMaxOf(arrF, checkH)
         up_x = Txt_UpX.Text
         low_x = Txt_LowX.Text
-        c = UBound(arrF, 2)
         Chan1 = 0
 
         On Error GoTo NothingHere

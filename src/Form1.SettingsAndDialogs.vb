@@ -15,7 +15,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Function LoadSettings(ByRef sarr() As String) As String
 
-        Dim sus As String = "started"
         Dim fnt As Drawing.FontFamily
         With Chart2
             .ChartAreas(0).AxisX.Title = sarr(0)
@@ -158,10 +157,8 @@ Partial Public Class Form1
         End With
 
         ' A semicolon-separated header row is logged on every call, ahead of any result rows.
-        Dim errwarn As String = "S ; filename ; filedate  ; Graph ; No. of Points ; Max ; Max Loc X ; Min ; Min Loc X  ; Mean ; StDev ; FWHM : SS No. of Points ; SS Max ; SS Min ; SS Mean ; SS StDev ; SS FWHM"
-        Logger.Input.Add2Log(errwarn)
-        sus = "good"
-        Return sus
+        Logger.Input.Add2Log("S ; filename ; filedate  ; Graph ; No. of Points ; Max ; Max Loc X ; Min ; Min Loc X  ; Mean ; StDev ; FWHM : SS No. of Points ; SS Max ; SS Min ; SS Mean ; SS StDev ; SS FWHM")
+        Return "good"
     End Function
 #End Region
 
@@ -246,7 +243,6 @@ Partial Public Class Form1
     ''' are copied back only when it closes with OK.
     ''' </summary>
     Private Function SHowHeader(ByRef filename As String) As Boolean
-        Dim sr As String = ""
         Dim firstline As New Frm_ShowFirstLine
         Dim out As Boolean = False
         With firstline

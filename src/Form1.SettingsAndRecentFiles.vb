@@ -103,16 +103,16 @@ err5:
         ' so no slot may hold one: colours are stored by name, and the font as the
         ' "[Font: Name=" prefix that LoadSettings drops, then the family name.
         With Chart2
-            sarr(0) = .ChartAreas(0).AxisX.Title.ToString
-            sarr(1) = .ChartAreas(0).AxisY.Title.ToString
+            sarr(0) = .ChartAreas(0).AxisX.Title
+            sarr(1) = .ChartAreas(0).AxisY.Title
             sarr(2) = .Series(0).Color.Name
             sarr(3) = .ChartAreas(0).AxisX.TitleFont.Style.ToString.ToLower 'fonts
             sarr(4) = .ChartAreas(0).AxisX.TitleFont.Size.ToString
             sarr(5) = .ChartAreas(0).AxisX.TitleForeColor.Name 'colors
             sarr(6) = .ChartAreas(0).AxisY.TextOrientation.ToString
             sarr(7) = "[Font: Name=" & .ChartAreas(0).AxisX.TitleFont.Name
-            sarr(8) = .ChartAreas(0).AxisX.LabelStyle.Format.ToString
-            sarr(9) = .ChartAreas(0).AxisY.LabelStyle.Format.ToString
+            sarr(8) = .ChartAreas(0).AxisX.LabelStyle.Format
+            sarr(9) = .ChartAreas(0).AxisY.LabelStyle.Format
             sarr(10) = .ChartAreas(0).AxisX.LineColor.Name
             sarr(11) = .ChartAreas(0).AxisX.LineDashStyle.ToString 'lines
             sarr(12) = .ChartAreas(0).AxisX.ArrowStyle.ToString
@@ -197,7 +197,6 @@ err5:
     Private Function GetCommandLine() As String
         Dim allArgs(My.Application.CommandLineArgs.Count - 1) As String
         Dim ndex As Integer = 0
-        Dim allArg As String = ""
         ' With no arguments the array gets two slots so "N" can be returned, meaning no file to
         ' open. With arguments the first one replaces "N".
         If My.Application.CommandLineArgs.Count = 0 Then ReDim allArgs(1)
@@ -296,19 +295,16 @@ err5:
 
     Private Function SA2S(ByRef sa As String()) As String
         'String array to string function
-        Dim s As String = String.Join(",", sa)
         'reference that correctly joins the words with a comma
-        Return s
+        Return String.Join(",", sa)
     End Function
 
     Private Function S2SA(ByRef s As String) As String()
         'String to string array function
-        Dim sa As String() = New String(40) {}
         ' Split sets the length: n commas give n + 1 entries. GetLastSettings writes up to index
         ' 36, so a stored set with fewer than 36 commas fails when the form closes.
-        sa = s.Split(","c)
         'references that correctly split with a comma
-        Return sa
+        Return s.Split(","c)
     End Function
 
     Private Sub SetRecentFileList()
@@ -395,8 +391,7 @@ rf:
     Private Sub ResetXAxis()
         'arr 1 and 2 dim are first then second
         Dim xmn, xmx As Single
-        Dim y, x As Integer
-        y = UBound(arr, 1)
+        Dim x As Integer
         x = UBound(arr, 2)
         Me.Cursor = Cursors.WaitCursor
         xmn = arr(0, 0)

@@ -111,10 +111,10 @@ Partial Public Class Form1
         current = 5
         ' Both this path and the error path return False, so the result does not show whether
         ' plotting succeeded.
-        Return 0
+        Return False
 PlotError:
         MsgBox("Error in PlotData.  May be the result of an out-of-bounds parameter.", MsgBoxStyle.Exclamation, "Plot Window Error")
-        Return 0
+        Return False
     End Function
 
     Public Function PlotHist(ByRef dat(,) As Single, ByRef title As String, ByRef xtitle As String, ByRef ytitle As String) As Boolean
@@ -147,10 +147,10 @@ PlotError:
         ' Turns sub-range statistics off for later reads after a histogram is plotted.
         UseSubStats = False
         current = 1
-        Return 0
+        Return False
 PlotError:
         MsgBox("Error in PlotData.  May be the result of an out-of-bounds parameter.", MsgBoxStyle.Exclamation, "Plot Window Error")
-        Return 0
+        Return False
     End Function
 
     Public Function PlotFFT(ByRef dat(,) As Single, ByRef title As String, ByRef xtitle As String, ByRef ytitle As String) As Boolean
@@ -194,10 +194,10 @@ PlotError:
         Chart3.BringToFront()
         UseSubStats = False
         current = 3
-        Return 0
+        Return False
 PlotError:
         MsgBox("Error in PlotFFT.  May be the result of an out-of-bounds parameter.", MsgBoxStyle.Exclamation, "Plot Window Error")
-        Return 0
+        Return False
     End Function
 
     ''' <summary>
@@ -222,7 +222,7 @@ PlotError:
     Private Sub Btn_Read_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' init False means the X and Y columns typed by the user are used instead of the defaults.
-        ReadData(0)
+        ReadData(False)
 
     End Sub
 

@@ -233,9 +233,9 @@ err5:
         z = twv.GetUpperBound(0)
         ' Rows 0 to 1023 are filled below; row 1024 stays Nothing, and column z is not copied
         ' since x stops at z - 1.
-        ReDim starr(z, 1024)
+        ReDim starr(z, tsize)
         'output the wave to show
-        For j = 0 To 1023
+        For j = 0 To tsize - 1
             For x = 0 To z - 1
                 starr(x, j) = twv(x, j).ToString
             Next

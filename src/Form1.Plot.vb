@@ -5,19 +5,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
-
-#Region " Initialization Code "
-
-    'Declarations ---------------------
-
-
-#End Region
-
-
     'start up routine - initialize parameters listed
     Private Sub SetUpCursor()
 

@@ -5,7 +5,6 @@ Imports System.Math
 Imports System.IO.Ports
 Imports System.Media
 Imports Microsoft.DirectX.DirectSound
-Imports PulseView.STRFile_Form1
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
@@ -450,7 +449,7 @@ NothingHere:
 NothingHere:
     End Sub
 
-    'Honed substat function for the histogram tool
+    'Honed substat function for the FFT chart
 
     Private Sub SubStats3()
 

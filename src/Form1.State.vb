@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Dim cursoron As Boolean = False
     Dim addcomment As Boolean = True
     Dim IsNeg As Boolean = False

@@ -103,16 +103,16 @@ err5:
         ' so no slot may hold one: colours are stored by name, and the font as the
         ' "[Font: Name=" prefix that LoadSettings drops, then the family name.
         With Chart2
-            sarr(0) = .ChartAreas(0).AxisX.Title.ToString
-            sarr(1) = .ChartAreas(0).AxisY.Title.ToString
+            sarr(0) = .ChartAreas(0).AxisX.Title
+            sarr(1) = .ChartAreas(0).AxisY.Title
             sarr(2) = .Series(0).Color.Name
             sarr(3) = .ChartAreas(0).AxisX.TitleFont.Style.ToString.ToLower 'fonts
             sarr(4) = .ChartAreas(0).AxisX.TitleFont.Size.ToString
             sarr(5) = .ChartAreas(0).AxisX.TitleForeColor.Name 'colors
             sarr(6) = .ChartAreas(0).AxisY.TextOrientation.ToString
             sarr(7) = "[Font: Name=" & .ChartAreas(0).AxisX.TitleFont.Name
-            sarr(8) = .ChartAreas(0).AxisX.LabelStyle.Format.ToString
-            sarr(9) = .ChartAreas(0).AxisY.LabelStyle.Format.ToString
+            sarr(8) = .ChartAreas(0).AxisX.LabelStyle.Format
+            sarr(9) = .ChartAreas(0).AxisY.LabelStyle.Format
             sarr(10) = .ChartAreas(0).AxisX.LineColor.Name
             sarr(11) = .ChartAreas(0).AxisX.LineDashStyle.ToString 'lines
             sarr(12) = .ChartAreas(0).AxisX.ArrowStyle.ToString
@@ -197,7 +197,6 @@ err5:
     Private Function GetCommandLine() As String
         Dim allArgs(My.Application.CommandLineArgs.Count - 1) As String
         Dim ndex As Integer = 0
-        Dim allArg As String = ""
         ' With no arguments the array gets two slots so "N" can be returned, meaning no file to
         ' open. With arguments the first one replaces "N".
         If My.Application.CommandLineArgs.Count = 0 Then ReDim allArgs(1)
@@ -234,9 +233,9 @@ err5:
         z = twv.GetUpperBound(0)
         ' Rows 0 to 1023 are filled below; row 1024 stays Nothing, and column z is not copied
         ' since x stops at z - 1.
-        ReDim starr(z, 1024)
+        ReDim starr(z, tsize)
         'output the wave to show
-        For j = 0 To 1023
+        For j = 0 To tsize - 1
             For x = 0 To z - 1
                 starr(x, j) = twv(x, j).ToString
             Next
@@ -296,19 +295,16 @@ err5:
 
     Private Function SA2S(ByRef sa As String()) As String
         'String array to string function
-        Dim s As String = String.Join(",", sa)
         'reference that correctly joins the words with a comma
-        Return s
+        Return String.Join(",", sa)
     End Function
 
     Private Function S2SA(ByRef s As String) As String()
         'String to string array function
-        Dim sa As String() = New String(40) {}
         ' Split sets the length: n commas give n + 1 entries. GetLastSettings writes up to index
         ' 36, so a stored set with fewer than 36 commas fails when the form closes.
-        sa = s.Split(","c)
         'references that correctly split with a comma
-        Return sa
+        Return s.Split(","c)
     End Function
 
     Private Sub SetRecentFileList()
@@ -350,8 +346,8 @@ err5:
         'pass the file and current position(<=9) of the file
         On Error GoTo rf
         Dim i As Integer
-        Dim ndex As Boolean
-        ndex = False
+        Dim found As Boolean
+        found = False
         ' Only a pos of 10 or more gets past here; smaller values return without touching the
         ' list.
         If pos < 10 Then Exit Function
@@ -360,12 +356,12 @@ err5:
             If file = Mnu_Recent.DropDownItems(i).Text Then
                 ' The found index is written back to the caller through ByRef.
                 pos = CShort(i)
-                ndex = True
+                found = True
                 Exit For
             End If
         Next
         'write to the top of the list
-        If ndex = False Then
+        If found = False Then
             ' A new file pushes every entry down one slot, and the text in slot 9 is lost.
             For i = 9 To 1 Step -1
                 'read from the previous position
@@ -374,7 +370,7 @@ err5:
             Mnu_Recent.DropDownItems(0).Text = file
         End If
         'write to the top of the list if
-        If ndex = True Then
+        If found = True Then
             ' Moves the entries above pos down one and puts file on top, e.g. A,B,C with C at pos
             ' 2 becomes C,A,B; entries after pos stay where they are.
             For i = pos - 1 To 0 Step -1
@@ -395,8 +391,7 @@ rf:
     Private Sub ResetXAxis()
         'arr 1 and 2 dim are first then second
         Dim xmn, xmx As Single
-        Dim y, x As Integer
-        y = UBound(arr, 1)
+        Dim x As Integer
         x = UBound(arr, 2)
         Me.Cursor = Cursors.WaitCursor
         xmn = arr(0, 0)

@@ -154,8 +154,8 @@ Partial Public Class Form1
     ''' Matching ignores case. Any other text returns the zero value of ChartDashStyle, since the
     ''' function ends without a Return.
     ''' </summary>
-    Public Shared Function GetLineStyle(ByVal clr As String) As ChartDashStyle
-        Select Case clr.ToLower
+    Public Shared Function GetLineStyle(ByVal style As String) As ChartDashStyle
+        Select Case style.ToLower
             Case "dash"
                 Return ChartDashStyle.Dash
             Case "dash dot"

@@ -169,7 +169,7 @@ aftererror:
 
     Private Sub Btn_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Save.Click
 
-        Dim gh As String = ""
+        Dim header As String = ""
         Dim lines As Integer = 0
         Dim delm As String = Txt_SaveDelm.Text
 
@@ -181,30 +181,30 @@ aftererror:
             ' When the scroll bar is enabled, the header comes from the series file on display
             ' rather than the typed name.
             If Not VBar_Scroll.Enabled Then
-                gh = PlotIO.File.GetHeader(Txt_OpenFile.Text, lines)
+                header = PlotIO.File.GetHeader(Txt_OpenFile.Text, lines)
             End If
             If VBar_Scroll.Enabled Then
-                gh = PlotIO.File.GetHeader(mfile(vcount), lines)
+                header = PlotIO.File.GetHeader(mfile(vcount), lines)
             End If
         End If
 
         ' The header is the passed header, a new line, then the user text. The stats row follows
         ' on its own line.
-        gh = gh & vbNewLine & Txt_NewHeader.Text
+        header = header & vbNewLine & Txt_NewHeader.Text
 
         If Chk_IncludeStats.Checked Then
             ' With delm "," the stats row reads max,min,mean,fwhm,np in that order.
-            gh = gh & vbNewLine & Txt_Max.Text & delm & Txt_Min.Text & delm & Txt_Mean.Text & delm & _
+            header = header & vbNewLine & Txt_Max.Text & delm & Txt_Min.Text & delm & Txt_Mean.Text & delm & _
                 Txt_FWHM.Text & delm & Txt_NP.Text
         End If
 
         ' Chart to array mapping is 2 = arr, 1 = arrH, 3 = arrF, 4 = arr4, 5 = arr5.
         If Chk_SaveInterp.Checked = False Then
-            If current = 2 Then PlotIO.File.SaveWFM(arr, "", delm, 0, gh)
-            If current = 1 Then PlotIO.File.SaveWFM(arrH, "", delm, 0, gh)
-            If current = 3 Then PlotIO.File.SaveWFM(arrF, "", delm, 0, gh)
-            If current = 4 Then PlotIO.File.SaveWFM(arr4, "", delm, 0, gh)
-            If current = 5 Then PlotIO.File.SaveWFM(arr5, "", delm, 0, gh)
+            If current = 2 Then PlotIO.File.SaveWFM(arr, "", delm, 0, header)
+            If current = 1 Then PlotIO.File.SaveWFM(arrH, "", delm, 0, header)
+            If current = 3 Then PlotIO.File.SaveWFM(arrF, "", delm, 0, header)
+            If current = 4 Then PlotIO.File.SaveWFM(arr4, "", delm, 0, header)
+            If current = 5 Then PlotIO.File.SaveWFM(arr5, "", delm, 0, header)
         End If
 
         If Chk_SaveInterp.Checked = True Then
@@ -214,7 +214,7 @@ aftererror:
                 If CheckForInterp(iarr) = False Then
                     GoTo Err1
                 Else
-                    PlotIO.File.SaveWFM(iarr, "", delm, 0, gh)
+                    PlotIO.File.SaveWFM(iarr, "", delm, 0, header)
                     Exit Sub
                 End If
                 Exit Sub
@@ -227,7 +227,7 @@ aftererror:
                 If CheckForInterp(iarrF) = False Then
                     GoTo Err1
                 Else
-                    PlotIO.File.SaveWFM(iarrF, "", delm, 0, gh)
+                    PlotIO.File.SaveWFM(iarrF, "", delm, 0, header)
                     Exit Sub
                 End If
                 Exit Sub
@@ -236,7 +236,7 @@ aftererror:
                 If CheckForInterp(iarr4) = False Then
                     GoTo Err1
                 Else
-                    PlotIO.File.SaveWFM(iarr4, "", delm, 0, gh)
+                    PlotIO.File.SaveWFM(iarr4, "", delm, 0, header)
                     Exit Sub
                 End If
                 Exit Sub
@@ -245,7 +245,7 @@ aftererror:
                 If CheckForInterp(iarr5) = False Then
                     GoTo Err1
                 Else
-                    PlotIO.File.SaveWFM(iarr5, "", delm, 0, gh)
+                    PlotIO.File.SaveWFM(iarr5, "", delm, 0, header)
                     Exit Sub
                 End If
                 Exit Sub
@@ -292,8 +292,8 @@ Err1:
 
     Private Sub Mnu_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mnu_About.Click
 
-        Dim Form_Note As New frmAbout()
-        Form_Note.ShowDialog()
+        Dim aboutForm As New frmAbout()
+        aboutForm.ShowDialog()
         Exit Sub
 
 
@@ -636,7 +636,7 @@ aftererror:
         Dim ScriptControl As New MSScriptControl.ScriptControl
         Dim astring As String
         Dim tmp As String
-        Dim prices As Double
+        Dim answer As Double
         Dim Pi As Double = Math.PI
 
         tmp = Txt_Equation.Text
@@ -657,8 +657,8 @@ aftererror:
             MsgBox("New equation is: " & astring)
         End If
         Try
-            prices = Convert.ToDouble(ScriptControl.Eval(astring))
-            MsgBox("Answer is: " & prices.ToString)
+            answer = Convert.ToDouble(ScriptControl.Eval(astring))
+            MsgBox("Answer is: " & answer.ToString)
         Catch ex As Exception
             MessageBox.Show("This was not a valid math formula for PulseView.")
             GoTo aftererror

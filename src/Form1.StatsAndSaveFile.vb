@@ -56,7 +56,7 @@ Partial Public Class Form1
         ' The fields that have not been set then keep their starting value of zero.
         On Error Resume Next
         Dim lind, uind, np As Integer
-        Dim min, max, mean, fwsm, stdev As Single
+        Dim min, max, mean, fwhm, stdev As Single
         lind = 0 : max = 0
         uind = 0 : min = 0
         Dim qStats As String
@@ -70,7 +70,7 @@ Partial Public Class Form1
             If mn <= 0 Then IsNeg = True
             mean = MeanOf(arr, np)
             stdev = StDevOf(arr)
-            fwsm = FWHMOf(arr)
+            fwhm = FWHMOf(arr)
         End If
 
         If current = 1 Then 'hist
@@ -80,7 +80,7 @@ Partial Public Class Form1
             If mn <= 0 Then IsNegH = True
             mean = MeanOf(arrH, np)
             stdev = StDevOf(arrH)
-            fwsm = FWHMOf(arrH)
+            fwhm = FWHMOf(arrH)
         End If
 
         If current = 3 Then 'fft
@@ -90,7 +90,7 @@ Partial Public Class Form1
             If mn <= 0 Then IsNegF = True
             mean = MeanOf(arrF, np)
             stdev = StDevOf(arrF)
-            fwsm = FWHMOf(arrF)
+            fwhm = FWHMOf(arrF)
         End If
 
         If current = 4 Then
@@ -100,7 +100,7 @@ Partial Public Class Form1
             If mn <= 0 Then IsNegF = True
             mean = MeanOf(arr4, np)
             stdev = StDevOf(arr4)
-            fwsm = FWHMOf(arr4)
+            fwhm = FWHMOf(arr4)
         End If
 
         If current = 5 Then
@@ -110,7 +110,7 @@ Partial Public Class Form1
             If mn <= 0 Then IsNegF = True
             mean = MeanOf(arr5, np)
             stdev = StDevOf(arr5)
-            fwsm = FWHMOf(arr5)
+            fwhm = FWHMOf(arr5)
         End If
         ' Each statistic is shown twice: on its own label and in one line on the status strip.
         Txt_NP.Text = "NP: " & CStr(Me.NumbForm(np))
@@ -123,18 +123,18 @@ Partial Public Class Form1
         qStats = qStats & "   Mean: " & CStr(NumbForm(mean))
         Txt_StDev.Text = " St Dev: " & CStr(NumbForm(stdev))
         qStats = qStats & "   St Dev: " & CStr(NumbForm(stdev))
-        Txt_FWHM.Text = " FWHM: " & CStr(NumbForm(fwsm))
-        qStats = qStats & "   FWHM: " & CStr(NumbForm(fwsm))
+        Txt_FWHM.Text = " FWHM: " & CStr(NumbForm(fwhm))
+        qStats = qStats & "   FWHM: " & CStr(NumbForm(fwhm))
         QStatsLabel.Text = qStats
         ' Only the label shows NA. The status-strip line keeps the numeric 0.
-        If fwsm = 0 Then
+        If fwhm = 0 Then
             Txt_FWHM.Text = " FWHM: NA"
         End If
         ' Semicolon-separated fields in this fixed order: current; np; max Y; its X; min Y; its X;
         ' mean; stdev; FWHM. The open-file log line appends this text, so keep the order stable.
         logstats = CStr(current) & " ; " & CStr(np) & " ; " & _
         CStr(mx) & " ; " & CStr(max) & " ; " & CStr(mn) & " ; " & CStr(min) & " ; " & CStr(mean) & " ; " & _
-        CStr(stdev) & " ; " & CStr(fwsm)
+        CStr(stdev) & " ; " & CStr(fwhm)
     End Sub
     ''' <summary>
     ''' Rounds a value for display and returns it as a Single, so only the rounding survives and not
@@ -176,7 +176,7 @@ Partial Public Class Form1
         Dim temparr(1, 1) As Single
         Me.Cursor = Cursors.WaitCursor
         'Write lower limit for data
-        Dim topbound, bottombound, lind, uind, np As Integer
+        Dim topbound, lastIndex, lind, uind, np As Integer
         Dim min, max As Single
         If current = 2 Then
             np = UBound(arr, 1)
@@ -185,18 +185,18 @@ Partial Public Class Form1
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
             min = CType(Txt_LowX.Text, Single)
             max = CType(Txt_UpX.Text, Single)
-            ' Assumes row 0 rises with the index. Otherwise lind and bottombound are simply the
+            ' Assumes row 0 rises with the index. Otherwise lind and lastIndex are simply the
             ' last indices below each limit.
-            bottombound = -1
-            ' Example: X = 0,1,2,3,4,5 with limits 1.5 and 3.5 gives lind 2 and bottombound 3, so
+            lastIndex = -1
+            ' Example: X = 0,1,2,3,4,5 with limits 1.5 and 3.5 gives lind 2 and lastIndex 3, so
             ' X 2 and 3 are saved. The last point is never tested, and if LowX is below every X,
             ' lind stays 0.
             For i = 0 To uind - 1
                 If arr(0, i) < min Then lind = i + 1
-                If arr(0, i) < max Then bottombound = i
+                If arr(0, i) < max Then lastIndex = i
             Next i
-            ReDim temparr(2, bottombound - lind + 1)
-            For i = lind To bottombound
+            ReDim temparr(2, lastIndex - lind + 1)
+            For i = lind To lastIndex
                 temparr(0, i - lind) = arr(0, i)
                 temparr(1, i - lind) = arr(1, i)
             Next i
@@ -210,13 +210,13 @@ Partial Public Class Form1
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
             min = CType(Txt_LowX.Text, Single)
             max = CType(Txt_UpX.Text, Single)
-            bottombound = -1
+            lastIndex = -1
             For i = 0 To uind - 1
                 If arr4(0, i) < min Then lind = i + 1
-                If arr4(0, i) < max Then bottombound = i
+                If arr4(0, i) < max Then lastIndex = i
             Next i
-            ReDim temparr(2, bottombound - lind + 1)
-            For i = lind To bottombound
+            ReDim temparr(2, lastIndex - lind + 1)
+            For i = lind To lastIndex
                 temparr(0, i - lind) = arr4(0, i)
                 temparr(1, i - lind) = arr4(1, i)
             Next i
@@ -230,13 +230,13 @@ Partial Public Class Form1
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
             min = CType(Txt_LowX.Text, Single)
             max = CType(Txt_UpX.Text, Single)
-            bottombound = -1
+            lastIndex = -1
             For i = 0 To uind - 1
                 If arr5(0, i) < min Then lind = i + 1
-                If arr5(0, i) < max Then bottombound = i
+                If arr5(0, i) < max Then lastIndex = i
             Next i
-            ReDim temparr(2, bottombound - lind + 1)
-            For i = lind To bottombound
+            ReDim temparr(2, lastIndex - lind + 1)
+            For i = lind To lastIndex
                 temparr(0, i - lind) = arr5(0, i)
                 temparr(1, i - lind) = arr5(1, i)
             Next i
@@ -250,13 +250,13 @@ Partial Public Class Form1
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
             min = CType(Txt_LowX.Text, Single)
             max = CType(Txt_UpX.Text, Single)
-            bottombound = -1
+            lastIndex = -1
             For i = 0 To uind - 1
                 If arrH(0, i) < min Then lind = i + 1
-                If arrH(0, i) < max Then bottombound = i
+                If arrH(0, i) < max Then lastIndex = i
             Next i
-            ReDim temparr(2, bottombound - lind + 1)
-            For i = lind To bottombound
+            ReDim temparr(2, lastIndex - lind + 1)
+            For i = lind To lastIndex
                 temparr(0, i - lind) = arrH(0, i)
                 temparr(1, i - lind) = arrH(1, i)
             Next i
@@ -270,13 +270,13 @@ Partial Public Class Form1
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
             min = CType(Txt_LowX.Text, Single)
             max = CType(Txt_UpX.Text, Single)
-            bottombound = -1
+            lastIndex = -1
             For i = 0 To uind - 1
                 If arrF(0, i) < min Then lind = i + 1
-                If arrF(0, i) < max Then bottombound = i
+                If arrF(0, i) < max Then lastIndex = i
             Next i
-            ReDim temparr(2, bottombound - lind + 1)
-            For i = lind To bottombound
+            ReDim temparr(2, lastIndex - lind + 1)
+            For i = lind To lastIndex
                 temparr(0, i - lind) = arrF(0, i)
                 temparr(1, i - lind) = arrF(1, i)
             Next i
@@ -341,12 +341,12 @@ Error1:
 
     Private Sub Btn_OpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_OpenFile.Click
         Dim file2Read As String = ""
-        Dim FileInfo As String = ""
+        Dim openedFile As String = ""
         Dim delim As String = Txt_Delm.Text
         Dim direct As String = ""
         Dim LogInfo As String
         Dim Lin As Integer = 0
-        Dim EndOfData As Boolean = False
+        Dim loadFailed As Boolean = False
         LogInfo = ""
 
         TS_APanel.Text = "Opening file for main graph."
@@ -354,31 +354,31 @@ Error1:
         ' SHowHeader returns False.
         If Chk_SHowHeader.Checked = True Then
 
-            Dim openFile As OpenFileDialog = New OpenFileDialog()
-            openFile.Filter = "All Files (*.*)|*.*|Comma Separated File (.csv)|*.csv|Text File (.txt)|*.txt"
-            openFile.Title = "Load the Waveform"
+            Dim openDialog As OpenFileDialog = New OpenFileDialog()
+            openDialog.Filter = "All Files (*.*)|*.*|Comma Separated File (.csv)|*.csv|Text File (.txt)|*.txt"
+            openDialog.Title = "Load the Waveform"
             ' Cancel ends at NextStep, which only restores the cursor, so the open file and graph
             ' stay unchanged.
-            If openFile.ShowDialog() = DialogResult.Cancel Then
-                openFile.RestoreDirectory = True
+            If openDialog.ShowDialog() = DialogResult.Cancel Then
+                openDialog.RestoreDirectory = True
                 GoTo NextStep
             End If
-            If openFile.CheckFileExists = False Then GoTo NoFile
-            file2Read = openFile.FileName
+            If openDialog.CheckFileExists = False Then GoTo NoFile
+            file2Read = openDialog.FileName
             If SHowHeader(file2Read) = False Then
                 GoTo NextStep
             End If
         End If
         If Chk_SHowHeader.Checked = False Then
-            Dim openFile As OpenFileDialog = New OpenFileDialog()
-            openFile.Filter = "All Files (*.*)|*.*|Comma Separated File (.csv)|*.csv|Text File (.txt)|*.txt"
-            openFile.Title = "Load the Waveform"
-            If openFile.ShowDialog() = DialogResult.Cancel Then
-                openFile.RestoreDirectory = True
+            Dim openDialog As OpenFileDialog = New OpenFileDialog()
+            openDialog.Filter = "All Files (*.*)|*.*|Comma Separated File (.csv)|*.csv|Text File (.txt)|*.txt"
+            openDialog.Title = "Load the Waveform"
+            If openDialog.ShowDialog() = DialogResult.Cancel Then
+                openDialog.RestoreDirectory = True
                 GoTo NextStep
             End If
-            If openFile.CheckFileExists = False Then GoTo NoFile
-            file2Read = openFile.FileName
+            If openDialog.CheckFileExists = False Then GoTo NoFile
+            file2Read = openDialog.FileName
         End If
         If IsNumeric(Txt_Lines2Data.Text) = False Then GoTo NoRec
         Lin = CType(Txt_Lines2Data.Text, Integer)
@@ -392,13 +392,13 @@ Error1:
         LastDir = GiveMe.PathName(file2Read)
         LastFile = TakeOff.PathName(file2Read)
         LastFile = TakeOff.FileExten(LastFile)
-        ' Lin is the Lines To Data value. EndOfData is returned by reference, and when it is True
+        ' Lin is the Lines To Data value. loadFailed is returned by reference, and when it is True
         ' nothing is shown, plotted or logged.
-        starr = PlotIO.File.LoadArray(file2Read, delim, 0, Lin, EndOfData)
+        starr = PlotIO.File.LoadArray(file2Read, delim, 0, Lin, loadFailed)
 
-        FileInfo = file2Read
+        openedFile = file2Read
         direct = IO.File.GetLastAccessTime(file2Read).ToShortDateString + " " + IO.File.GetLastAccessTime(file2Read).TimeOfDay.ToString
-        If EndOfData = True Then GoTo NextStep
+        If loadFailed = True Then GoTo NextStep
         Txt_OpenFile.Text = file2Read
         file2Read = TakeOff.PathName(file2Read)
         Me.Text = "PV: " & file2Read
@@ -418,7 +418,7 @@ Error1:
         TB_Hist.Enabled = False
         ' The recent-file list stores the full path, while the title bar and log use only the
         ' name.
-        Add2Recent(FileInfo, 10)
+        Add2Recent(openedFile, 10)
         Chk_ResetScale.Enabled = False
         VBar_Scroll.Enabled = False
         Cursor.Current = Cursors.Default

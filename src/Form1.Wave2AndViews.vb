@@ -21,7 +21,7 @@ Partial Public Class Form1
 		Dim delm As String = Me.Txt_Delm.Text
 		Dim lines As String = Me.Txt_Lines2Data.Text
 		Dim linesI As Integer = 0
-		Dim blank As Boolean = False
+		Dim loadFailed As Boolean = False
 		TS_APanel.Text = "Opening file for Wave 2 Chart."
 		Dim oldFile As String
 		oldFile = fn
@@ -56,13 +56,13 @@ Partial Public Class Form1
 		If delm.ToLower = "tab" Then delm = ControlChars.Tab
 		If delm.ToLower = "space" Or delm.ToLower = "spc" Then delm = " "
 
-		Me.starr4 = PlotIO.File.LoadArray(fn, delm, 0, linesI, blank)
+		Me.starr4 = PlotIO.File.LoadArray(fn, delm, 0, linesI, loadFailed)
 
 		oldFile = fn
 
-		' When LoadArray reports blank, the handler stops before parsing, so arr4, Chart4 and
+		' When LoadArray reports loadFailed, the handler stops before parsing, so arr4, Chart4 and
 		' Txt_Wave2 keep the previous wave.
-		If blank = True Then
+		If loadFailed = True Then
 			Cursor.Current = Cursors.Default
 			Exit Sub
 		Else

@@ -60,10 +60,9 @@ Partial Public Class Form1
 
 
     Private Sub Btn_CurrentHeader_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_CurrentHeader.Click 'Displays Header for current File
-        Dim rt As Boolean
         Dim fname As String
         fname = Txt_OpenFile.Text
-        rt = SHowHeader(fname)
+        SHowHeader(fname)
     End Sub
 
     Private Sub Btn_M1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_M1.MouseHover 'Displays equation text in status bar
@@ -363,7 +362,6 @@ Partial Public Class Form1
 #Region "Annotate"
     Private Sub AnnotationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnnotationToolStripMenuItem.Click
         Frm_Annotate.Show()
-        Dim txtan As New TextAnnotation
 
     End Sub
     ''' <summary>

@@ -70,8 +70,7 @@ Partial Public Class Form1
         Exit Sub
 
 logerror:
-        Dim er As String = "Log Scale cannot be used when values are zero or negative."
-        MsgBox(er, vbInformation, "User Error")
+        MsgBox("Log Scale cannot be used when values are zero or negative.", vbInformation, "User Error")
 aftererror:
 
     End Sub
@@ -87,7 +86,6 @@ aftererror:
 
 
         Dim dirname As String = FileNames.GiveMe.PathName(Txt_OpenFile.Text)
-        Dim filename As String = Txt_OpenFile.Text
         Dim max As Integer = 1
         Dim count As Integer = 0
 
@@ -269,7 +267,6 @@ Err1:
     Private Function CheckForInterp(ByRef iarr(,) As Single) As Boolean
 
         Dim ret As Boolean = False
-        Dim ub1 As Integer = UBound(iarr, 1)
         Dim ub2 As Integer = UBound(iarr, 2)
 
         If ub2 > 10 Then ret = True
@@ -346,8 +343,7 @@ Err1:
         'Plus, this sub is big enough to include a local error routine, sheesh!
 
 Err1:
-        Dim gr As String = "An error occurred when trying to copy image."
-        MsgBox(gr, MsgBoxStyle.Exclamation + vbOKOnly, "PulseView Error")
+        MsgBox("An error occurred when trying to copy image.", MsgBoxStyle.Exclamation + vbOKOnly, "PulseView Error")
 
         Exit Sub
 
@@ -602,10 +598,9 @@ nohelp:
                 ' base.
                 arr5(0, x) = arr(0, x)
             Catch ex As Exception
-                Dim ernote As String = "The equation " & bstring & " could not be evaluated."
                 ' The first failing point stops the loop. arr5 keeps the points already computed,
                 ' and chart 5 is not redrawn.
-                MsgBox(ernote, MsgBoxStyle.Exclamation, "PulseView Error.")
+                MsgBox("The equation " & bstring & " could not be evaluated.", MsgBoxStyle.Exclamation, "PulseView Error.")
                 GoTo aftererror
             End Try
         Next x
@@ -622,8 +617,7 @@ aftererror:
 
     Private Function ASin(ByVal X As Double) As Double
 
-        Dim num As Double = Math.Asin(X)
-        Return num
+        Return Math.Asin(X)
 
     End Function
 
@@ -635,14 +629,12 @@ aftererror:
 
         Dim ScriptControl As New MSScriptControl.ScriptControl
         Dim astring As String
-        Dim tmp As String
         Dim answer As Double
         Dim Pi As Double = Math.PI
 
-        tmp = Txt_Equation.Text
+        astring = Txt_Equation.Text
 
         ScriptControl.Language = "VBSCRIPT"
-        astring = tmp
 
         MsgBox("The Equation is: " & astring)
         If astring.Contains("pi") Then astring = astring.Replace("pi", Pi.ToString)

@@ -169,30 +169,29 @@ trouble:
         ' A non-numeric or out-of-range index, or a current value outside 1 to 5, leaves valx and
         ' valy at 0 rather than raising an error.
         On Error Resume Next
-        Dim indx As Integer = CInt(pointIndex)
         Dim valy, valx As Double
         valy = 0
         valx = 0
         If current = 2 Then
             ' The point index is used directly as the column, so point 0 reads column 0.
-            valx = arr(0, CInt(pointIndex) - 0)
-            valy = arr(1, CInt(pointIndex) - 0)
+            valx = arr(0, CInt(pointIndex))
+            valy = arr(1, CInt(pointIndex))
         End If
         If current = 1 Then
-            valx = arrH(0, CInt(pointIndex) - 0)
-            valy = arrH(1, CInt(pointIndex) - 0)
+            valx = arrH(0, CInt(pointIndex))
+            valy = arrH(1, CInt(pointIndex))
         End If
         If current = 3 Then
-            valx = arrF(0, CInt(pointIndex) - 0)
-            valy = arrF(1, CInt(pointIndex) - 0)
+            valx = arrF(0, CInt(pointIndex))
+            valy = arrF(1, CInt(pointIndex))
         End If
         If current = 4 Then
-            valx = arr4(0, CInt(pointIndex) - 0)
-            valy = arr4(1, CInt(pointIndex) - 0)
+            valx = arr4(0, CInt(pointIndex))
+            valy = arr4(1, CInt(pointIndex))
         End If
         If current = 5 Then
-            valx = arr5(0, CInt(pointIndex) - 0)
-            valy = arr5(1, CInt(pointIndex) - 0)
+            valx = arr5(0, CInt(pointIndex))
+            valy = arr5(1, CInt(pointIndex))
         End If
 
         ' The result has the form "(x, y) " with a trailing space, both values passed through

@@ -63,10 +63,8 @@ Partial Public Class Form1
         If current = 2 Then
             ' np is the upper index of the point dimension, so for points 0..N it holds N.
             np = UBound(arr, 2)
-            ' uind receives the index of the peak, and max ends as the X value at that index. The
-            ' index goes through a Single on the way, which keeps it exact up to 16,777,216.
-            mx = MaxOf(arr, uind) : max = CType(uind, Single) : max = arr(0, CType(max, Integer))
-            mn = MinOf(arr, lind) : min = CType(lind, Single) : min = arr(0, CType(min, Integer))
+            mx = MaxOf(arr, uind) : max = arr(0, uind)
+            mn = MinOf(arr, lind) : min = arr(0, lind)
             If mn <= 0 Then IsNeg = True
             mean = MeanOf(arr, np)
             stdev = StDevOf(arr)
@@ -75,8 +73,8 @@ Partial Public Class Form1
 
         If current = 1 Then 'hist
             np = UBound(arrH, 2)
-            mx = MaxOf(arrH, uind) : max = CType(uind, Single) : max = arrH(0, CType(max, Integer))
-            mn = MinOf(arrH, lind) : min = CType(lind, Single) : min = arrH(0, CType(min, Integer))
+            mx = MaxOf(arrH, uind) : max = arrH(0, uind)
+            mn = MinOf(arrH, lind) : min = arrH(0, lind)
             If mn <= 0 Then IsNegH = True
             mean = MeanOf(arrH, np)
             stdev = StDevOf(arrH)
@@ -85,8 +83,8 @@ Partial Public Class Form1
 
         If current = 3 Then 'fft
             np = UBound(arrF, 2)
-            mx = MaxOf(arrF, uind) : max = CType(uind, Single) : max = arrF(0, CType(max, Integer))
-            mn = MinOf(arrF, lind) : min = CType(lind, Single) : min = arrF(0, CType(min, Integer))
+            mx = MaxOf(arrF, uind) : max = arrF(0, uind)
+            mn = MinOf(arrF, lind) : min = arrF(0, lind)
             If mn <= 0 Then IsNegF = True
             mean = MeanOf(arrF, np)
             stdev = StDevOf(arrF)
@@ -95,8 +93,8 @@ Partial Public Class Form1
 
         If current = 4 Then
             np = UBound(arr4, 2)
-            mx = MaxOf(arr4, uind) : max = CType(uind, Single) : max = arr4(0, CType(max, Integer))
-            mn = MinOf(arr4, lind) : min = CType(lind, Single) : min = arr4(0, CType(min, Integer))
+            mx = MaxOf(arr4, uind) : max = arr4(0, uind)
+            mn = MinOf(arr4, lind) : min = arr4(0, lind)
             If mn <= 0 Then IsNegF = True
             mean = MeanOf(arr4, np)
             stdev = StDevOf(arr4)
@@ -105,8 +103,8 @@ Partial Public Class Form1
 
         If current = 5 Then
             np = UBound(arr5, 2)
-            mx = MaxOf(arr5, uind) : max = CType(uind, Single) : max = arr5(0, CType(max, Integer))
-            mn = MinOf(arr5, lind) : min = CType(lind, Single) : min = arr5(0, CType(min, Integer))
+            mx = MaxOf(arr5, uind) : max = arr5(0, uind)
+            mn = MinOf(arr5, lind) : min = arr5(0, lind)
             If mn <= 0 Then IsNegF = True
             mean = MeanOf(arr5, np)
             stdev = StDevOf(arr5)
@@ -176,10 +174,9 @@ Partial Public Class Form1
         Dim temparr(1, 1) As Single
         Me.Cursor = Cursors.WaitCursor
         'Write lower limit for data
-        Dim topbound, lastIndex, lind, uind, np As Integer
+        Dim lastIndex, lind, uind As Integer
         Dim min, max As Single
         If current = 2 Then
-            np = UBound(arr, 1)
             uind = UBound(arr, 2)
             lind = 0
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
@@ -204,7 +201,6 @@ Partial Public Class Form1
             PlotIO.File.SaveWFM(temparr, , , , "Test")
         End If
         If current = 4 Then
-            np = UBound(arr4, 1)
             uind = UBound(arr4, 2)
             lind = 0
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
@@ -224,7 +220,6 @@ Partial Public Class Form1
             PlotIO.File.SaveWFM(temparr, , , , "Test")
         End If
         If current = 5 Then
-            np = UBound(arr5, 1)
             uind = UBound(arr5, 2)
             lind = 0
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
@@ -244,7 +239,6 @@ Partial Public Class Form1
             PlotIO.File.SaveWFM(temparr, , , , "Test")
         End If
         If current = 1 Then
-            np = UBound(arrH, 1)
             uind = UBound(arrH, 2)
             lind = 0
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
@@ -264,7 +258,6 @@ Partial Public Class Form1
             PlotIO.File.SaveWFM(temparr, , , , "Hist")
         End If
         If current = 3 Then
-            np = UBound(arrF, 1)
             uind = UBound(arrF, 2)
             lind = 0
             If IsNumeric(Txt_LowX.Text) = False Or IsNumeric(Txt_UpX.Text) = False Then GoTo error1
@@ -294,12 +287,12 @@ Error1:
     ''' menu, Panel3 and the status strips.
     ''' </summary>
     Private Sub Form1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
-        Chart2.Height = Me.Height - MainMenu.Height - 1 * (QStatsLabel.Height + StatsStrip1.Height) - Panel3.Height - 40
+        Chart2.Height = Me.Height - MainMenu.Height - (QStatsLabel.Height + StatsStrip1.Height) - Panel3.Height - 40
         Chart2.Width = Me.Width - TabControl1.Width
-        Chart1.Height = Me.Height - MainMenu.Height - 1 * (StatusBar1.Height + StatsStrip1.Height) - Panel3.Height - 40
-        Chart3.Height = Me.Height - MainMenu.Height - 1 * (StatusBar1.Height + StatsStrip1.Height) - Panel3.Height - 40
-        Chart4.Height = Me.Height - MainMenu.Height - 1 * (StatusBar1.Height + StatsStrip1.Height) - Panel3.Height - 40
-        Chart5.Height = Me.Height - MainMenu.Height - 1 * (StatusBar1.Height + StatsStrip1.Height) - Panel3.Height - 40
+        Chart1.Height = Me.Height - MainMenu.Height - (StatusBar1.Height + StatsStrip1.Height) - Panel3.Height - 40
+        Chart3.Height = Me.Height - MainMenu.Height - (StatusBar1.Height + StatsStrip1.Height) - Panel3.Height - 40
+        Chart4.Height = Me.Height - MainMenu.Height - (StatusBar1.Height + StatsStrip1.Height) - Panel3.Height - 40
+        Chart5.Height = Me.Height - MainMenu.Height - (StatusBar1.Height + StatsStrip1.Height) - Panel3.Height - 40
         Chart1.Width = Me.Width - TabControl1.Width
         Chart3.Width = Me.Width - TabControl1.Width
         Chart4.Width = Me.Width - TabControl1.Width

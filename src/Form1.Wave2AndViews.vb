@@ -19,12 +19,9 @@ Partial Public Class Form1
 	Private Sub Btn_LoadWave2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_LoadWave2.Click
 		Dim fn As String = "" ' File name
 		Dim delm As String = Me.Txt_Delm.Text
-		Dim lines As String = Me.Txt_Lines2Data.Text
 		Dim linesI As Integer = 0
 		Dim loadFailed As Boolean = False
 		TS_APanel.Text = "Opening file for Wave 2 Chart."
-		Dim oldFile As String
-		oldFile = fn
 
 		Dim dataFile As New System.Windows.Forms.OpenFileDialog
 		dataFile.Filter = "All Files (*.*)|*.*|Comma Separated File (.csv)|*.csv|Text File (.txt)|*.txt"
@@ -58,8 +55,6 @@ Partial Public Class Form1
 
 		Me.starr4 = PlotIO.File.LoadArray(fn, delm, 0, linesI, loadFailed)
 
-		oldFile = fn
-
 		' When LoadArray reports loadFailed, the handler stops before parsing, so arr4, Chart4 and
 		' Txt_Wave2 keep the previous wave.
 		If loadFailed = True Then
@@ -79,7 +74,7 @@ Partial Public Class Form1
 		TB_Chart4.Enabled = True
 		' Only a successful load reaches this point, so a failed or cancelled file is never added
 		' to the recent list.
-		Add2Recent(oldFile, 10)
+		Add2Recent(fn, 10)
 		Chk_ResetScale.Enabled = False
 		VBar_Scroll.Enabled = False
 		Cursor.Current = Cursors.Default
@@ -143,7 +138,6 @@ blank3:
 				Dim point As Integer = _HT.PointIndex
 				Dim TxtPT As String
 				Dim cnt As Integer = UBound(starr, 1)
-				i = 0
 				TxtPT = "("
 				For i = 0 To cnt - 1
 					TxtPT = TxtPT & starr(i, point)
@@ -160,10 +154,6 @@ blank3:
 			'Make the label invisible
 			Txt_SP.Visible = False
 		End If
-
-		Dim pointIndex As String
-		pointIndex = _HT.PointIndex.ToString
-
 	End Sub
 
 	Private Sub Chart3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Chart3.MouseDown
@@ -181,9 +171,6 @@ blank3:
 			'Make the label invisible
 			Txt_SP.Visible = False
 		End If
-
-		Dim pointIndex As String
-		pointIndex = _HT.PointIndex.ToString
 	End Sub
 
 	Private Sub Chart4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Chart4.MouseDown
@@ -201,9 +188,6 @@ blank3:
 			'Make the label invisible
 			Txt_SP.Visible = False
 		End If
-
-		Dim pointIndex As String
-		pointIndex = _HT.PointIndex.ToString
 	End Sub
 
 	Private Sub Chart5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Chart5.MouseDown
@@ -221,9 +205,6 @@ blank3:
 			'Make the label invisible
 			Txt_SP.Visible = False
 		End If
-
-		Dim pointIndex As String
-		pointIndex = _HT.PointIndex.ToString
 	End Sub
 
 	Private Sub Chart1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Chart1.MouseDown
@@ -241,9 +222,6 @@ blank3:
 			'Make the label invisible
 			Txt_SP.Visible = False
 		End If
-
-		Dim pointIndex As String
-		pointIndex = _HT.PointIndex.ToString
 	End Sub
 
 	''' <summary>

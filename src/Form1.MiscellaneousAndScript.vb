@@ -502,7 +502,7 @@ Err1:
     Private Sub Txt_OpenFile_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_OpenFile.KeyPress
 
         ' Enter is marked handled so the single-line box does not act on it.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
         End If
         Exit Sub

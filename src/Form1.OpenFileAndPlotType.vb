@@ -24,7 +24,7 @@ Partial Public Class Form1
         Dim errx As Boolean = False
         Dim openedFile As String = filename
         If delm.ToLower = "tab" Then
-            delm = Chr(9)
+            delm = ControlChars.Tab
         End If
         Cursor = Cursors.WaitCursor
         ' From here on any runtime error jumps to trouble, which shows a message box and restores
@@ -43,7 +43,7 @@ Partial Public Class Form1
         ' literally.
         delm = Txt_Delm.Text    'get delimter from textbox
         If delm.ToLower = "tab" Then
-            delm = Chr(9) 'be sure to catch various text
+            delm = ControlChars.Tab 'be sure to catch various text
         End If
         If (delm.ToLower = "space") Or (delm.ToLower = "spc") Then delm = " "   'r formts of specifing space character
 

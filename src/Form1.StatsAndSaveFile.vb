@@ -378,7 +378,7 @@ Error1:
         delim = Txt_Delm.Text
         ' These names are not case-sensitive. Any other text is used as the delimiter exactly as
         ' typed.
-        If delim.ToLower = "tab" Then delim = Chr(9)
+        If delim.ToLower = "tab" Then delim = ControlChars.Tab
         If delim.ToLower = "space" Or delim.ToLower = "spc" Then delim = Chr(32)
         Cursor.Current = Cursors.WaitCursor
         ' LastDir and LastFile update even if the load below ends early.

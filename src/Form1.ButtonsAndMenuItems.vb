@@ -5,17 +5,12 @@ Imports Microsoft.DirectX.DirectSound
 Imports System.Windows.Forms
 Imports System.Windows.Forms.DataVisualization.Charting
 Imports System.Timers
-Imports WaveMath.WaveMath
 Imports System.IO
 Imports System.Management
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "Variables"
-
-
-#End Region
 #Region "Buttons/Menu Items"
     Private Sub Btn_M3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_M3.Click
         ' When store mode is off, the button recalls M3 into the equation box. When it is on, the

@@ -1,5 +1,3 @@
-Imports WaveMath
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -275,7 +273,6 @@ Partial Public Class Form1
 
         If current = 5 Then
 
-            ' Same steps as for the other charts, written with a With block.
             With Chart5
                 .ChartAreas(0).CursorX.IsUserEnabled = cursoron
                 .ChartAreas(0).CursorX.IsUserSelectionEnabled = cursoron

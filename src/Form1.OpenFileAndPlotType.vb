@@ -5,7 +5,6 @@ Imports System.Drawing.Printing
 Imports PulseView.PlotIO
 Imports Microsoft.Win32
 Imports System.Management
-Imports readStuff.matlab.io
 Imports System.Windows.Forms.DataVisualization.Charting
 
 

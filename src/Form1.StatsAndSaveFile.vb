@@ -277,7 +277,6 @@ Partial Public Class Form1
             PlotIO.File.SaveWFM(temparr, , , , "Hist")
         End If
         Exit Sub
-' VB labels are not case-sensitive, so the GoTo error1 lines above land here.
 Error1:
         Me.Cursor = Cursors.Default
         MsgBox("There was an error in SaveFile, One of the numbers from the textbox could not be read.", MsgBoxStyle.Exclamation, "PulseView Error")

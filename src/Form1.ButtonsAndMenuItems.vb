@@ -5,17 +5,12 @@ Imports Microsoft.DirectX.DirectSound
 Imports System.Windows.Forms
 Imports System.Windows.Forms.DataVisualization.Charting
 Imports System.Timers
-Imports WaveMath.WaveMath
 Imports System.IO
 Imports System.Management
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "Variables"
-
-
-#End Region
 #Region "Buttons/Menu Items"
     Private Sub Btn_M3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_M3.Click
         ' When store mode is off, the button recalls M3 into the equation box. When it is on, the
@@ -60,10 +55,9 @@ Partial Public Class Form1
 
 
     Private Sub Btn_CurrentHeader_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_CurrentHeader.Click 'Displays Header for current File
-        Dim rt As Boolean
         Dim fname As String
         fname = Txt_OpenFile.Text
-        rt = SHowHeader(fname)
+        SHowHeader(fname)
     End Sub
 
     Private Sub Btn_M1_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_M1.MouseHover 'Displays equation text in status bar
@@ -154,8 +148,8 @@ Partial Public Class Form1
     ''' Matching ignores case. Any other text returns the zero value of ChartDashStyle, since the
     ''' function ends without a Return.
     ''' </summary>
-    Public Shared Function GetLineStyle(ByVal clr As String) As ChartDashStyle
-        Select Case clr.ToLower
+    Public Shared Function GetLineStyle(ByVal style As String) As ChartDashStyle
+        Select Case style.ToLower
             Case "dash"
                 Return ChartDashStyle.Dash
             Case "dash dot"
@@ -363,7 +357,6 @@ Partial Public Class Form1
 #Region "Annotate"
     Private Sub AnnotationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnnotationToolStripMenuItem.Click
         Frm_Annotate.Show()
-        Dim txtan As New TextAnnotation
 
     End Sub
     ''' <summary>

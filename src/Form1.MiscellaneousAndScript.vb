@@ -70,8 +70,7 @@ Partial Public Class Form1
         Exit Sub
 
 logerror:
-        Dim er As String = "Log Scale cannot be used when values are zero or negative."
-        MsgBox(er, vbInformation, "User Error")
+        MsgBox("Log Scale cannot be used when values are zero or negative.", vbInformation, "User Error")
 aftererror:
 
     End Sub
@@ -87,7 +86,6 @@ aftererror:
 
 
         Dim dirname As String = FileNames.GiveMe.PathName(Txt_OpenFile.Text)
-        Dim filename As String = Txt_OpenFile.Text
         Dim max As Integer = 1
         Dim count As Integer = 0
 
@@ -169,7 +167,7 @@ aftererror:
 
     Private Sub Btn_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Save.Click
 
-        Dim gh As String = ""
+        Dim header As String = ""
         Dim lines As Integer = 0
         Dim delm As String = Txt_SaveDelm.Text
 
@@ -181,30 +179,30 @@ aftererror:
             ' When the scroll bar is enabled, the header comes from the series file on display
             ' rather than the typed name.
             If Not VBar_Scroll.Enabled Then
-                gh = PlotIO.File.GetHeader(Txt_OpenFile.Text, lines)
+                header = PlotIO.File.GetHeader(Txt_OpenFile.Text, lines)
             End If
             If VBar_Scroll.Enabled Then
-                gh = PlotIO.File.GetHeader(mfile(vcount), lines)
+                header = PlotIO.File.GetHeader(mfile(vcount), lines)
             End If
         End If
 
         ' The header is the passed header, a new line, then the user text. The stats row follows
         ' on its own line.
-        gh = gh & vbNewLine & Txt_NewHeader.Text
+        header = header & vbNewLine & Txt_NewHeader.Text
 
         If Chk_IncludeStats.Checked Then
             ' With delm "," the stats row reads max,min,mean,fwhm,np in that order.
-            gh = gh & vbNewLine & Txt_Max.Text & delm & Txt_Min.Text & delm & Txt_Mean.Text & delm & _
+            header = header & vbNewLine & Txt_Max.Text & delm & Txt_Min.Text & delm & Txt_Mean.Text & delm & _
                 Txt_FWHM.Text & delm & Txt_NP.Text
         End If
 
         ' Chart to array mapping is 2 = arr, 1 = arrH, 3 = arrF, 4 = arr4, 5 = arr5.
         If Chk_SaveInterp.Checked = False Then
-            If current = 2 Then PlotIO.File.SaveWFM(arr, "", delm, 0, gh)
-            If current = 1 Then PlotIO.File.SaveWFM(arrH, "", delm, 0, gh)
-            If current = 3 Then PlotIO.File.SaveWFM(arrF, "", delm, 0, gh)
-            If current = 4 Then PlotIO.File.SaveWFM(arr4, "", delm, 0, gh)
-            If current = 5 Then PlotIO.File.SaveWFM(arr5, "", delm, 0, gh)
+            If current = 2 Then PlotIO.File.SaveWFM(arr, "", delm, 0, header)
+            If current = 1 Then PlotIO.File.SaveWFM(arrH, "", delm, 0, header)
+            If current = 3 Then PlotIO.File.SaveWFM(arrF, "", delm, 0, header)
+            If current = 4 Then PlotIO.File.SaveWFM(arr4, "", delm, 0, header)
+            If current = 5 Then PlotIO.File.SaveWFM(arr5, "", delm, 0, header)
         End If
 
         If Chk_SaveInterp.Checked = True Then
@@ -214,7 +212,7 @@ aftererror:
                 If CheckForInterp(iarr) = False Then
                     GoTo Err1
                 Else
-                    PlotIO.File.SaveWFM(iarr, "", delm, 0, gh)
+                    PlotIO.File.SaveWFM(iarr, "", delm, 0, header)
                     Exit Sub
                 End If
                 Exit Sub
@@ -227,7 +225,7 @@ aftererror:
                 If CheckForInterp(iarrF) = False Then
                     GoTo Err1
                 Else
-                    PlotIO.File.SaveWFM(iarrF, "", delm, 0, gh)
+                    PlotIO.File.SaveWFM(iarrF, "", delm, 0, header)
                     Exit Sub
                 End If
                 Exit Sub
@@ -236,7 +234,7 @@ aftererror:
                 If CheckForInterp(iarr4) = False Then
                     GoTo Err1
                 Else
-                    PlotIO.File.SaveWFM(iarr4, "", delm, 0, gh)
+                    PlotIO.File.SaveWFM(iarr4, "", delm, 0, header)
                     Exit Sub
                 End If
                 Exit Sub
@@ -245,7 +243,7 @@ aftererror:
                 If CheckForInterp(iarr5) = False Then
                     GoTo Err1
                 Else
-                    PlotIO.File.SaveWFM(iarr5, "", delm, 0, gh)
+                    PlotIO.File.SaveWFM(iarr5, "", delm, 0, header)
                     Exit Sub
                 End If
                 Exit Sub
@@ -269,7 +267,6 @@ Err1:
     Private Function CheckForInterp(ByRef iarr(,) As Single) As Boolean
 
         Dim ret As Boolean = False
-        Dim ub1 As Integer = UBound(iarr, 1)
         Dim ub2 As Integer = UBound(iarr, 2)
 
         If ub2 > 10 Then ret = True
@@ -292,8 +289,8 @@ Err1:
 
     Private Sub Mnu_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mnu_About.Click
 
-        Dim Form_Note As New frmAbout()
-        Form_Note.ShowDialog()
+        Dim aboutForm As New frmAbout()
+        aboutForm.ShowDialog()
         Exit Sub
 
 
@@ -346,8 +343,7 @@ Err1:
         'Plus, this sub is big enough to include a local error routine, sheesh!
 
 Err1:
-        Dim gr As String = "An error occurred when trying to copy image."
-        MsgBox(gr, MsgBoxStyle.Exclamation + vbOKOnly, "PulseView Error")
+        MsgBox("An error occurred when trying to copy image.", MsgBoxStyle.Exclamation + vbOKOnly, "PulseView Error")
 
         Exit Sub
 
@@ -506,7 +502,7 @@ Err1:
     Private Sub Txt_OpenFile_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_OpenFile.KeyPress
 
         ' Enter is marked handled so the single-line box does not act on it.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
         End If
         Exit Sub
@@ -602,10 +598,9 @@ nohelp:
                 ' base.
                 arr5(0, x) = arr(0, x)
             Catch ex As Exception
-                Dim ernote As String = "The equation " & bstring & " could not be evaluated."
                 ' The first failing point stops the loop. arr5 keeps the points already computed,
                 ' and chart 5 is not redrawn.
-                MsgBox(ernote, MsgBoxStyle.Exclamation, "PulseView Error.")
+                MsgBox("The equation " & bstring & " could not be evaluated.", MsgBoxStyle.Exclamation, "PulseView Error.")
                 GoTo aftererror
             End Try
         Next x
@@ -622,8 +617,7 @@ aftererror:
 
     Private Function ASin(ByVal X As Double) As Double
 
-        Dim num As Double = Math.Asin(X)
-        Return num
+        Return Math.Asin(X)
 
     End Function
 
@@ -635,14 +629,12 @@ aftererror:
 
         Dim ScriptControl As New MSScriptControl.ScriptControl
         Dim astring As String
-        Dim tmp As String
-        Dim prices As Double
+        Dim answer As Double
         Dim Pi As Double = Math.PI
 
-        tmp = Txt_Equation.Text
+        astring = Txt_Equation.Text
 
         ScriptControl.Language = "VBSCRIPT"
-        astring = tmp
 
         MsgBox("The Equation is: " & astring)
         If astring.Contains("pi") Then astring = astring.Replace("pi", Pi.ToString)
@@ -657,8 +649,8 @@ aftererror:
             MsgBox("New equation is: " & astring)
         End If
         Try
-            prices = Convert.ToDouble(ScriptControl.Eval(astring))
-            MsgBox("Answer is: " & prices.ToString)
+            answer = Convert.ToDouble(ScriptControl.Eval(astring))
+            MsgBox("Answer is: " & answer.ToString)
         Catch ex As Exception
             MessageBox.Show("This was not a valid math formula for PulseView.")
             GoTo aftererror

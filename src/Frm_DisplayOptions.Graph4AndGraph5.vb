@@ -30,18 +30,18 @@ Partial Public Class Frm_DisplayOptions
     End Sub
     Private Sub Txt_AxisLineSize4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_AxisLineSize4.TextChanged
 
-        Dim b As Integer = 1
+        Dim width As Integer = 1
         ' TextChanged fires on each keystroke, so typing 12 applies width 1 and then 12. Text that
         ' is not numeric leaves the current width in place.
         If loaded = True AndAlso IsNumeric(Txt_AxisLineSize4.Text) = True AndAlso Math.Abs(CDbl(Txt_AxisLineSize4.Text)) < Integer.MaxValue Then
-            b = CInt(Txt_AxisLineSize4.Text)
+            width = CInt(Txt_AxisLineSize4.Text)
 
 
             ' Only widths 1 to 16 are applied. CInt rounds to the nearest integer with ties going
             ' to even, so 2.5 gives 2 and 2.6 gives 3.
-            If b > 0 And b < 17 Then
-                Form1.Chart4.ChartAreas(0).AxisY.LineWidth = b
-                Form1.Chart4.ChartAreas(0).AxisX.LineWidth = b
+            If width > 0 And width < 17 Then
+                Form1.Chart4.ChartAreas(0).AxisY.LineWidth = width
+                Form1.Chart4.ChartAreas(0).AxisX.LineWidth = width
             End If
         End If
 
@@ -100,15 +100,15 @@ Partial Public Class Frm_DisplayOptions
         ' Non-numeric items are ignored and leave the label font unchanged.
         If IsNumeric(CBx_NumberFontSize4.SelectedItem.ToString) = True Then
             With Form1.Chart4.ChartAreas(0).AxisX
-                Dim d As Integer = CInt(CBx_NumberFontSize4.SelectedItem.ToString)
+                Dim size As Integer = CInt(CBx_NumberFontSize4.SelectedItem.ToString)
                 ' GraphicsUnit.Pixel makes the selected number a size in pixels rather than
                 ' points. The family and style of the current label font are kept.
-                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, CSng(d), .LabelStyle.Font.Style, _
+                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, CSng(size), .LabelStyle.Font.Style, _
                     System.Drawing.GraphicsUnit.Pixel)
             End With
             With Form1.Chart4.ChartAreas(0).AxisY
-                Dim d As Integer = CInt(CBx_NumberFontSize4.SelectedItem.ToString)
-                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, CSng(d), .LabelStyle.Font.Style, _
+                Dim size As Integer = CInt(CBx_NumberFontSize4.SelectedItem.ToString)
+                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, CSng(size), .LabelStyle.Font.Style, _
                     System.Drawing.GraphicsUnit.Pixel)
             End With
         End If
@@ -121,16 +121,16 @@ Partial Public Class Frm_DisplayOptions
     End Sub
 
     Private Sub CBx_AxisFont4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBx_AxisFont4.SelectedIndexChanged
-        Dim ss As String
-        Dim FFP As FontFamily
-        ss = CBx_AxisFont4.SelectedItem.ToString.ToLower
-        FFP = Me.Font.FontFamily
+        Dim wanted As String
+        Dim family As FontFamily
+        wanted = CBx_AxisFont4.SelectedItem.ToString.ToLower
+        family = Me.Font.FontFamily
 
-        ' Names are compared in lower case; FFP becomes the matching installed family, else stays
+        ' Names are compared in lower case; family becomes the matching installed family, else stays
         ' the form's font.
         For Each ff As FontFamily In FontFamily.Families
-            If ss = ff.Name.ToLower Then
-                FFP = ff
+            If wanted = ff.Name.ToLower Then
+                family = ff
                 Exit For
             End If
         Next
@@ -138,26 +138,26 @@ Partial Public Class Frm_DisplayOptions
         With Form1.Chart4.ChartAreas(0).AxisX
             ' Building a Font in a style the family does not offer throws ArgumentException, so
             ' the title font is replaced only when its current style exists in the chosen family.
-            If FFP.IsStyleAvailable(.TitleFont.Style) Then
-                .TitleFont = New System.Drawing.Font(FFP.Name, .TitleFont.Size, .TitleFont.Style, _
+            If family.IsStyleAvailable(.TitleFont.Style) Then
+                .TitleFont = New System.Drawing.Font(family.Name, .TitleFont.Size, .TitleFont.Style, _
                         .TitleFont.Unit)
             End If
-            If FFP.IsStyleAvailable(.TitleFont.Style) Then
+            If family.IsStyleAvailable(.TitleFont.Style) Then
                 Status1.Text = ""
             End If
         End With
         With Form1.Chart4.ChartAreas(0).AxisY
-            If FFP.IsStyleAvailable(.TitleFont.Style) Then
-                .TitleFont = New System.Drawing.Font(FFP.Name, .TitleFont.Size, .TitleFont.Style, _
+            If family.IsStyleAvailable(.TitleFont.Style) Then
+                .TitleFont = New System.Drawing.Font(family.Name, .TitleFont.Size, .TitleFont.Style, _
                     .TitleFont.Unit)
             End If
             ' This block runs after the X-axis block, so a style missing for the Y title replaces
             ' any status text the X-axis check has just cleared.
-            If Not FFP.IsStyleAvailable(.TitleFont.Style) Then
-                Status1.Text = "Combination of " & FFP.Name & " and " & CType(.TitleFont.Style, FontStyle).ToString & " is not available."
+            If Not family.IsStyleAvailable(.TitleFont.Style) Then
+                Status1.Text = "Combination of " & family.Name & " and " & CType(.TitleFont.Style, FontStyle).ToString & " is not available."
             End If
         End With
-        ss = Nothing
+        wanted = Nothing
     End Sub
 
     Private Sub CBx_YLabelOrient4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBx_YLabelOrient4.SelectedIndexChanged
@@ -183,14 +183,14 @@ Partial Public Class Frm_DisplayOptions
         ' Non-numeric items leave both title fonts unchanged.
         If IsNumeric(CBx_AxisSize4.SelectedItem.ToString) = True Then
             With Form1.Chart4.ChartAreas(0).AxisX
-                Dim d As Integer = CInt(CBx_AxisSize4.SelectedItem.ToString)
+                Dim size As Integer = CInt(CBx_AxisSize4.SelectedItem.ToString)
                 ' The size is in pixels, and the family and style of the current X title font are
                 ' kept.
-                .TitleFont = New System.Drawing.Font(.TitleFont.FontFamily, CSng(d), .TitleFont.Style, _
+                .TitleFont = New System.Drawing.Font(.TitleFont.FontFamily, CSng(size), .TitleFont.Style, _
                     System.Drawing.GraphicsUnit.Pixel)
                 ' The Y title keeps its own family and style.
                 Dim ya = Form1.Chart4.ChartAreas(0).AxisY
-                ya.TitleFont = New System.Drawing.Font(ya.TitleFont.FontFamily, CSng(d), ya.TitleFont.Style, _
+                ya.TitleFont = New System.Drawing.Font(ya.TitleFont.FontFamily, CSng(size), ya.TitleFont.Style, _
                     System.Drawing.GraphicsUnit.Pixel)
             End With
         End If
@@ -409,14 +409,14 @@ Partial Public Class Frm_DisplayOptions
     End Sub
 
     Private Sub Txt_YGridLineWidth5_TextChanged(sender As Object, e As EventArgs) Handles Txt_YGridLineWidth5.TextChanged
-        Dim b As Integer = 1
+        Dim width As Integer = 1
         If loaded Then
             If IsNumeric(Txt_YGridLineWidth5.Text) = True AndAlso Math.Abs(CDbl(Txt_YGridLineWidth5.Text)) < Integer.MaxValue Then
-                b = CInt(Txt_YGridLineWidth5.Text)
+                width = CInt(Txt_YGridLineWidth5.Text)
                 ' Only grid line widths 1 to 15 are applied; any other value leaves the current
                 ' width.
-                If b > 0 And b < 16 Then
-                    Form1.Chart5.ChartAreas(0).AxisY.MajorGrid.LineWidth = b
+                If width > 0 And width < 16 Then
+                    Form1.Chart5.ChartAreas(0).AxisY.MajorGrid.LineWidth = width
                 End If
             End If
         End If

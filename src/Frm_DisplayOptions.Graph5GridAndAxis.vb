@@ -182,12 +182,12 @@ Partial Public Class Frm_DisplayOptions
 
     Private Sub CBx_AxisFont5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBx_AxisFont5.SelectedIndexChanged
         Dim FontFam As FontFamily
-        Dim EightTen As String = CBx_AxisFont5.SelectedItem.ToString.ToLower
+        Dim wanted As String = CBx_AxisFont5.SelectedItem.ToString.ToLower
         FontFam = Me.Font.FontFamily
 
         ' If no family name matches, FontFam keeps the form's font family assigned just above.
         For Each ff As FontFamily In FontFamily.Families
-            If EightTen = ff.Name.ToLower Then
+            If wanted = ff.Name.ToLower Then
                 FontFam = ff
                 Exit For
             End If

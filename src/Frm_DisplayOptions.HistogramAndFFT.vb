@@ -91,13 +91,12 @@ Partial Public Class Frm_DisplayOptions
         ' A non-numeric item is ignored. The size is in pixels, not points, and each axis keeps
         ' its own family and style.
         If IsNumeric(CBx_NumberFontSize2.SelectedItem.ToString) Then
-            Dim q As Integer = CInt(CBx_NumberFontSize2.SelectedItem.ToString)
+            Dim size As Integer = CInt(CBx_NumberFontSize2.SelectedItem.ToString)
             With Form1.Chart1.ChartAreas(0).AxisX
-                .LabelStyle.Font = New Font(.LabelStyle.Font.FontFamily, q, .LabelStyle.Font.Style, GraphicsUnit.Pixel)
+                .LabelStyle.Font = New Font(.LabelStyle.Font.FontFamily, size, .LabelStyle.Font.Style, GraphicsUnit.Pixel)
             End With
-            Dim w As Integer = CInt(CBx_NumberFontSize2.SelectedItem.ToString)
             With Form1.Chart1.ChartAreas(0).AxisY
-                .LabelStyle.Font = New Font(.LabelStyle.Font.FontFamily, w, .LabelStyle.Font.Style, GraphicsUnit.Pixel)
+                .LabelStyle.Font = New Font(.LabelStyle.Font.FontFamily, size, .LabelStyle.Font.Style, GraphicsUnit.Pixel)
             End With
         End If
     End Sub
@@ -147,14 +146,14 @@ Partial Public Class Frm_DisplayOptions
 
     Private Sub Cbx_AxisSize2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cbx_AxisSize2.SelectedIndexChanged
         If IsNumeric(Cbx_AxisSize2.SelectedItem.ToString) Then
-            Dim en As Integer = CInt(Cbx_AxisSize2.SelectedItem.ToString)
+            Dim size As Integer = CInt(Cbx_AxisSize2.SelectedItem.ToString)
             With Form1.Chart1.ChartAreas(0).AxisX
                 ' Handlers ending in 2 edit Chart1 and those ending in 3 edit Chart3 on Form1, so
                 ' changes show at once.
-                .TitleFont = New Font(.TitleFont.FontFamily, en, .TitleFont.Style, GraphicsUnit.Pixel)
+                .TitleFont = New Font(.TitleFont.FontFamily, size, .TitleFont.Style, GraphicsUnit.Pixel)
                 ' The Y title keeps its own family and style.
                 Dim ya = Form1.Chart1.ChartAreas(0).AxisY
-                ya.TitleFont = New Font(ya.TitleFont.FontFamily, en, ya.TitleFont.Style, GraphicsUnit.Pixel)
+                ya.TitleFont = New Font(ya.TitleFont.FontFamily, size, ya.TitleFont.Style, GraphicsUnit.Pixel)
             End With
         End If
     End Sub

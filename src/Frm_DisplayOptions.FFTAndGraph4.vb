@@ -204,22 +204,18 @@ Partial Public Class Frm_DisplayOptions
 
     Private Sub Txt_YGridInterval4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_YGridInterval4.TextChanged
         'Change interval between grid lines for Y axis
-        Dim YGridInterval As Double = 1
         ' This returns before parsing during setup. Non-numeric text keeps the current interval.
         If loaded = False Then Exit Sub
         If IsNumeric(Txt_YGridInterval4.Text) Then
-            YGridInterval = CDbl(Txt_YGridInterval4.Text)
-            Form1.Chart4.ChartAreas(0).AxisY.MajorGrid.Interval = YGridInterval
+            Form1.Chart4.ChartAreas(0).AxisY.MajorGrid.Interval = CDbl(Txt_YGridInterval4.Text)
         End If
     End Sub
 
     Private Sub Txt_XGridInterval4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_XGridInterval4.TextChanged
         'Change interval between grid lines for x axis
-        Dim XGridInterval As Double = 1
         If loaded = False Then Exit Sub
         If IsNumeric(Txt_XGridInterval4.Text) Then
-            XGridInterval = CDbl(Txt_XGridInterval4.Text)
-            Form1.Chart4.ChartAreas(0).AxisX.MajorGrid.Interval = XGridInterval
+            Form1.Chart4.ChartAreas(0).AxisX.MajorGrid.Interval = CDbl(Txt_XGridInterval4.Text)
         End If
     End Sub
 

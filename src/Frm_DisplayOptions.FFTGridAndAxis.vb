@@ -12,16 +12,13 @@ Partial Public Class Frm_DisplayOptions
 
     Private Sub Txt_YGridInterval3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_YGridInterval3.TextChanged
 
-        Dim Temp As Double = 1
-
         If loaded Then
 
             ' Text that isn't a number, such as empty text or a lone "-" while the user is typing,
             ' leaves the interval unchanged instead of failing the conversion.
             If IsNumeric(Txt_YGridInterval3.Text) Then
 
-                Temp = CDbl(Txt_YGridInterval3.Text)
-                Form1.Chart3.ChartAreas(0).AxisY.MajorGrid.Interval = Temp
+                Form1.Chart3.ChartAreas(0).AxisY.MajorGrid.Interval = CDbl(Txt_YGridInterval3.Text)
 
             End If
 
@@ -31,16 +28,13 @@ Partial Public Class Frm_DisplayOptions
 
     Private Sub Txt_XGridInterval3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_XGridInterval3.TextChanged
 
-        Dim Temp As Double = 1
-
         If loaded Then
 
             ' Text that isn't a number, such as empty text or a lone "-" while the user is typing,
             ' leaves the interval unchanged instead of failing the conversion.
             If IsNumeric(Txt_XGridInterval3.Text) Then
 
-                Temp = CDbl(Txt_XGridInterval3.Text)
-                Form1.Chart3.ChartAreas(0).AxisX.MajorGrid.Interval = Temp
+                Form1.Chart3.ChartAreas(0).AxisX.MajorGrid.Interval = CDbl(Txt_XGridInterval3.Text)
 
             End If
 
@@ -243,7 +237,6 @@ Partial Public Class Frm_DisplayOptions
 
             With Form1.Chart3.ChartAreas(0).AxisY
 
-                Temp = CInt(CBx_NumberFontSize23.SelectedItem.ToString)
                 .LabelStyle.Font = New Font(.LabelStyle.Font.FontFamily, Temp, .LabelStyle.Font.Style, GraphicsUnit.Pixel)
 
             End With

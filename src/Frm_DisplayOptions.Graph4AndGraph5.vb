@@ -103,12 +103,12 @@ Partial Public Class Frm_DisplayOptions
                 Dim size As Integer = CInt(CBx_NumberFontSize4.SelectedItem.ToString)
                 ' GraphicsUnit.Pixel makes the selected number a size in pixels rather than
                 ' points. The family and style of the current label font are kept.
-                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, CSng(size), .LabelStyle.Font.Style, _
+                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, size, .LabelStyle.Font.Style, _
                     System.Drawing.GraphicsUnit.Pixel)
             End With
             With Form1.Chart4.ChartAreas(0).AxisY
                 Dim size As Integer = CInt(CBx_NumberFontSize4.SelectedItem.ToString)
-                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, CSng(size), .LabelStyle.Font.Style, _
+                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, size, .LabelStyle.Font.Style, _
                     System.Drawing.GraphicsUnit.Pixel)
             End With
         End If
@@ -154,7 +154,7 @@ Partial Public Class Frm_DisplayOptions
             ' This block runs after the X-axis block, so a style missing for the Y title replaces
             ' any status text the X-axis check has just cleared.
             If Not family.IsStyleAvailable(.TitleFont.Style) Then
-                Status1.Text = "Combination of " & family.Name & " and " & CType(.TitleFont.Style, FontStyle).ToString & " is not available."
+                Status1.Text = "Combination of " & family.Name & " and " & .TitleFont.Style.ToString & " is not available."
             End If
         End With
         wanted = Nothing
@@ -186,11 +186,11 @@ Partial Public Class Frm_DisplayOptions
                 Dim size As Integer = CInt(CBx_AxisSize4.SelectedItem.ToString)
                 ' The size is in pixels, and the family and style of the current X title font are
                 ' kept.
-                .TitleFont = New System.Drawing.Font(.TitleFont.FontFamily, CSng(size), .TitleFont.Style, _
+                .TitleFont = New System.Drawing.Font(.TitleFont.FontFamily, size, .TitleFont.Style, _
                     System.Drawing.GraphicsUnit.Pixel)
                 ' The Y title keeps its own family and style.
                 Dim ya = Form1.Chart4.ChartAreas(0).AxisY
-                ya.TitleFont = New System.Drawing.Font(ya.TitleFont.FontFamily, CSng(size), ya.TitleFont.Style, _
+                ya.TitleFont = New System.Drawing.Font(ya.TitleFont.FontFamily, size, ya.TitleFont.Style, _
                     System.Drawing.GraphicsUnit.Pixel)
             End With
         End If
@@ -387,23 +387,19 @@ Partial Public Class Frm_DisplayOptions
     End Sub
 
     Private Sub Txt_YGridInterval5_TextChanged(sender As Object, e As EventArgs) Handles Txt_YGridInterval5.TextChanged
-        Dim y As Double = 1
         If loaded = True Then
             ' Only numeric text is applied, so an empty box or a lone minus sign while typing
             ' keeps the last valid interval.
             If IsNumeric(Txt_YGridInterval5.Text) = True Then
-                y = CDbl(Txt_YGridInterval5.Text)
-                Form1.Chart5.ChartAreas(0).AxisY.MajorGrid.Interval = y
+                Form1.Chart5.ChartAreas(0).AxisY.MajorGrid.Interval = CDbl(Txt_YGridInterval5.Text)
             End If
         End If
     End Sub
 
     Private Sub Txt_XGridInterval5_TextChanged(sender As Object, e As EventArgs) Handles Txt_XGridInterval5.TextChanged
-        Dim y As Double = 1
         If loaded = True Then
             If IsNumeric(Txt_XGridInterval5.Text) = True Then
-                y = CDbl(Txt_XGridInterval5.Text)
-                Form1.Chart5.ChartAreas(0).AxisX.MajorGrid.Interval = y
+                Form1.Chart5.ChartAreas(0).AxisX.MajorGrid.Interval = CDbl(Txt_XGridInterval5.Text)
             End If
         End If
     End Sub

@@ -157,7 +157,7 @@ Partial Public Class Frm_DisplayOptions
         ' Non-numeric entries are ignored and both axes keep their label fonts.
         If IsNumeric(CBx_NumberFontSize5.SelectedItem.ToString) Then
             Dim AxisX, AxisY As Axis
-            Dim n, m As Integer
+            Dim n As Integer
             AxisX = Form1.Chart5.ChartAreas(0).AxisX
             n = CBx_NumberFontSize5.SelectedItem.ToString
             ' With the Pixel unit the chosen number is a pixel height, not a point size; the
@@ -166,8 +166,7 @@ Partial Public Class Frm_DisplayOptions
             AxisX = Nothing
 
             AxisY = Form1.Chart5.ChartAreas(0).AxisY
-            m = CBx_NumberFontSize5.SelectedItem.ToString
-            AxisY.LabelStyle.Font = New System.Drawing.Font(AxisY.LabelStyle.Font.FontFamily, m, AxisY.LabelStyle.Font.Style, System.Drawing.GraphicsUnit.Pixel)
+            AxisY.LabelStyle.Font = New System.Drawing.Font(AxisY.LabelStyle.Font.FontFamily, n, AxisY.LabelStyle.Font.Style, System.Drawing.GraphicsUnit.Pixel)
             AxisY = Nothing
         End If
     End Sub

@@ -247,11 +247,11 @@ Partial Public Class Frm_DisplayOptions
     Private Sub Txt_YMajorTics3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_YMajorTics3.TextChanged
         ' The text passes through Single first, so only about 7 significant digits survive, e.g.
         ' "0.1" becomes 0.100000001490116.
-        If IsNumeric(Txt_YMajorTics3.Text) = True Then Form1.Chart3.ChartAreas(0).AxisY.MajorTickMark.Interval = CDbl(CSng(Txt_YMajorTics3.Text))
+        If IsNumeric(Txt_YMajorTics3.Text) = True Then Form1.Chart3.ChartAreas(0).AxisY.MajorTickMark.Interval = CSng(Txt_YMajorTics3.Text)
     End Sub
 
     Private Sub Txt_XMajorTics3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_XMajorTics3.TextChanged
-        If IsNumeric(Txt_XMajorTics3.Text) = True Then Form1.Chart3.ChartAreas(0).AxisX.MajorTickMark.Interval = CDbl(CSng(Txt_XMajorTics3.Text))
+        If IsNumeric(Txt_XMajorTics3.Text) = True Then Form1.Chart3.ChartAreas(0).AxisX.MajorTickMark.Interval = CSng(Txt_XMajorTics3.Text)
     End Sub
 
     Private Sub CBx_LegendColor3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBx_LegendColor3.SelectedIndexChanged

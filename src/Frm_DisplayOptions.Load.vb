@@ -47,7 +47,7 @@ Partial Public Class Frm_DisplayOptions
         ' FontStyle is a flags enum, so a bold italic title reads as "Bold, Italic" rather than a
         ' single style name.
         CBx_AxisStyle.Text = ChtArea.AxisX.TitleFont.Style.ToString
-        CBx_AxisFont.Text = ChtArea.AxisX.TitleFont.Name.ToString
+        CBx_AxisFont.Text = ChtArea.AxisX.TitleFont.Name
         ' A Single assigned to Text converts with the current culture, so 8.25 may show as "8,25".
         CBx_AxisSize.Text = ChtArea.AxisX.TitleFont.Size
         ' Color.ToString gives "Color [Red]" for a named colour and "Color [A=255, R=10, G=20,
@@ -110,7 +110,7 @@ Partial Public Class Frm_DisplayOptions
         Txt_YAxis2.Text = ChtArea.AxisY.Title.ToString
         Cbx_LineColor2.Text = Form1.Chart1.Series.Item(0).Color.ToString
         Cbx_AxisStyle2.Text = ChtArea.AxisX.TitleFont.Style.ToString
-        Cbx_AxisFont2.Text = ChtArea.AxisX.TitleFont.Name.ToString
+        Cbx_AxisFont2.Text = ChtArea.AxisX.TitleFont.Name
         Cbx_AxisSize2.Text = ChtArea.AxisX.TitleFont.Size
         Cbx_AxisColor2.Text = ChtArea.AxisX.TitleForeColor.ToString
         CBx_YLabelOrient2.Text = ChtArea.AxisY.TitleAlignment.ToString

@@ -23,7 +23,7 @@ Partial Public Class Frm_DisplayOptions
 			' Title style, font and size are read from the X axis alone; the Y axis title font is
 			' not shown separately.
 			CBx_AxisStyle3.Text = .AxisX.TitleFont.Style.ToString()
-			CBx_AxisFont3.Text = .AxisX.TitleFont.Name.ToString()
+			CBx_AxisFont3.Text = .AxisX.TitleFont.Name
 			' Font.Size is a Single placed into Text by implicit conversion, so 12.5 shows as
 			' "12.5".
 			CBx_AxisSize3.Text = .AxisX.TitleFont.Size
@@ -71,7 +71,7 @@ Partial Public Class Frm_DisplayOptions
 			Txt_YAxis4.Text = .AxisY.Title.ToString()
 			CBx_LineColor4.Text = Form1.Chart4.Series.Item(0).Color.ToString()
 			CBx_AxisStyle4.Text = .AxisX.TitleFont.Style.ToString()
-			CBx_AxisFont4.Text = .AxisX.TitleFont.Name.ToString()
+			CBx_AxisFont4.Text = .AxisX.TitleFont.Name
 			CBx_AxisSize4.Text = .AxisX.TitleFont.Size
 			CBx_AxisColor4.Text = .AxisX.TitleForeColor.ToString()
 			CBx_YLabelOrient4.Text = .AxisY.TitleAlignment.ToString()
@@ -115,7 +115,7 @@ Partial Public Class Frm_DisplayOptions
 			Txt_YAxis5.Text = .AxisY.Title.ToString()
 			CBx_LineColor5.Text = Form1.Chart5.Series.Item(0).Color.ToString()
 			CBx_AxisStyle5.Text = .AxisX.TitleFont.Style.ToString()
-			CBx_AxisFont5.Text = .AxisX.TitleFont.Name.ToString()
+			CBx_AxisFont5.Text = .AxisX.TitleFont.Name
 			CBx_AxisSize5.Text = .AxisX.TitleFont.Size
 			CBx_AxisColor5.Text = .AxisX.TitleForeColor.ToString()
 			CBx_YLabelOrient5.Text = .AxisY.TitleAlignment.ToString()

@@ -88,23 +88,19 @@ Partial Public Class Frm_DisplayOptions
 
 
     Private Sub Txt_XGridInterval_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_XGridInterval.TextChanged
-        Dim num As Double = 1
         If loaded = True Then
             If IsNumeric(Txt_XGridInterval.Text) Then
                 ' Unlike the widths, any numeric value is passed to the grid interval with no
                 ' range check.
-                num = CDbl(Txt_XGridInterval.Text)
-                Form1.Chart2.ChartAreas(0).AxisX.MajorGrid.Interval = num
+                Form1.Chart2.ChartAreas(0).AxisX.MajorGrid.Interval = CDbl(Txt_XGridInterval.Text)
             End If
         End If
     End Sub
 
     Private Sub Txt_YGridInterval_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_YGridInterval.TextChanged
-        Dim num As Double = 1
         If loaded = True Then
             If IsNumeric(Txt_YGridInterval.Text) Then
-                num = CDbl(Txt_YGridInterval.Text)
-                Form1.Chart2.ChartAreas(0).AxisY.MajorGrid.Interval = num
+                Form1.Chart2.ChartAreas(0).AxisY.MajorGrid.Interval = CDbl(Txt_YGridInterval.Text)
             End If
         End If
     End Sub

@@ -227,12 +227,12 @@ Partial Public Class Frm_DisplayOptions
         If IsNumeric(Me.CBx_NumberFontSize.SelectedItem.ToString) = True Then
             With Form1.Chart2.ChartAreas(0).AxisX
                 Dim size As Integer = CInt(Me.CBx_NumberFontSize.SelectedItem.ToString)
-                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, CType(size, Single), .LabelStyle.Font.Style, Drawing.GraphicsUnit.Pixel)
+                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, size, .LabelStyle.Font.Style, Drawing.GraphicsUnit.Pixel)
             End With
 
             With Form1.Chart2.ChartAreas(0).AxisY
                 Dim size As Integer = CInt(Me.CBx_NumberFontSize.SelectedItem.ToString)
-                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, CType(size, Single), .LabelStyle.Font.Style, Drawing.GraphicsUnit.Pixel)
+                .LabelStyle.Font = New System.Drawing.Font(.LabelStyle.Font.FontFamily, size, .LabelStyle.Font.Style, Drawing.GraphicsUnit.Pixel)
             End With
         End If
     End Sub
@@ -397,23 +397,19 @@ Partial Public Class Frm_DisplayOptions
     End Sub
 
     Private Sub Txt_YGridInterval2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_YGridInterval2.TextChanged
-        ' The initial 1 is never applied. Only numeric text reaches the axis.
-        Dim number As Double = 1
+        ' Only numeric text reaches the axis.
         If loaded = True Then
             If IsNumeric(Me.Txt_YGridInterval2.Text) = True Then
-                number = CDbl(Me.Txt_YGridInterval2.Text)
-                Form1.Chart1.ChartAreas(0).AxisY.MajorGrid.Interval = number
+                Form1.Chart1.ChartAreas(0).AxisY.MajorGrid.Interval = CDbl(Me.Txt_YGridInterval2.Text)
             End If
         End If
 
     End Sub
 
     Private Sub Txt_XGridInterval2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_XGridInterval2.TextChanged
-        Dim number As Double = 1
         If loaded = True Then
             If IsNumeric(Me.Txt_XGridInterval2.Text) = True Then
-                number = CDbl(Me.Txt_XGridInterval2.Text)
-                Form1.Chart1.ChartAreas(0).AxisX.MajorGrid.Interval = number
+                Form1.Chart1.ChartAreas(0).AxisX.MajorGrid.Interval = CDbl(Me.Txt_XGridInterval2.Text)
             End If
         End If
 

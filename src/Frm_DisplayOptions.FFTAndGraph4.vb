@@ -74,7 +74,7 @@ Partial Public Class Frm_DisplayOptions
 
     Private Sub Txt_YAxis3_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_YAxis3.KeyPress
         ' The title is applied only when Enter is pressed. Typing alone does not change the chart.
-        If e.KeyChar = Convert.ToChar(Keys.Return) Then
+        If e.KeyChar = ControlChars.Cr Then
             Form1.Chart3.ChartAreas(0).AxisY.Title = Txt_YAxis3.Text
         End If
     End Sub

@@ -248,15 +248,15 @@ Partial Public Class Frm_DisplayOptions
     End Sub
 
     Private Sub Txt_YAxis4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_YAxis4.KeyPress
-        ' Character 13 is Enter, so the title changes only when Enter is pressed, not while
+        ' ControlChars.Cr is Enter, so the title changes only when Enter is pressed, not while
         ' typing.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Form1.Chart4.ChartAreas(0).AxisY.Title = Txt_YAxis4.Text
         End If
     End Sub
 
     Private Sub Txt_XAxis4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_XAxis4.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Form1.Chart4.ChartAreas(0).AxisX.Title = Txt_XAxis4.Text
         End If
     End Sub
@@ -273,7 +273,7 @@ Partial Public Class Frm_DisplayOptions
     End Sub
 
     Private Sub Txt_XAxis5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_XAxis5.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Form1.Chart5.ChartAreas(0).AxisX.Title = Txt_XAxis5.Text
         End If
     End Sub

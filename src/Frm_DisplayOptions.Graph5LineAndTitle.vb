@@ -72,7 +72,7 @@ Partial Public Class Frm_DisplayOptions
     ''' </summary>
     Private Sub Txt_YAxis5_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Txt_YAxis5.KeyPress
 
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Form1.Chart5.ChartAreas(0).AxisY.Title = Txt_YAxis5.Text
         End If
 

@@ -184,9 +184,9 @@ Partial Public Class Frm_DisplayOptions
     End Sub
 
     Private Sub Txt_XAxis3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_XAxis3.KeyPress
-        ' The title is committed only on Enter (character 13); typing alone leaves the chart title
+        ' The title is committed only on Enter (ControlChars.Cr); typing alone leaves the chart title
         ' unchanged.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Form1.Chart3.ChartAreas(0).AxisX.Title = Txt_XAxis3.Text
         End If
     End Sub

@@ -155,15 +155,15 @@ Partial Public Class Frm_DisplayOptions
 #Region " Axis Control "
 
 	Private Sub Txt_XAxis_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_XAxis.KeyPress
-		' Only Enter (character 13) commits the title; other keystrokes leave the chart's title as
+		' Only Enter (ControlChars.Cr) commits the title; other keystrokes leave the chart's title as
 		' it was.
-		If e.KeyChar = Convert.ToChar(13) Then
+		If e.KeyChar = ControlChars.Cr Then
 			Form1.Chart2.ChartAreas.Item(0).AxisX.Title = Txt_XAxis.Text
 		End If
 	End Sub
 
 	Private Sub Txt_YAxis_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_YAxis.KeyPress
-		If e.KeyChar = Convert.ToChar(13) Then
+		If e.KeyChar = ControlChars.Cr Then
 			Form1.Chart2.ChartAreas.Item(0).AxisY.Title = Txt_YAxis.Text
 		End If
 	End Sub

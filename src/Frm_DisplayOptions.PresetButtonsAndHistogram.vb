@@ -239,16 +239,16 @@ Partial Public Class Frm_DisplayOptions
 
 #End Region
     Private Sub Txt_XAxis2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_XAxis2.KeyPress
-        ' The title is only committed on Enter (character 13). Typing alone leaves the chart title
+        ' The title is only committed on Enter (ControlChars.Cr). Typing alone leaves the chart title
         ' unchanged.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Form1.Chart1.ChartAreas(0).AxisX.Title = Me.Txt_XAxis2.Text
         End If
 
     End Sub
 
     Private Sub Txt_YAxis2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_YAxis2.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Form1.Chart1.ChartAreas(0).AxisY.Title = Me.Txt_YAxis2.Text
         End If
 

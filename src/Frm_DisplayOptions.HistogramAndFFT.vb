@@ -91,13 +91,12 @@ Partial Public Class Frm_DisplayOptions
         ' A non-numeric item is ignored. The size is in pixels, not points, and each axis keeps
         ' its own family and style.
         If IsNumeric(CBx_NumberFontSize2.SelectedItem.ToString) Then
-            Dim q As Integer = CInt(CBx_NumberFontSize2.SelectedItem.ToString)
+            Dim size As Integer = CInt(CBx_NumberFontSize2.SelectedItem.ToString)
             With Form1.Chart1.ChartAreas(0).AxisX
-                .LabelStyle.Font = New Font(.LabelStyle.Font.FontFamily, q, .LabelStyle.Font.Style, GraphicsUnit.Pixel)
+                .LabelStyle.Font = New Font(.LabelStyle.Font.FontFamily, size, .LabelStyle.Font.Style, GraphicsUnit.Pixel)
             End With
-            Dim w As Integer = CInt(CBx_NumberFontSize2.SelectedItem.ToString)
             With Form1.Chart1.ChartAreas(0).AxisY
-                .LabelStyle.Font = New Font(.LabelStyle.Font.FontFamily, w, .LabelStyle.Font.Style, GraphicsUnit.Pixel)
+                .LabelStyle.Font = New Font(.LabelStyle.Font.FontFamily, size, .LabelStyle.Font.Style, GraphicsUnit.Pixel)
             End With
         End If
     End Sub
@@ -147,14 +146,14 @@ Partial Public Class Frm_DisplayOptions
 
     Private Sub Cbx_AxisSize2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cbx_AxisSize2.SelectedIndexChanged
         If IsNumeric(Cbx_AxisSize2.SelectedItem.ToString) Then
-            Dim en As Integer = CInt(Cbx_AxisSize2.SelectedItem.ToString)
+            Dim size As Integer = CInt(Cbx_AxisSize2.SelectedItem.ToString)
             With Form1.Chart1.ChartAreas(0).AxisX
                 ' Handlers ending in 2 edit Chart1 and those ending in 3 edit Chart3 on Form1, so
                 ' changes show at once.
-                .TitleFont = New Font(.TitleFont.FontFamily, en, .TitleFont.Style, GraphicsUnit.Pixel)
+                .TitleFont = New Font(.TitleFont.FontFamily, size, .TitleFont.Style, GraphicsUnit.Pixel)
                 ' The Y title keeps its own family and style.
                 Dim ya = Form1.Chart1.ChartAreas(0).AxisY
-                ya.TitleFont = New Font(ya.TitleFont.FontFamily, en, ya.TitleFont.Style, GraphicsUnit.Pixel)
+                ya.TitleFont = New Font(ya.TitleFont.FontFamily, size, ya.TitleFont.Style, GraphicsUnit.Pixel)
             End With
         End If
     End Sub
@@ -185,9 +184,9 @@ Partial Public Class Frm_DisplayOptions
     End Sub
 
     Private Sub Txt_XAxis3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_XAxis3.KeyPress
-        ' The title is committed only on Enter (character 13); typing alone leaves the chart title
+        ' The title is committed only on Enter (ControlChars.Cr); typing alone leaves the chart title
         ' unchanged.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Form1.Chart3.ChartAreas(0).AxisX.Title = Txt_XAxis3.Text
         End If
     End Sub
@@ -248,11 +247,11 @@ Partial Public Class Frm_DisplayOptions
     Private Sub Txt_YMajorTics3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_YMajorTics3.TextChanged
         ' The text passes through Single first, so only about 7 significant digits survive, e.g.
         ' "0.1" becomes 0.100000001490116.
-        If IsNumeric(Txt_YMajorTics3.Text) = True Then Form1.Chart3.ChartAreas(0).AxisY.MajorTickMark.Interval = CDbl(CSng(Txt_YMajorTics3.Text))
+        If IsNumeric(Txt_YMajorTics3.Text) = True Then Form1.Chart3.ChartAreas(0).AxisY.MajorTickMark.Interval = CSng(Txt_YMajorTics3.Text)
     End Sub
 
     Private Sub Txt_XMajorTics3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_XMajorTics3.TextChanged
-        If IsNumeric(Txt_XMajorTics3.Text) = True Then Form1.Chart3.ChartAreas(0).AxisX.MajorTickMark.Interval = CDbl(CSng(Txt_XMajorTics3.Text))
+        If IsNumeric(Txt_XMajorTics3.Text) = True Then Form1.Chart3.ChartAreas(0).AxisX.MajorTickMark.Interval = CSng(Txt_XMajorTics3.Text)
     End Sub
 
     Private Sub CBx_LegendColor3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBx_LegendColor3.SelectedIndexChanged

@@ -18,10 +18,10 @@ Public Class Frm_ShowFirstLine
         Dim numberToSkip As Integer = 0
         Dim xcolumn As Integer, ycolumn As Integer
         Dim x_var As String = "", y_var As String = ""
-        Dim start_index As Integer
+        Dim minWidth As Integer
 
         delimit = ""
-        start_index = 480
+        minWidth = 480
 
         'The meat of this procedure comes here.
         If IsNumeric(Txt_Xcolumn.Text) Then xcolumn = CInt(Txt_Xcolumn.Text)
@@ -43,7 +43,7 @@ Public Class Frm_ShowFirstLine
 
         ' Widen the form so the first line of data has the same margin on both sides. For example,
         ' Left 20 and Width 500 give 540, above 480, so the form becomes 540 wide.
-        If 2 * Txt_FirstLine.Left + Txt_FirstLine.Width > start_index Then
+        If 2 * Txt_FirstLine.Left + Txt_FirstLine.Width > minWidth Then
             'then enlarge
             Me.Width = (2 * Txt_FirstLine.Left + Txt_FirstLine.Width)
         End If

@@ -102,16 +102,16 @@ err_handler:
             Dim newarr(,), diffarr(,), tarry(,) As Single
             Dim threshold As Single
             Dim b, c, i, n, m As Integer
-            Dim max, min, binstart, binend, maxloc As Single
+            Dim max, min, valueRange, binWidth, maxloc As Single
             n = UBound(arr1, 1)
             m = UBound(arr1, 2)
             Dim p As Integer = bins
             c = 2
             max = WaveStats.MaxOf(arr1, maxloc)
             min = WaveStats.MinOf(arr1, maxloc)
-            binstart = max - min
+            valueRange = max - min
             ' Bin width: min 2, max 10 and bins 4 give a width of 2 and edges at 2, 4, 6 and 8.
-            binend = binstart / bins
+            binWidth = valueRange / bins
             ReDim newarr(n, m)
             'remove minimum
             newarr = SimpleArithmetic.DiffCOf(arr1, min)
@@ -131,7 +131,7 @@ err_handler:
             ReDim tarry(2, bins)
             'initialize bins
             For b = 0 To bins - 1
-                tarry(0, b) = min + binend * b
+                tarry(0, b) = min + binWidth * b
                 tarry(1, b) = 0
             Next
             ' count values into bins
@@ -156,7 +156,7 @@ err_handler:
         Public Shared Function RegressFit(ByRef targ(,) As Single, ByRef cont(,) As Single, ByRef status As String) As Single(,)
             On Error GoTo err_handler
             Dim newarr(1, 1) As Single
-            Dim A, B As Single, m, n As Integer, Sxy, Ei As Single, c, r As Integer
+            Dim A, B As Single, m, n As Integer, Sy, Ei As Single, c, r As Integer
             Dim newconts(,) As Single
             m = UBound(targ, 1)
             n = UBound(targ, 2)
@@ -169,22 +169,22 @@ err_handler:
                 Return newarr
             End If
             ReDim newarr(m, n)
-            ' Sxy sums cont, A sums targ, Ei sums targ² and B sums targ·cont. Sxy and A become
+            ' Sy sums cont, A sums targ, Ei sums targ² and B sums targ·cont. Sy and A become
             ' means below.
             For r = 0 To n - 1
-                Sxy = Sxy + cont(1, r)
+                Sy = Sy + cont(1, r)
                 A = A + targ(1, r)
                 Ei = Ei + targ(1, r) * targ(1, r)
                 B = B + targ(1, r) * cont(1, r)
             Next
             Dim sx As Single = A
-            Sxy = Sxy / c
+            Sy = Sy / c
             A = A / c
             Dim b0, b1 As Single
             ' x = 1, 2, 3 with y = 2, 4, 6 give means 2 and 4, Σx² = 14 and Σxy = 28. The
             ' denominator is 14 − 12 = 2, so b1 = (28 − 24)/2 = 2 and b0 = (56 − 56)/2 = 0.
-            b0 = (Sxy * Ei - A * B) / (Ei - c * A * A)
-            b1 = (B - c * A * Sxy) / (Ei - c * A * A)
+            b0 = (Sy * Ei - A * B) / (Ei - c * A * A)
+            b1 = (B - c * A * Sy) / (Ei - c * A * A)
             ' status is set before the check below, so it is filled even when targ is returned
             ' instead.
             status = "Regression fit using y = bx + a. a:= " & b0 & " b:= " & b1
@@ -207,7 +207,7 @@ err_handler:
         Public Function RegressFitOrig(ByRef targ(,) As Single, ByRef cont(,) As Single, ByRef start As Single, ByRef endt As Single, ByRef shift As Single) As Single(,)
             On Error GoTo err_handler
             Dim newarr(1, 1) As Single
-            Dim A, B As Single, m, n As Integer, Sxy, Ei As Single, num, c, r, s, count As Integer
+            Dim A, B As Single, m, n As Integer, Sy, Ei As Single, num, c, r, s, count As Integer
             Dim newconts(,) As Single
             m = UBound(targ, 1)
             n = UBound(targ, 2)
@@ -237,17 +237,17 @@ err_handler:
             count = c - num + 1
 
             For r = num To c
-                Sxy = Sxy + cont(1, r + s)
+                Sy = Sy + cont(1, r + s)
                 A = A + targ(1, r)
                 Ei = Ei + targ(1, r) * targ(1, r)
                 B = B + targ(1, r) * cont(1, r + s)
             Next
             Dim sx As Single = A
-            Sxy = Sxy / count
+            Sy = Sy / count
             A = A / count
             Dim b0, b1 As Single
-            b0 = (Sxy * Ei - A * B) / (Ei - count * A * A)
-            b1 = (B - count * A * Sxy) / (Ei - count * A * A)
+            b0 = (Sy * Ei - A * B) / (Ei - count * A * A)
+            b1 = (B - count * A * Sy) / (Ei - count * A * A)
             For r = 0 To n - 1
                 newarr(0, r) = targ(0, r)
                 newarr(1, r) = b1 * targ(1, r) + b0
@@ -745,19 +745,19 @@ err_handler:
         ''' measured from zero.
         ''' </summary>
         Public Shared Function FWHMOf(ByRef arr(,) As Single) As Single
-            Dim num, num2, n, xs, ys As Integer
+            Dim peakIndex, num2, n, xs, ys As Integer
             Dim max As Single = Single.MinValue
             Dim min As Single = Single.MaxValue
             Dim half, pos1, pos2 As Single
             pos1 = 0
-            num = 0
+            peakIndex = 0
             xs = UBound(arr, 1)
             ys = UBound(arr, 2)
             On Error GoTo err_handler
             For n = 0 To xs - 1
                 If arr(n, 1) > max Then
                     max = arr(n, 1)
-                    num = n
+                    peakIndex = n
                 End If
             Next
             For n = 0 To xs - 1
@@ -766,7 +766,7 @@ err_handler:
                 End If
             Next
             half = max / 2
-            For n = num To 0 Step -1
+            For n = peakIndex To 0 Step -1
                 If arr(n, 1) < half Then
                     pos1 = n
                     Exit For
@@ -779,7 +779,7 @@ err_handler:
             ' Left crossing by linear interpolation: 0.4 at index 3 and 0.8 at index 4 with half =
             ' 0.5 give 3.25.
             pos1 = pos1 + ((half - arr(Math.Round(pos1), 1)) / (arr(Math.Round(pos1 + 1), 1) - arr(Math.Round(pos1), 1)))
-            For n = num To (xs - 1)
+            For n = peakIndex To (xs - 1)
                 If arr(n, 1) < half Then
                     pos2 = n
                     Exit For

@@ -258,8 +258,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property ShadowColor As Color
         Public ReadOnly Property AxisX As New Axis
         Public ReadOnly Property AxisY As New Axis
-        Public ReadOnly Property CursorX As New ChartCursor
-        Public ReadOnly Property CursorY As New ChartCursor
+        Public ReadOnly Property CursorX As New Cursor
+        Public ReadOnly Property CursorY As New Cursor
         Public ReadOnly Property Area3DStyle As New ChartArea3DStyle
 
         ' The scale is worked out each time the chart is drawn.
@@ -313,7 +313,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property Size As Double = 14
     End Class
 
-    Public Class ChartCursor
+    Public Class Cursor
         Public Property Interval As Double = 1
         Public Property LineColor As Color = Color.Red
         Public Property LineWidth As Integer = 1

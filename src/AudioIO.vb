@@ -10,7 +10,6 @@ Module AudioIO
     Dim newwave As WaveFormat
     Dim buffdesc As BufferDescription
     Dim barr() As Int16
-    Dim testarr(1) As Byte
     Dim iarr(,) As Single
     Dim secbuff As SecondaryBuffer
 
@@ -20,7 +19,6 @@ Module AudioIO
         ' converts to [0,512] so it is unsigned. SByte will cast it to [0,256] signed or almost
         ' maybe better to use - mins+max and multiply by 255/(max-min) to map back to [0,255]
         ' multiply by (200/(mx-mn))
-        Dim nc As Integer = UBound(arr, 1)
         Dim nr As Integer = UBound(arr, 2)
         Dim arr2(nr) As SByte
         Dim i As Integer
@@ -42,9 +40,6 @@ Module AudioIO
         ' direct sound buffers can handle only 65536 range of values not only 512
 
         Dim scale As Integer = 64000
-        Dim bias As Integer = 32767
-        bias = bias - -32768
-        Dim nc As Integer = UBound(arr, 1)
         Dim nr As Integer = UBound(arr, 2)
         Dim arr2(nr) As Int16
         Dim i As Integer
@@ -72,14 +67,13 @@ Module AudioIO
     Public Function PlayWavFile(ByRef file As String) As Boolean
         Dim soundDevice As Device
         Dim soundBuffer As SecondaryBuffer
-        Dim fname As String = file
         Try
             soundDevice = New Device
             ' The cooperative level must be set before the device can play a buffer.
             soundDevice.SetCooperativeLevel(Form1.Handle, CooperativeLevel.Normal)
 
             If secbuff IsNot Nothing Then secbuff.Stop()
-            soundBuffer = New SecondaryBuffer(fname, soundDevice)
+            soundBuffer = New SecondaryBuffer(file, soundDevice)
             ' Kept in secbuff so that StopBuffer can stop it.
             secbuff = soundBuffer
             soundBuffer.Play(0, BufferPlayFlags.Looping)
@@ -136,7 +130,6 @@ Module AudioIO
         Dim wRate As Double
         Dim lowestvalue, highestvalue As Double
         Dim stval As Integer = 0
-        Dim maxi As Integer = 0
 
         ReDim rSignal(numberofsamples - 1)
         ' 2π·220/44100 is about 0.0313 radians per sample, roughly 200 samples per cycle.
@@ -146,7 +139,6 @@ Module AudioIO
         For i = stval To stval + numberofsamples - 1
 
             signal(i - stval) = signal(i - stval) + Math.Sin((i * wRate)) * fDC
-            maxi = i
             ' Shifts to [0, 64000] and divides by 512, giving byte values from 0 to 125.
             rSignal(i - stval) = Math.Floor((fDC + signal(i - stval)) / (2 ^ 9))
         Next
@@ -233,16 +225,13 @@ Module AudioIO
 
     End Sub
     Public Sub Sonify(ByRef arr(,) As Single, ByRef current As Integer, ByRef time As Single, ByRef mx As Single, ByRef mn As Single)
-        Dim nc As Integer = UBound(arr, 1)
         Dim nr As Integer = UBound(arr, 2)
-        Dim freq As Single
         Dim np As Long
         ' A time of zero or less falls through to the message. The Else branch exits first, so the
         ' message shows only on bad input.
         If time <= 0 Then
 
         Else
-            freq = nr / time
             ' One output sample per 1/44100 s, so 2.5 s gives 110250 samples.
             np = Math.Floor(44100 * time)
             iarr = WaveMath.Interp.LinearInterp(arr, np)

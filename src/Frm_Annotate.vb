@@ -63,10 +63,10 @@ Public Class Frm_Annotate
         Ta.Y = Form1.annarr(4, index)
 
         Ta.Font = New Drawing.Font(fontName, fontsize)
-        If Form1.annarr(7, index).ToString = "True" Then
+        If Form1.annarr(7, index) = "True" Then
             Ta.Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
         End If
-        If Form1.annarr(8, index).ToString = "True" Then
+        If Form1.annarr(8, index) = "True" Then
             Ta.Font = New Drawing.Font(fontName, fontsize, Ta.Font.Style Or FontStyle.Italic)
         End If
 
@@ -180,8 +180,6 @@ ErrorHandler:
         Dim cnt As Integer = Cbox_AnnoteName.Items.Count
         ' With no rows, or once the last row is gone, the current row is no row of the list.
         If ind < 0 Or ind >= cnt Then Exit Sub
-        Dim t As Integer
-        t = ind
 
         If Form1.annarr(9, ind).ToLower = "main" Then Form1.Chart2.Annotations.RemoveAt(ChartIndex(ind))
         If Form1.annarr(9, ind).ToLower = "histogram" Then Form1.Chart1.Annotations.RemoveAt(ChartIndex(ind))
@@ -192,7 +190,7 @@ ErrorHandler:
         Cbox_AnnoteName.Items.RemoveAt(ind)
         ' Shifts later rows down one. With cnt 4 and row 1 removed, rows 2 to 4 move to 1 to 3.
         ' annarr must have a row at index cnt.
-        For i As Integer = t To cnt - 1
+        For i As Integer = ind To cnt - 1
             For j As Integer = 0 To 9
                 Form1.annarr(j, i) = Form1.annarr(j, i + 1)
             Next
@@ -203,7 +201,6 @@ ErrorHandler:
 
     Private Sub Btn_Change_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Change.Click
 
-        Dim ind1 As Integer = ind
         If ind < 0 Or ind >= Cbox_AnnoteName.Items.Count Then Exit Sub
         ' A size or position that is not a number is refused before the row is overwritten.
         If Not (IsNumeric(Txt_FontSize.Text) And IsNumeric(Txt_XPos.Text) And IsNumeric(Txt_YPos.Text)) Then
@@ -218,84 +215,84 @@ ErrorHandler:
         FillArray(ind) 'Replace Array with new information
         If ChartOf(ind) IsNot Nothing Then ChartOf(ind).Annotations.Insert(ChartIndex(ind), New TextAnnotation)
         Cbox_AnnoteName.Items(ind) = Txt_AnnotateText.Text
-        Dim fontName As String = Form1.annarr(5, ind1)
-        Dim fontsize As Single = Form1.annarr(6, ind1)
+        Dim fontName As String = Form1.annarr(5, ind)
+        Dim fontsize As Single = Form1.annarr(6, ind)
 
         If Form1.annarr(9, ind).ToLower = "main" Then
-            With Form1.Chart2.Annotations(ChartIndex(ind1))
-                .Name = Form1.annarr(2, ind1) & ind1.ToString
-                .Text = Form1.annarr(1, ind1)
-                .X = Form1.annarr(3, ind1)
-                .Y = Form1.annarr(4, ind1)
+            With Form1.Chart2.Annotations(ChartIndex(ind))
+                .Name = Form1.annarr(2, ind) & ind.ToString
+                .Text = Form1.annarr(1, ind)
+                .X = Form1.annarr(3, ind)
+                .Y = Form1.annarr(4, ind)
                 .Font = New Drawing.Font(fontName, fontsize)
-                If Form1.annarr(7, ind1).ToString = "True" Then
+                If Form1.annarr(7, ind) = "True" Then
                     .Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
                 End If
-                If Form1.annarr(8, ind1).ToString = "True" Then
+                If Form1.annarr(8, ind) = "True" Then
                     .Font = New Drawing.Font(fontName, fontsize, .Font.Style Or FontStyle.Italic)
                 End If
 
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "fft" Then
-            With Form1.Chart3.Annotations(ChartIndex(ind1))
-                .Name = Form1.annarr(2, ind1) & ind1.ToString
-                .Text = Form1.annarr(1, ind1)
-                .X = Form1.annarr(3, ind1)
-                .Y = Form1.annarr(4, ind1)
+            With Form1.Chart3.Annotations(ChartIndex(ind))
+                .Name = Form1.annarr(2, ind) & ind.ToString
+                .Text = Form1.annarr(1, ind)
+                .X = Form1.annarr(3, ind)
+                .Y = Form1.annarr(4, ind)
                 .Font = New Drawing.Font(fontName, fontsize)
-                If Form1.annarr(7, ind1).ToString = "True" Then
+                If Form1.annarr(7, ind) = "True" Then
                     .Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
                 End If
-                If Form1.annarr(8, ind1).ToString = "True" Then
+                If Form1.annarr(8, ind) = "True" Then
                     .Font = New Drawing.Font(fontName, fontsize, .Font.Style Or FontStyle.Italic)
                 End If
 
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "histogram" Then
-            With Form1.Chart1.Annotations(ChartIndex(ind1))
-                .Name = Form1.annarr(2, ind1) & ind1.ToString
-                .Text = Form1.annarr(1, ind1)
-                .X = Form1.annarr(3, ind1)
-                .Y = Form1.annarr(4, ind1)
+            With Form1.Chart1.Annotations(ChartIndex(ind))
+                .Name = Form1.annarr(2, ind) & ind.ToString
+                .Text = Form1.annarr(1, ind)
+                .X = Form1.annarr(3, ind)
+                .Y = Form1.annarr(4, ind)
                 .Font = New Drawing.Font(fontName, fontsize)
-                If Form1.annarr(7, ind1).ToString = "True" Then
+                If Form1.annarr(7, ind) = "True" Then
                     .Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
                 End If
-                If Form1.annarr(8, ind1).ToString = "True" Then
+                If Form1.annarr(8, ind) = "True" Then
                     .Font = New Drawing.Font(fontName, fontsize, .Font.Style Or FontStyle.Italic)
                 End If
 
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "wave 2" Then
-            With Form1.Chart4.Annotations(ChartIndex(ind1))
-                .Name = Form1.annarr(2, ind1) & ind1.ToString
-                .Text = Form1.annarr(1, ind1)
-                .X = Form1.annarr(3, ind1)
-                .Y = Form1.annarr(4, ind1)
+            With Form1.Chart4.Annotations(ChartIndex(ind))
+                .Name = Form1.annarr(2, ind) & ind.ToString
+                .Text = Form1.annarr(1, ind)
+                .X = Form1.annarr(3, ind)
+                .Y = Form1.annarr(4, ind)
                 .Font = New Drawing.Font(fontName, fontsize)
-                If Form1.annarr(7, ind1).ToString = "True" Then
+                If Form1.annarr(7, ind) = "True" Then
                     .Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
                 End If
-                If Form1.annarr(8, ind1).ToString = "True" Then
+                If Form1.annarr(8, ind) = "True" Then
                     .Font = New Drawing.Font(fontName, fontsize, .Font.Style Or FontStyle.Italic)
                 End If
 
             End With
         End If
         If Form1.annarr(9, ind).ToLower = "result" Then
-            With Form1.Chart5.Annotations(ChartIndex(ind1))
-                .Name = Form1.annarr(2, ind1) & ind1.ToString
-                .Text = Form1.annarr(1, ind1)
-                .X = Form1.annarr(3, ind1)
-                .Y = Form1.annarr(4, ind1)
+            With Form1.Chart5.Annotations(ChartIndex(ind))
+                .Name = Form1.annarr(2, ind) & ind.ToString
+                .Text = Form1.annarr(1, ind)
+                .X = Form1.annarr(3, ind)
+                .Y = Form1.annarr(4, ind)
                 .Font = New Drawing.Font(fontName, fontsize)
-                If Form1.annarr(7, ind1).ToString = "True" Then
+                If Form1.annarr(7, ind) = "True" Then
                     .Font = New Drawing.Font(fontName, fontsize, FontStyle.Bold)
                 End If
-                If Form1.annarr(8, ind1).ToString = "True" Then
+                If Form1.annarr(8, ind) = "True" Then
                     .Font = New Drawing.Font(fontName, fontsize, .Font.Style Or FontStyle.Italic)
                 End If
 

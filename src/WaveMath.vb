@@ -10,7 +10,7 @@ Module WaveMath
             Dim x1, x2, y1, y2 As Single
             ' points is ByRef, so replacing zero here also changes the caller's variable.
             If points = 0 Then points = 1
-            Dim i, j, n, m As Integer
+            Dim i, n, m As Integer
             Dim dx As Single, t As Integer
             n = UBound(arr, 1)
             m = UBound(arr, 2)
@@ -42,7 +42,7 @@ err_handler:
             Dim newarr(1, 1) As Single
             Dim a, b, c, d As Single
             If points = 0 Then points = 1
-            Dim i, j, n, m As Integer
+            Dim i, n, m As Integer
             Dim dx As Single, t As Integer
             n = UBound(arr, 1)
             m = UBound(arr, 2)
@@ -99,14 +99,11 @@ err_handler:
         ''' Returns tarry(0, b) as the lower edge of bin b and tarry(1, b) as its count.
         ''' </summary>
         Public Shared Function HistogramMono(ByRef arr1(,) As Single, ByRef bins As Integer) As Single(,)
-            Dim newarr(,), diffarr(,), tarry(,) As Single
-            Dim threshold As Single
-            Dim b, c, i, n, m As Integer
+            Dim newarr(,), tarry(,) As Single
+            Dim b, i, n, m As Integer
             Dim max, min, valueRange, binWidth, maxloc As Single
             n = UBound(arr1, 1)
             m = UBound(arr1, 2)
-            Dim p As Integer = bins
-            c = 2
             max = WaveStats.MaxOf(arr1, maxloc)
             min = WaveStats.MinOf(arr1, maxloc)
             valueRange = max - min
@@ -157,7 +154,6 @@ err_handler:
             On Error GoTo err_handler
             Dim newarr(1, 1) As Single
             Dim A, B As Single, m, n As Integer, Sy, Ei As Single, c, r As Integer
-            Dim newconts(,) As Single
             m = UBound(targ, 1)
             n = UBound(targ, 2)
             Dim m_ As Integer = UBound(cont, 1), n_ As Integer = UBound(cont, 2)
@@ -177,7 +173,6 @@ err_handler:
                 Ei = Ei + targ(1, r) * targ(1, r)
                 B = B + targ(1, r) * cont(1, r)
             Next
-            Dim sx As Single = A
             Sy = Sy / c
             A = A / c
             Dim b0, b1 As Single
@@ -208,7 +203,6 @@ err_handler:
             On Error GoTo err_handler
             Dim newarr(1, 1) As Single
             Dim A, B As Single, m, n As Integer, Sy, Ei As Single, num, c, r, s, count As Integer
-            Dim newconts(,) As Single
             m = UBound(targ, 1)
             n = UBound(targ, 2)
             Dim m_ As Integer = UBound(cont, 1), n_ As Integer = UBound(cont, 2)
@@ -232,7 +226,7 @@ err_handler:
             Next
             ' Converts the time shift to a sample offset using the spacing of samples 10 and 11,
             ' so targ needs at least 12 samples. A shift of 0.5 with spacing 0.1 gives s = 5.
-            s = Math.Round(Math.Round(shift / (targ(0, 11) - targ(0, 10))))
+            s = Math.Round(shift / (targ(0, 11) - targ(0, 10)))
 
             count = c - num + 1
 
@@ -242,7 +236,6 @@ err_handler:
                 Ei = Ei + targ(1, r) * targ(1, r)
                 B = B + targ(1, r) * cont(1, r + s)
             Next
-            Dim sx As Single = A
             Sy = Sy / count
             A = A / count
             Dim b0, b1 As Single
@@ -266,7 +259,7 @@ err_handler:
     Public Class Fourier
         'does real to complex Fourier transform and returns the magnitude spectrum
         Public Shared Function CalcMagnFFT(ByRef arr(,) As Single) As Single(,)
-            Dim n, i, p, m As Integer
+            Dim n, i, m As Integer
             Dim freqarr(,), tarr(,) As Single
             Dim vals() As Form1.COMPLEX
             Dim dt, df As Single
@@ -593,7 +586,6 @@ err_handler:
         ''' </summary>
         Public Shared Function CreateWave(ByRef np As Integer, ByRef scale As Single) As Single(,)
             Dim newarr(1, 1) As Single
-            Dim y0 As Single
             Dim n, z As Integer
             Dim rGen As Random = New Random()
             ReDim newarr(4, np)
@@ -693,7 +685,7 @@ err_handler:
             Return max
         End Function
         Public Shared Function StDevOf(ByRef arr(,) As Single) As Single
-            Dim newarr(,), stdev, meansq, sSq, sMean As Single, m, n, p As Integer
+            Dim newarr(,), stdev, meansq, sMean As Single, m, n As Integer
             Dim mean As Object
             m = UBound(arr, 1)
             n = UBound(arr, 2)
@@ -745,14 +737,13 @@ err_handler:
         ''' measured from zero.
         ''' </summary>
         Public Shared Function FWHMOf(ByRef arr(,) As Single) As Single
-            Dim peakIndex, num2, n, xs, ys As Integer
+            Dim peakIndex, n, xs As Integer
             Dim max As Single = Single.MinValue
             Dim min As Single = Single.MaxValue
             Dim half, pos1, pos2 As Single
             pos1 = 0
             peakIndex = 0
             xs = UBound(arr, 1)
-            ys = UBound(arr, 2)
             On Error GoTo err_handler
             For n = 0 To xs - 1
                 If arr(n, 1) > max Then
@@ -800,14 +791,13 @@ err_handler:
         Public Shared Function HillValley(ByRef arr(,) As Single) As Single
             Dim hv1, hv2, hv3 As Single
             Dim hill, valley As Single
-            Dim n, xs, ys As Integer
+            Dim n, xs As Integer
             On Error GoTo err_handler
             hill = Single.MinValue
             hv1 = Single.MinValue
             hv3 = Single.MaxValue
             Dim num As Integer
             xs = UBound(arr, 1)
-            ys = UBound(arr, 2)
             For n = 0 To xs / 2 - 1
                 If arr(n, 1) > hill Then
                     hill = arr(n, 1)

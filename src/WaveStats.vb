@@ -21,8 +21,7 @@ Module WaveStats
         ''' </summary>
         Public Shared Function MaxOf(ByRef arr(,) As Single, ByRef maxloc As Integer) As Single
             Dim tempmax As Single = Single.MinValue
-            Dim i As Integer, result As Single
-            Dim n As Integer = UBound(arr)
+            Dim i As Integer
             Dim np As Integer = UBound(arr, 2)
             For i = 0 To np - 1
                 If arr(1, i) > tempmax Then
@@ -30,13 +29,11 @@ Module WaveStats
                     maxloc = i
                 End If
             Next i
-            result = tempmax
-            Return result
+            Return tempmax
         End Function
         Public Shared Function XMaxOf(ByRef arr(,) As Single, ByRef maxloc As Integer) As Single
             Dim tempmax As Single = Single.MinValue
-            Dim i As Integer, result As Single
-            Dim n As Integer = UBound(arr)
+            Dim i As Integer
             Dim np As Integer = UBound(arr, 2)
             For i = 0 To np - 1
                 If arr(0, i) > tempmax Then
@@ -44,16 +41,14 @@ Module WaveStats
                     maxloc = i
                 End If
             Next i
-            result = tempmax
-            Return result
+            Return tempmax
         End Function
         Public Shared Function MinOf(ByRef arr(,) As Single, ByRef minloc As Integer) As Single
 
             ' Starting at Single.MaxValue means an empty scan returns Single.MaxValue and
             ' leaves minloc unchanged.
             Dim tempmin As Single = Single.MaxValue
-            Dim i As Integer, result As Single
-            Dim n As Integer = UBound(arr)
+            Dim i As Integer
             Dim np As Integer = UBound(arr, 2)
             For i = 0 To np - 1
                 If arr(1, i) < tempmin Then
@@ -61,14 +56,12 @@ Module WaveStats
                     minloc = i
                 End If
             Next i
-            result = tempmin
-            Return result
+            Return tempmin
         End Function
         Public Shared Function XMinOf(ByRef arr(,) As Single, ByRef minloc As Integer) As Single
 
             Dim tempmin As Single = Single.MaxValue
-            Dim i As Integer, result As Single
-            Dim n As Integer = UBound(arr)
+            Dim i As Integer
             Dim np As Integer = UBound(arr, 2)
             For i = 0 To np - 1
                 If arr(0, i) < tempmin Then
@@ -76,8 +69,7 @@ Module WaveStats
                     minloc = i
                 End If
             Next i
-            result = tempmin
-            Return result
+            Return tempmin
         End Function
         ''' <summary>
         ''' Only even rows (0, 2, 4, ...) are compared. maxloc gives the column of the overall
@@ -85,7 +77,7 @@ Module WaveStats
         ''' </summary>
         Public Shared Function RangeMaxOf(ByRef arr(,) As Single, ByRef maxloc As Integer) As Single
             Dim tempmax As Single = Single.MinValue
-            Dim i, j As Integer, result As Single
+            Dim i, j As Integer
             Dim n As Integer = UBound(arr)
             Dim np As Integer = UBound(arr, 2)
             For i = 0 To n / 2 - 1
@@ -96,15 +88,14 @@ Module WaveStats
                     End If
                 Next j
             Next i
-            result = tempmax
-            Return result
+            Return tempmax
         End Function
         ''' <summary>
         ''' As in RangeMaxOf, only even rows are compared, and minloc is a column index only.
         ''' </summary>
         Public Shared Function RangeMinOf(ByRef arr(,) As Single, ByRef minloc As Integer) As Single
             Dim tempmin As Single = Single.MaxValue
-            Dim i, j As Integer, result As Single
+            Dim i, j As Integer
             Dim n As Integer = UBound(arr)
             Dim np As Integer = UBound(arr, 2)
             For i = 0 To n / 2 - 1
@@ -115,8 +106,7 @@ Module WaveStats
                     End If
                 Next j
             Next i
-            result = tempmin
-            Return result
+            Return tempmin
         End Function
         ''' <summary>
         ''' np is passed back as UBound of the second dimension, the divisor used for the mean.
@@ -125,26 +115,20 @@ Module WaveStats
         ''' </summary>
         Public Shared Function MeanOf(ByRef arr(,) As Single, ByRef np As Integer) As Single
             Dim tempsum As Single
-            Dim result As Single
-            Dim i, n As Integer
-            n = UBound(arr)
+            Dim i As Integer
             np = UBound(arr, 2)
             tempsum = 0
             For i = 0 To np - 1
                 tempsum += arr(1, i)
             Next i
-            result = tempsum / np
-            Return result
+            Return tempsum / np
         End Function
         Public Shared Function StDevOf(ByRef arr(,) As Single) As Single
 
-            Dim i, n As Integer, np As Integer
-            Dim result As Single, temp As Single
+            Dim i As Integer, np As Integer
             Dim sum As Single, tempsum As Single
 
-            n = UBound(arr)
             np = UBound(arr, 2)
-            result = 0
             sum = 0
             tempsum = 0
             For i = 0 To np - 1
@@ -156,9 +140,7 @@ Module WaveStats
             Next i
             ' Dividing by np - 1 gives the sample standard deviation. With np = 1 the sum of
             ' squares is 0, so this is 0 / 0 and the result is NaN.
-            result = Sqrt(tempsum / (np - 1))
-            temp = result
-            Return temp
+            Return Sqrt(tempsum / (np - 1))
         End Function
         Public Shared Function FWHMOf(ByRef arr(,) As Single) As Single
             Dim i, n As Integer, np As Integer
@@ -219,7 +201,7 @@ err_fwhm:
     Public Class PartialStats
         Public Shared Function MaxOf(ByRef arr(,) As Single, ByRef x1 As Integer, ByVal x2 As Integer) As Single
             Dim tempmax As Single = Single.MinValue
-            Dim i As Integer, result As Single
+            Dim i As Integer
             Dim n As Integer = UBound(arr)
             Dim np As Integer = UBound(arr, 2)
             For i = x1 To x2 - 1
@@ -227,12 +209,11 @@ err_fwhm:
                     tempmax = arr(1, i)
                 End If
             Next i
-            result = tempmax
-            Return result
+            Return tempmax
         End Function
         Public Shared Function XMaxOf(ByRef arr(,) As Single, ByRef x1 As Integer, ByVal x2 As Integer) As Single
             Dim tempmax As Single = Single.MinValue
-            Dim i As Integer, result As Single
+            Dim i As Integer
             Dim n As Integer = UBound(arr)
             Dim np As Integer = UBound(arr, 2)
             For i = x1 To x2 - 1
@@ -240,12 +221,11 @@ err_fwhm:
                     tempmax = arr(0, i)
                 End If
             Next i
-            result = tempmax
-            Return result
+            Return tempmax
         End Function
         Public Shared Function MinOf(ByRef arr(,) As Single, ByRef x1 As Integer, ByVal x2 As Integer) As Single
             Dim tempmin As Single = Single.MaxValue
-            Dim i As Integer, result As Single
+            Dim i As Integer
             Dim n As Integer = UBound(arr)
             Dim np As Integer = UBound(arr, 2)
             For i = x1 To x2 - 1
@@ -253,12 +233,11 @@ err_fwhm:
                     tempmin = arr(1, i)
                 End If
             Next i
-            result = tempmin
-            Return result
+            Return tempmin
         End Function
         Public Shared Function XMinOf(ByRef arr(,) As Single, ByRef x1 As Integer, ByVal x2 As Integer) As Single
             Dim tempmin As Single = Single.MaxValue
-            Dim i As Integer, result As Single
+            Dim i As Integer
             Dim n As Integer = UBound(arr)
             Dim np As Integer = UBound(arr, 2)
             For i = x1 To x2 - 1
@@ -266,12 +245,10 @@ err_fwhm:
                     tempmin = arr(0, i)
                 End If
             Next i
-            result = tempmin
-            Return result
+            Return tempmin
         End Function
         Public Shared Function MeanOf(ByRef arr(,) As Single, ByRef x1 As Integer, ByVal x2 As Integer) As Single
             Dim tempsum As Single
-            Dim result As Single
             Dim i, n As Integer, np As Integer, npr As Integer
             n = UBound(arr)
             np = UBound(arr, 2)
@@ -282,17 +259,14 @@ err_fwhm:
             Next i
             ' npr = x2 - x1 is the number of samples averaged. An empty range gives 0 / 0,
             ' which is NaN.
-            result = tempsum / npr
-            Return result
+            Return tempsum / npr
         End Function
         Public Shared Function StDevOf(ByRef arr(,) As Single, ByRef x1 As Integer, ByVal x2 As Integer) As Single
             Dim i, n As Integer, np As Integer
-            Dim result As Single, temp As Single
             Dim sum As Single, tempsum As Single
 
             n = UBound(arr)
             np = UBound(arr, 2)
-            result = 0
             sum = 0
             tempsum = 0
             For i = x1 To x2 - 1
@@ -304,9 +278,7 @@ err_fwhm:
             Next i
             ' The range needs at least two columns. When x2 - x1 = 1, the sum of squares is 0,
             ' this divides 0 by 0, and the result is NaN.
-            result = Sqrt(tempsum / (x2 - x1 - 1))
-            temp = result
-            Return temp
+            Return Sqrt(tempsum / (x2 - x1 - 1))
         End Function
         Public Shared Function FWHMOf(ByRef arr(,) As Single, ByRef r1 As Integer, ByVal r2 As Integer) As Single
             Dim i, n As Integer, np As Integer

@@ -55,8 +55,8 @@ Module AudioIO
             ' the Int16 range.
             temp = (temp * scale) - (scale / 2)
             ' Only samples outside [mn, mx] get this far, and they are clamped.
-            If temp > 32767 Then temp = 32766
-            If temp < -32768 Then temp = -32767
+            If temp > Short.MaxValue Then temp = 32766
+            If temp < Short.MinValue Then temp = -32767
             arr2(i) = Math.Floor(temp)
         Next
 
@@ -144,8 +144,8 @@ Module AudioIO
         Next
 
 
-        highestvalue = 32767
-        lowestvalue = -32768 ' Value range for 16-bit samples
+        highestvalue = Short.MaxValue
+        lowestvalue = Short.MinValue ' Value range for 16-bit samples
 
         For i = 0 To signal.Length - 1
 

@@ -63,6 +63,7 @@ Partial Public Class Form1
         If current = 2 Then
             ' np is the upper index of the point dimension, so for points 0..N it holds N.
             np = UBound(arr, 2)
+            ' uind receives the index of the peak, and max ends as the X value at that index.
             mx = MaxOf(arr, uind) : max = arr(0, uind)
             mn = MinOf(arr, lind) : min = arr(0, lind)
             If mn <= 0 Then IsNeg = True
